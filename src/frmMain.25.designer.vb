@@ -1,0 +1,55 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Pnlカタログ鋼管1 As System.Windows.Forms.Panel
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label339 As System.Windows.Forms.Label
+    Friend WithEvents Label352 As System.Windows.Forms.Label
+    Friend WithEvents CmbH鋼設置方向1 As System.Windows.Forms.ComboBox
+    Friend WithEvents TxtH鋼フランジ1 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtH鋼ウェブ1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label351 As System.Windows.Forms.Label
+    Friend WithEvents BtnOption共通 As System.Windows.Forms.Button
+    Friend WithEvents Label360 As System.Windows.Forms.Label
+    Friend WithEvents Label357 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Pnl杭寸法3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel28 As System.Windows.Forms.Panel
+    Friend WithEvents Txt傾斜角3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label378 As System.Windows.Forms.Label
+    Friend WithEvents Cmb杭種継3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Txt埋め込み長3 As System.Windows.Forms.TextBox
+    Friend WithEvents Cmb杭種本3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Txt杭長3 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt杭間隔3 As System.Windows.Forms.TextBox
+    Friend WithEvents Pnl杭寸法2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel21 As System.Windows.Forms.Panel
+    Friend WithEvents Txt傾斜角2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label362 As System.Windows.Forms.Label
+    Friend WithEvents Cmb杭種継2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Txt埋め込み長2 As System.Windows.Forms.TextBox
+    Friend WithEvents Cmb杭種本2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Txt杭長2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt杭間隔2 As System.Windows.Forms.TextBox
+    Friend WithEvents PnlカタログH鋼3 As System.Windows.Forms.Panel
+    Friend WithEvents Label376 As System.Windows.Forms.Label
+    Friend WithEvents Cmb系列3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Pnl継手B3 As System.Windows.Forms.Panel
+    Friend WithEvents Cmb杭厚継3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Txt杭厚直接継3 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt継手位置応力低減率3 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt継手位置3 As System.Windows.Forms.TextBox
+    Friend WithEvents Pnlカタログ鋼管3 As System.Windows.Forms.Panel
+    Friend WithEvents Label377 As System.Windows.Forms.Label
+    Friend WithEvents Cmb外径3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Pnl鋼管3 As System.Windows.Forms.Panel
+    Friend WithEvents Label379 As System.Windows.Forms.Label
+    Friend WithEvents Label380 As System.Windows.Forms.Label
+    Friend WithEvents Cmb杭厚本3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Txt杭厚直接本3 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt外径直接3 As System.Windows.Forms.TextBox
+    Friend WithEvents PnlH鋼3 As System.Windows.Forms.Panel
+    Friend WithEvents Label381 As System.Windows.Forms.Label
+    Friend WithEvents CmbH鋼設置方向3 As System.Windows.Forms.ComboBox
+    Friend WithEvents TxtH鋼フランジ3 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TxtH鋼ウェブ3 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtH鋼幅3 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtH鋼高さ3 As System.Windows.Forms.TextBox
+    Friend WithEvents PnlカタログH鋼2 As System.Windows.Forms.Panel
+    Friend WithEvents Label355 As System.Windows.Forms.Label
+    Friend WithEvents Cmb系列2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Pnl継手B2 As System.Windows.Forms.Panel
+    Friend WithEvents Cmb杭厚継2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Txt杭厚直接継2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt継手位置応力低減率2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt継手位置2 As System.Windows.Forms.TextBox
+    Friend WithEvents Pnlカタログ鋼管2 As System.Windows.Forms.Panel
+    Friend WithEvents Label361 As System.Windows.Forms.Label
+    Friend WithEvents Cmb外径2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Pnl鋼管2 As System.Windows.Forms.Panel
+    Friend WithEvents Label364 As System.Windows.Forms.Label
+    Friend WithEvents Label374 As System.Windows.Forms.Label
+    Friend WithEvents Cmb杭厚本2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Txt杭厚直接本2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt外径直接2 As System.Windows.Forms.TextBox
+    Friend WithEvents PnlH鋼2 As System.Windows.Forms.Panel
+    Friend WithEvents Label375 As System.Windows.Forms.Label
+    Friend WithEvents CmbH鋼設置方向2 As System.Windows.Forms.ComboBox
+    Friend WithEvents TxtH鋼フランジ2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtH鋼ウェブ2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtH鋼幅2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtH鋼高さ2 As System.Windows.Forms.TextBox
+    Friend WithEvents Pnl継手A1 As System.Windows.Forms.Panel
+    Friend WithEvents Pnl継手A3 As System.Windows.Forms.Panel
+    Friend WithEvents Pnl継手A2 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox25 As System.Windows.Forms.GroupBox
+    Friend WithEvents Group杭縦断方向における杭本数 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblJyudanKuiHon3 As System.Windows.Forms.Label
+    Friend WithEvents TxtJyudanKuiHon3 As System.Windows.Forms.TextBox
+    Friend WithEvents LblJyudanKuiHon2 As System.Windows.Forms.Label
+    Friend WithEvents TxtJyudanKuiHon2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label382 As System.Windows.Forms.Label
+    Friend WithEvents TxtJyudanKankaku As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage計算条件 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox59 As System.Windows.Forms.GroupBox
+    Friend WithEvents Radio打設工法バイブロハンマ As System.Windows.Forms.RadioButton
+    Friend WithEvents Radio打設工法打込打撃 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox56 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioAType1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioAType0 As System.Windows.Forms.RadioButton
+    Friend WithEvents Radio打設工法埋込杭 As System.Windows.Forms.RadioButton
+    Friend WithEvents Radio打設工法中堀工法 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabPage支持力杭式 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox60 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioSiji_KuiWAutoSW1 As System.Windows.Forms.RadioButton
+End Class
