@@ -15,6 +15,23 @@ Module Hensu
 
     Public Declare Function GetDesktopWindow Lib "user32" () As Integer
 
+    ''' <summary>
+    ''' Waits the given milliseconds (the kernel32 Sleep is not available under Mono).
+    ''' </summary>
+    Public Sub Sleep(ByVal dwMilliseconds As Integer)
+        System.Threading.Thread.Sleep(dwMilliseconds)
+    End Sub
+
+    ''' <summary>
+    ''' Changes the current drive when the path starts with a drive letter; a path without one
+    ''' (as under Mono) has no drive to change.
+    ''' </summary>
+    Public Sub ChDrive(ByVal Drive As String)
+        If Drive IsNot Nothing AndAlso Drive.Length >= 2 AndAlso Drive.Chars(1) = ":"c Then
+            Microsoft.VisualBasic.FileSystem.ChDrive(Drive)
+        End If
+    End Sub
+
 
     Public DGuideLineSw As Integer = 0
     ''' <summary>

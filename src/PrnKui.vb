@@ -33,7 +33,7 @@ Partial Module PrnKui
 
         'タイトル
         PrintLine(fno, "杭の算定")
-        PrintLine(fno, CalTool.DateTimeforPrn2(IO.Path.GetFileNameWithoutExtension(Kyo_FILE)))
+        PrintLine(fno, CalTool.DateTimeforPrn2(System.IO.Path.GetFileNameWithoutExtension(Kyo_FILE)))
         PrintLine(fno, "$N0 検討条件図")
 
         ' Get_Jou returns -1 for a load case that is not in use, and that case is skipped.

@@ -28,7 +28,7 @@ Partial Public Class frmMain
 
     End Sub
     Dim LoadSw As Integer = -1
-    Dim OldRadio他外力集中分布No As Integer = 0
+    Friend OldRadio他外力集中分布No As Integer = 0
     Dim OldRadio土質杭列数No As Integer = 0
     Dim OldRadio土質状態No As Integer = 0
     Dim mb_MouseEditMode As Integer = -1
