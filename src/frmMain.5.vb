@@ -98,7 +98,9 @@ Partial Public Class frmMain
         'バージョン情報表記2009.11.09
         Call Sp_Pro_Menu_Check()
         Call SetProSw() '2009.11.20
+        g_VerCheckFlag = CBool(GetSetting("WKYOX1", "Settings", "VerCheckFlag", "False"))
         起動時に最新バージョンをチェックToolStripMenuItem.Checked = g_VerCheckFlag
+        If g_VerCheckFlag Then Call 最新バージョンの確認ToolStripMenuItem_Click(Me, EventArgs.Empty)
         ''======================================================================
         GraphCsvRead(Kyo_PATH & "\SJ_KEISU.CSV")
         ' This makes a 3x3 table with indices 0 to 2. A missing GIF makes the Bitmap constructor
