@@ -874,20 +874,23 @@ Module Kyo構造体
         End Sub
 
         ''' <summary>
-        ''' Section tops for the Chang path: MaxNum sections (at most 11) with their top levels in
-        ''' DisL, highest first. See the body for how sections are told apart.
+        ''' Section tops for the Chang path: MaxNum sections (at most DisL.Length, i.e. 11) with
+        ''' their top levels in DisL, highest first; the last section ends at 杭先端DL.
         ''' </summary>
         Public Sub FNoCnt(ByVal TenbaLv As Double, ByRef MaxNum As Integer, ByVal DisL() As Double)
-            ' A new section starts at each layer whose cross-section (outer size or wall) differs
-            ' from the layer above, and at the joint. Section 0 starts at TenbaLv.
+            ' The code gives no rule; taken here: a section is a run of layers with the same cross
+            ' section (d, t) on the same side of the joint, so a new one starts where the corrosion
+            ' loss or the wall changes and at the joint. Section 0 starts at TenbaLv, the others at
+            ' the top of their first layer (KP(0).PA(0).Y - SouUe, as in Soubunkatu).
             Dim k As Integer
+            Dim lv As Double
             MaxNum = 1
             DisL(0) = TenbaLv
             For k = 1 To SouN - 1
-                If MaxNum > DisL.Length - 1 Then Exit For
-                If Math.Abs(d(k) - d(k - 1)) > 0.0001 Or Math.Abs(t(k) - t(k - 1)) > 0.0001 Or TugiTeFlg(k) <> TugiTeFlg(k - 1) Then
-                    If Lv上限(k) < DisL(MaxNum - 1) - 0.0001 Then
-                        DisL(MaxNum) = Lv上限(k)
+                If Math.Abs(d(k) - d(k - 1)) > 0.000001 Or Math.Abs(t(k) - t(k - 1)) > 0.000001 Or TugiTeFlg(k) <> TugiTeFlg(k - 1) Then
+                    lv = KP(0).PA(0).Y - SouUe(k)
+                    If MaxNum < DisL.Length And lv < DisL(MaxNum - 1) - 0.0001 And lv > 杭先端DL + 0.0001 Then
+                        DisL(MaxNum) = lv
                         MaxNum = MaxNum + 1
                     End If
                 End If
