@@ -172,37 +172,37 @@ Partial Class frmMain
         Me.Pic杭頭部.TabIndex = 1
         Me.Pic杭頭部.TabStop = False
         '
-        'GardeNia_GRID杭頭部
+        'AeC_GRID杭頭部
         '
-        Me.GardeNia_GRID杭頭部.GARDENIA_Cell_Col_Flg = True
-        Me.GardeNia_GRID杭頭部.GARDENIA_Cell_EditFlg = True
-        Me.GardeNia_GRID杭頭部.GARDENIA_Cell_MAX_Value = 0
-        Me.GardeNia_GRID杭頭部.GARDENIA_Cell_MIN_Value = 0
-        Me.GardeNia_GRID杭頭部.GARDENIA_CellBackColorNotEdit = System.Drawing.Color.LightGray
-        Me.GardeNia_GRID杭頭部.GARDENIA_CellColorCheckOn = System.Drawing.Color.LightGreen
-        Me.GardeNia_GRID杭頭部.GARDENIA_CellForeColorNotEdit = System.Drawing.Color.Black
-        Me.GardeNia_GRID杭頭部.GARDENIA_CellPst_ReadOnlyFlg = False
-        Me.GardeNia_GRID杭頭部.GARDENIA_EnterFlg = False
-        Me.GardeNia_GRID杭頭部.GARDENIA_GridName = ""
-        Me.GardeNia_GRID杭頭部.GARDENIA_Gyo_CFlg = False
-        Me.GardeNia_GRID杭頭部.GARDENIA_Gyo_Nmax = CType(0, Short)
-        Me.GardeNia_GRID杭頭部.GARDENIA_HelpMsgCtl = Nothing
-        Me.GardeNia_GRID杭頭部.GARDENIA_HelpMsgFlag = False
-        Me.GardeNia_GRID杭頭部.Gardenia_Img_Click_Flg = True
-        Me.GardeNia_GRID杭頭部.GARDENIA_Img_Enb_Change = 0
-        Me.GardeNia_GRID杭頭部.GARDENIA_KeyCmdDelFlg = False
-        Me.GardeNia_GRID杭頭部.GARDENIA_LeaveEv_Flg = 0
-        Me.GardeNia_GRID杭頭部.GARDENIA_LineMenuFlag = False
-        Me.GardeNia_GRID杭頭部.GARDENIA_LineNoFlag = False
-        Me.GardeNia_GRID杭頭部.GARDENIA_ReadOnly_Flg = False
-        Me.GardeNia_GRID杭頭部.GARDENIA_RowCount = CType(0, Short)
-        Me.GardeNia_GRID杭頭部.GARDENIA_SelectCellColor_Flg = False
-        Me.GardeNia_GRID杭頭部.GARDENIA_Txt_Enb_Change = 0
-        Me.GardeNia_GRID杭頭部.AllowUserToAddRows = False
-        Me.GardeNia_GRID杭頭部.AllowUserToDeleteRows = False
-        Me.GardeNia_GRID杭頭部.AllowUserToResizeColumns = False
-        Me.GardeNia_GRID杭頭部.AllowUserToResizeRows = False
-        Me.GardeNia_GRID杭頭部.ClipboardCopyMode = System.Windows.Forms.DataGridViewClipboardCopyMode.EnableWithoutHeaderText
+        Me.AeC_GRID杭頭部.AEC_Cell_Col_Flg = True
+        Me.AeC_GRID杭頭部.AEC_Cell_EditFlg = True
+        Me.AeC_GRID杭頭部.AEC_Cell_MAX_Value = 0
+        Me.AeC_GRID杭頭部.AEC_Cell_MIN_Value = 0
+        Me.AeC_GRID杭頭部.AEC_CellBackColorNotEdit = System.Drawing.Color.LightGray
+        Me.AeC_GRID杭頭部.AEC_CellColorCheckOn = System.Drawing.Color.LightGreen
+        Me.AeC_GRID杭頭部.AEC_CellForeColorNotEdit = System.Drawing.Color.Black
+        Me.AeC_GRID杭頭部.AEC_CellPst_ReadOnlyFlg = False
+        Me.AeC_GRID杭頭部.AEC_EnterFlg = False
+        Me.AeC_GRID杭頭部.AEC_GridName = ""
+        Me.AeC_GRID杭頭部.AEC_Gyo_CFlg = False
+        Me.AeC_GRID杭頭部.AEC_Gyo_Nmax = CType(0, Short)
+        Me.AeC_GRID杭頭部.AEC_HelpMsgCtl = Nothing
+        Me.AeC_GRID杭頭部.AEC_HelpMsgFlag = False
+        Me.AeC_GRID杭頭部.Aec_Img_Click_Flg = True
+        Me.AeC_GRID杭頭部.AEC_Img_Enb_Change = 0
+        Me.AeC_GRID杭頭部.AEC_KeyCmdDelFlg = False
+        Me.AeC_GRID杭頭部.AEC_LeaveEv_Flg = 0
+        Me.AeC_GRID杭頭部.AEC_LineMenuFlag = False
+        Me.AeC_GRID杭頭部.AEC_LineNoFlag = False
+        Me.AeC_GRID杭頭部.AEC_ReadOnly_Flg = False
+        Me.AeC_GRID杭頭部.AEC_RowCount = CType(0, Short)
+        Me.AeC_GRID杭頭部.AEC_SelectCellColor_Flg = False
+        Me.AeC_GRID杭頭部.AEC_Txt_Enb_Change = 0
+        Me.AeC_GRID杭頭部.AllowUserToAddRows = False
+        Me.AeC_GRID杭頭部.AllowUserToDeleteRows = False
+        Me.AeC_GRID杭頭部.AllowUserToResizeColumns = False
+        Me.AeC_GRID杭頭部.AllowUserToResizeRows = False
+        Me.AeC_GRID杭頭部.ClipboardCopyMode = System.Windows.Forms.DataGridViewClipboardCopyMode.EnableWithoutHeaderText
         DataGridViewCellStyle221.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle221.BackColor = System.Drawing.SystemColors.Control
         DataGridViewCellStyle221.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
@@ -210,8 +210,8 @@ Partial Class frmMain
         DataGridViewCellStyle221.SelectionBackColor = System.Drawing.SystemColors.Highlight
         DataGridViewCellStyle221.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle221.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.GardeNia_GRID杭頭部.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle221
-        Me.GardeNia_GRID杭頭部.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.AeC_GRID杭頭部.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle221
+        Me.AeC_GRID杭頭部.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         DataGridViewCellStyle222.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle222.BackColor = System.Drawing.Color.White
         DataGridViewCellStyle222.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
@@ -219,9 +219,9 @@ Partial Class frmMain
         DataGridViewCellStyle222.SelectionBackColor = System.Drawing.Color.Navy
         DataGridViewCellStyle222.SelectionForeColor = System.Drawing.Color.White
         DataGridViewCellStyle222.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
-        Me.GardeNia_GRID杭頭部.DefaultCellStyle = DataGridViewCellStyle222
-        Me.GardeNia_GRID杭頭部.Location = New System.Drawing.Point(513, 152)
-        Me.GardeNia_GRID杭頭部.Name = "GardeNia_GRID杭頭部"
+        Me.AeC_GRID杭頭部.DefaultCellStyle = DataGridViewCellStyle222
+        Me.AeC_GRID杭頭部.Location = New System.Drawing.Point(513, 152)
+        Me.AeC_GRID杭頭部.Name = "AeC_GRID杭頭部"
         DataGridViewCellStyle223.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle223.BackColor = System.Drawing.SystemColors.Control
         DataGridViewCellStyle223.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
@@ -229,12 +229,12 @@ Partial Class frmMain
         DataGridViewCellStyle223.SelectionBackColor = System.Drawing.SystemColors.Highlight
         DataGridViewCellStyle223.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle223.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.GardeNia_GRID杭頭部.RowHeadersDefaultCellStyle = DataGridViewCellStyle223
-        Me.GardeNia_GRID杭頭部.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.DisableResizing
-        Me.GardeNia_GRID杭頭部.RowTemplate.Height = 18
-        Me.GardeNia_GRID杭頭部.ShowCellToolTips = False
-        Me.GardeNia_GRID杭頭部.Size = New System.Drawing.Size(210, 251)
-        Me.GardeNia_GRID杭頭部.TabIndex = 12
+        Me.AeC_GRID杭頭部.RowHeadersDefaultCellStyle = DataGridViewCellStyle223
+        Me.AeC_GRID杭頭部.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.DisableResizing
+        Me.AeC_GRID杭頭部.RowTemplate.Height = 18
+        Me.AeC_GRID杭頭部.ShowCellToolTips = False
+        Me.AeC_GRID杭頭部.Size = New System.Drawing.Size(210, 251)
+        Me.AeC_GRID杭頭部.TabIndex = 12
         '
         'frmMain
         '
@@ -395,8 +395,8 @@ Partial Class frmMain
         Me.Panel153.PerformLayout()
         Me.Panel154.ResumeLayout(False)
         Me.Panel154.PerformLayout()
-        CType(Me.GardeNia_GRID他外力集中分布検討ケース, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GardeNia_GRID他外力集中, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AeC_GRID他外力集中分布検討ケース, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AeC_GRID他外力集中, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage他外力分布.ResumeLayout(False)
         Me.TabPage他外力分布.PerformLayout()
         Me.GroupBox50.ResumeLayout(False)
@@ -435,9 +435,9 @@ Partial Class frmMain
         Me.Panel181.PerformLayout()
         Me.Panel182.ResumeLayout(False)
         Me.Panel182.PerformLayout()
-        CType(Me.GardeNia_GRID他外力分布3, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GardeNia_GRID他外力分布2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GardeNia_GRID他外力分布1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AeC_GRID他外力分布3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AeC_GRID他外力分布2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AeC_GRID他外力分布1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox14.ResumeLayout(False)
         Me.GroupBox14.PerformLayout()
         Me.Group安全率.ResumeLayout(False)
@@ -675,7 +675,7 @@ Partial Class frmMain
         Me.Panel85.PerformLayout()
         Me.Panel31.ResumeLayout(False)
         Me.Panel31.PerformLayout()
-        CType(Me.GardeNia_GRID水位, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AeC_GRID水位, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabControl検討ケース.ResumeLayout(False)
         Me.TabPage検討ケース.ResumeLayout(False)
         Me.TabPage検討ケース.PerformLayout()
@@ -693,7 +693,7 @@ Partial Class frmMain
         Me.Panel6.ResumeLayout(False)
         Me.Panel116.ResumeLayout(False)
         Me.Panel115.ResumeLayout(False)
-        CType(Me.GardeNia_GRD検討ケース組合せ, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AeC_GRD検討ケース組合せ, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabControl杭条件.ResumeLayout(False)
         Me.TabPage杭寸法.ResumeLayout(False)
         Me.GroupBox25.ResumeLayout(False)
@@ -760,13 +760,13 @@ Partial Class frmMain
         Me.Gpb_gm0404.ResumeLayout(False)
         Me.Pnl腐食3.ResumeLayout(False)
         Me.Pnl腐食3.PerformLayout()
-        CType(Me.GardeNia_GRID腐食3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AeC_GRID腐食3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Pnl腐食2.ResumeLayout(False)
         Me.Pnl腐食2.PerformLayout()
-        CType(Me.GardeNia_GRID腐食2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AeC_GRID腐食2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Pnl腐食1.ResumeLayout(False)
         Me.Pnl腐食1.PerformLayout()
-        CType(Me.GardeNia_GRID腐食1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AeC_GRID腐食1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Pnl_gm0404.ResumeLayout(False)
         Me.Pnl_gm0404.PerformLayout()
         Me.TabPage土質条件.ResumeLayout(False)
@@ -776,7 +776,7 @@ Partial Class frmMain
         Me.GroupBox58.PerformLayout()
         Me.Gpb_gm0603.ResumeLayout(False)
         Me.Gpb_gm0603.PerformLayout()
-        CType(Me.GardeNia_GRID土層, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AeC_GRID土層, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel22.ResumeLayout(False)
         Me.GroupC型Kc.ResumeLayout(False)
         Me.GroupC型Kc.PerformLayout()
@@ -790,7 +790,7 @@ Partial Class frmMain
         Me.Pnl断面力算出位置3.ResumeLayout(False)
         Me.Panel29.ResumeLayout(False)
         Me.Panel29.PerformLayout()
-        CType(Me.GardeNia_GRID断面力算出位置3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AeC_GRID断面力算出位置3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel30.ResumeLayout(False)
         Me.Panel30.PerformLayout()
         Me.Panel32.ResumeLayout(False)
@@ -798,7 +798,7 @@ Partial Class frmMain
         Me.Pnl断面力算出位置2.ResumeLayout(False)
         Me.Panel24.ResumeLayout(False)
         Me.Panel24.PerformLayout()
-        CType(Me.GardeNia_GRID断面力算出位置2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AeC_GRID断面力算出位置2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel25.ResumeLayout(False)
         Me.Panel25.PerformLayout()
         Me.Panel26.ResumeLayout(False)
@@ -806,7 +806,7 @@ Partial Class frmMain
         Me.Pnl断面力算出位置1.ResumeLayout(False)
         Me.Panel20.ResumeLayout(False)
         Me.Panel20.PerformLayout()
-        CType(Me.GardeNia_GRID断面力算出位置1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AeC_GRID断面力算出位置1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel19.ResumeLayout(False)
         Me.Panel19.PerformLayout()
         Me.Panel18.ResumeLayout(False)
@@ -872,7 +872,7 @@ Partial Class frmMain
         Me.Panel60.PerformLayout()
         Me.Panel62.ResumeLayout(False)
         CType(Me.Pic杭頭部, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GardeNia_GRID杭頭部, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AeC_GRID杭頭部, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

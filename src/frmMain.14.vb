@@ -5,7 +5,7 @@ Partial Public Class frmMain
     ''' Fills one row per water-level case from Hensu.Kento; the grid must not have more rows than
     ''' Kento has entries.
     ''' </summary>
-    Private Sub Set_Grid_水位(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_水位(ByVal Grid As AEC_GRID)
 
         Dim i, j As Integer
         For i = 0 To Grid.Rows.Count - 1
@@ -20,7 +20,7 @@ Partial Public Class frmMain
                     Else
                         Grid.ImgValue(i, j) = True
                     End If
-                    Grid.GARDENIA_Set_Image(i, j)
+                    Grid.AEC_Set_Image(i, j)
                 ElseIf j = 1 Then
                     Grid.Rows.Item(i).Cells(j).Value = Hensu.Kento(i).Name
                 ElseIf j = 2 Then
@@ -29,7 +29,7 @@ Partial Public Class frmMain
                     Else
                         Grid.ImgValue(i, j) = True
                     End If
-                    Grid.GARDENIA_Set_Image(i, j)
+                    Grid.AEC_Set_Image(i, j)
 
                 ElseIf j = 3 Then
                     Grid.Rows.Item(i).Cells(j).Value = Format(Hensu.Kento(i).DL(0), "0.000")
@@ -106,7 +106,7 @@ Partial Public Class frmMain
         Get_Grid_検討ケース(sender, 0)
     End Sub
 
-    Private Sub GardeNia_GRID3_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GardeNia_GRID水位.CellContentClick
+    Private Sub GardeNia_GRID3_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles AeC_GRID水位.CellContentClick
         Dim i As Integer
         Dim j As Integer
 
@@ -114,7 +114,7 @@ Partial Public Class frmMain
         i = e.ColumnIndex
         j = e.RowIndex
 
-        Dim SENDER2 As GARDENIA_GRID
+        Dim SENDER2 As AEC_GRID
         SENDER2 = sender
 
         ' Only columns 5 and 7 unlock the value column to their right, and only when the choice

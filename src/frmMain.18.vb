@@ -346,15 +346,15 @@ Partial Public Class frmMain
         ' handled once.
         If sender.checked = True And OldRadio他外力集中分布No <> sender.tag Then
             '前回のグリッド値の更新
-            If Get_Grid_他外力集中(Me.GardeNia_GRID他外力集中, OldRadio他外力集中分布No, 1) = 1 Then
-                Get_Grid_他外力集中(Me.GardeNia_GRID他外力集中, OldRadio他外力集中分布No, 0)
+            If Get_Grid_他外力集中(Me.AeC_GRID他外力集中, OldRadio他外力集中分布No, 1) = 1 Then
+                Get_Grid_他外力集中(Me.AeC_GRID他外力集中, OldRadio他外力集中分布No, 0)
                 DataFlg = 1
             End If
 
             '今回の検討Noを設定
-            Call Set_Grid_他外力集中(Me.GardeNia_GRID他外力集中, CInt(sender.tag))
+            Call Set_Grid_他外力集中(Me.AeC_GRID他外力集中, CInt(sender.tag))
 
-            Dim GardeNia_GRIDs() As GARDENIA_GRID = {GardeNia_GRID他外力分布1, GardeNia_GRID他外力分布2, GardeNia_GRID他外力分布3}
+            Dim GardeNia_GRIDs() As AEC_GRID = {AeC_GRID他外力分布1, AeC_GRID他外力分布2, AeC_GRID他外力分布3}
             Dim NameTexts() As TextBox = {Txt他外力分布名称1, Txt他外力分布名称2, Txt他外力分布名称3}
 
             '前回分布ケースの更新
@@ -398,7 +398,7 @@ Partial Public Class frmMain
         ans = MsgBox("現在の他外力集中をすべての検討ケースに適用します。よろしいですか", MsgBoxStyle.OkCancel, "確認")
         If ans = MsgBoxResult.Ok Then
             '現在の設定を一度データにする
-            Get_Grid_他外力集中(Me.GardeNia_GRID他外力集中, OldRadio他外力集中分布No, 0)
+            Get_Grid_他外力集中(Me.AeC_GRID他外力集中, OldRadio他外力集中分布No, 0)
             ' Every case except the source gets the source's five loads, two entries each, copied
             ' element by element.
             For i1 As Integer = 0 To 9
@@ -427,7 +427,7 @@ Partial Public Class frmMain
     Private Sub Btn他外力分布すべて反映_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         Dim ans As Integer
         Dim NameTexts() As TextBox = {Txt他外力分布名称1, Txt他外力分布名称2, Txt他外力分布名称3}
-        Dim GardeNia_GRIDs() As GARDENIA_GRID = {GardeNia_GRID他外力分布1, GardeNia_GRID他外力分布2, GardeNia_GRID他外力分布3}
+        Dim GardeNia_GRIDs() As AEC_GRID = {AeC_GRID他外力分布1, AeC_GRID他外力分布2, AeC_GRID他外力分布3}
 
         '選択検討ケースのデータをすべての検討ケースにコピー
         ans = MsgBox("現在の他外力分布をすべての検討ケースに適用します。よろしいですか", MsgBoxStyle.OkCancel, "確認")
@@ -741,9 +741,9 @@ Partial Public Class frmMain
     End Sub
 
     '****************************************************************************
-    'Name       : Private Sub Make_Grid_他外力分布(ByVal Grid As GARDENIA_GRID)
+    'Name       : Private Sub Make_Grid_他外力分布(ByVal Grid As AEC_GRID)
     'SYNTAX     : Make_Grid_他外力分布(Grid)
-    'IN         : GARDENIA_GRID Grid
+    'IN         : AEC_GRID Grid
     'OUT        : None
     'Description: データ入力グリッド作成
     '                       他外力分布
@@ -753,9 +753,9 @@ Partial Public Class frmMain
     '             Column[1]　作用宇力(kN/m2)
     '           
     'Argument   : 
-    '             ByVal Grid As GARDENIA_GRID          GARDENIA_GRIDオブジェクト名
+    '             ByVal Grid As AEC_GRID          AEC_GRIDオブジェクト名
     '****************************************************************************
-    Private Sub Make_Grid_他外力分布(ByVal Grid As GARDENIA_GRID)
+    Private Sub Make_Grid_他外力分布(ByVal Grid As AEC_GRID)
         Dim RowHeisAll, ColWisAll As Single
         Dim i As Integer
 
@@ -794,8 +794,8 @@ Partial Public Class frmMain
         Grid.Width = CInt(ColWisAll + 2.0!) 'グリッド幅
         Grid.Height = CInt(RowHeisAll + 2.0!) 'グリッド高さ
         Grid.TopLeftHeaderCell.Value = "No" '左端上部セル文字
-        Grid.GARDENIA_LineNoFlag = True '行ヘッダー行番号スイッチ 
-        Grid.GARDENIA_LineMenuFlag = True '行ヘッダーメニュースイッチ 
+        Grid.AEC_LineNoFlag = True '行ヘッダー行番号スイッチ 
+        Grid.AEC_LineMenuFlag = True '行ヘッダーメニュースイッチ 
         Grid.AlternatingRowsDefaultCellStyle.BackColor = System.Drawing.Color.FromArgb(255, 208, 255, 255)
 
         '6/17.桁数を0.000形式に設定。
@@ -803,9 +803,9 @@ Partial Public Class frmMain
             Grid.Set_KetaMoji(i, "#0.000", True)
         Next
 
-        Grid.GARDENIA_LineNoFlag = True
+        Grid.AEC_LineNoFlag = True
         '4/26 VbNo17
-        Grid.GARDENIA_EnterFlg = True
+        Grid.AEC_EnterFlg = True
         '4/26 VbNo17
         Grid.StandardTab = True
 

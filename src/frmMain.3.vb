@@ -4,8 +4,8 @@ Partial Public Class frmMain
     ''' <summary>
     ''' This is the only field typed by a class from this project rather than System.Windows.Forms.
     ''' The type is qualified with the WindowsApplication1 namespace, so renaming that namespace or
-    ''' moving GARDENIA_GRID means updating this declaration as well.
+    ''' moving AEC_GRID means updating this declaration as well.
     ''' </summary>
-    Friend WithEvents GardeNia_GRID水位 As WindowsApplication1.GARDENIA_GRID
+    Friend WithEvents GardeNia_GRID水位 As WindowsApplication1.AEC_GRID
 
 End Class

@@ -815,7 +815,7 @@ Partial Class frmMain
         Me.TabPage他外力集中.Controls.Add(Me.Label104)
         Me.TabPage他外力集中.Controls.Add(Me.Label116)
         Me.TabPage他外力集中.Controls.Add(Me.Panel他外力集中分布共通部)
-        Me.TabPage他外力集中.Controls.Add(Me.GardeNia_GRID他外力集中)
+        Me.TabPage他外力集中.Controls.Add(Me.AeC_GRID他外力集中)
         Me.TabPage他外力集中.Location = New System.Drawing.Point(4, 22)
         Me.TabPage他外力集中.Name = "TabPage他外力集中"
         Me.TabPage他外力集中.Size = New System.Drawing.Size(316, 117)

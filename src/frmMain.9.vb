@@ -831,19 +831,19 @@ Partial Public Class frmMain
 
         ' CKSw is passed on to each grid reader, and a return of 1 marks a difference for the
         ' whole call. The second argument is the index 0 to 2 matching grids 1 to 3.
-        If Get_Grid_腐食(GardeNia_GRID腐食1, 0, CKSw) = 1 Then                            '腐食
+        If Get_Grid_腐食(AeC_GRID腐食1, 0, CKSw) = 1 Then                            '腐食
             ChangeSw = 1
         End If
-        If Get_Grid_腐食(GardeNia_GRID腐食2, 1, CKSw) = 1 Then
+        If Get_Grid_腐食(AeC_GRID腐食2, 1, CKSw) = 1 Then
             ChangeSw = 1
         End If
-        If Get_Grid_腐食(GardeNia_GRID腐食3, 2, CKSw) = 1 Then
+        If Get_Grid_腐食(AeC_GRID腐食3, 2, CKSw) = 1 Then
             ChangeSw = 1
         End If
 
         ' The two Old radio numbers choose which stored set receives the soil grid, so they must
         ' still name the set whose values the grid is showing when this is called.
-        If Get_Grid_土質(GardeNia_GRID土層, OldRadio土質杭列数No, OldRadio土質状態No, CKSw) = 1 Then    '現在の土層を土質データへ移す
+        If Get_Grid_土質(AeC_GRID土層, OldRadio土質杭列数No, OldRadio土質状態No, CKSw) = 1 Then    '現在の土層を土質データへ移す
             ChangeSw = 1
         End If
 
@@ -968,13 +968,13 @@ Partial Public Class frmMain
         End If
 
         ' As with the corrosion grids, index 0 to 2 goes with grids 1 to 3.
-        If Get_Grid_断面力算出位置(GardeNia_GRID断面力算出位置1, 0, CKSw) = 1 Then                  '断面力の算出位置
+        If Get_Grid_断面力算出位置(AeC_GRID断面力算出位置1, 0, CKSw) = 1 Then                  '断面力の算出位置
             ChangeSw = 1
         End If
-        If Get_Grid_断面力算出位置(GardeNia_GRID断面力算出位置2, 1, CKSw) = 1 Then
+        If Get_Grid_断面力算出位置(AeC_GRID断面力算出位置2, 1, CKSw) = 1 Then
             ChangeSw = 1
         End If
-        If Get_Grid_断面力算出位置(GardeNia_GRID断面力算出位置3, 2, CKSw) = 1 Then
+        If Get_Grid_断面力算出位置(AeC_GRID断面力算出位置3, 2, CKSw) = 1 Then
             ChangeSw = 1
         End If
         Dim DammyChk(3) As CheckBox
@@ -1071,12 +1071,12 @@ Partial Public Class frmMain
         End If
 
         ' Grid readers follow the same rule: a return of 1 marks a difference.
-        If Get_Grid_杭頭部(GardeNia_GRID杭頭部, CKSw) = 1 Then
+        If Get_Grid_杭頭部(AeC_GRID杭頭部, CKSw) = 1 Then
             ChangeSw = 1
         End If
 
         '-------検討ケース名---------
-        If Get_Grid_検討ケース(GardeNia_GRD検討ケース組合せ, CKSw) = 1 Then
+        If Get_Grid_検討ケース(AeC_GRD検討ケース組合せ, CKSw) = 1 Then
             ChangeSw = 1
         End If
         ' Picks the first of the ten cases with Sw = 1, after the case grid above has been read.
@@ -1093,7 +1093,7 @@ Partial Public Class frmMain
         Call NowKentoDisp(CaseNoG)
 
         '------水位--------
-        If Get_Grid_水位(GardeNia_GRID水位, CKSw) = 1 Then
+        If Get_Grid_水位(AeC_GRID水位, CKSw) = 1 Then
             ChangeSw = 1
         End If
 
@@ -1479,7 +1479,7 @@ Partial Public Class frmMain
         End If
 
 
-        If Get_Grid_他外力集中(GardeNia_GRID他外力集中, OldRadio他外力集中分布No, CKSw) = 1 Then
+        If Get_Grid_他外力集中(AeC_GRID他外力集中, OldRadio他外力集中分布No, CKSw) = 1 Then
             ChangeSw = 1
         End If
 
@@ -1487,10 +1487,10 @@ Partial Public Class frmMain
         DamTxt(0) = Txt他外力分布名称1
         DamTxt(1) = Txt他外力分布名称2
         DamTxt(2) = Txt他外力分布名称3
-        Dim Dam(2) As GARDENIA_GRID
-        Dam(0) = GardeNia_GRID他外力分布1
-        Dam(1) = GardeNia_GRID他外力分布2
-        Dam(2) = GardeNia_GRID他外力分布3
+        Dim Dam(2) As AEC_GRID
+        Dam(0) = AeC_GRID他外力分布1
+        Dam(1) = AeC_GRID他外力分布2
+        Dam(2) = AeC_GRID他外力分布3
         For i = 0 To 2
             ' Each grid's current cell is moved to its first cell and deselected before its values
             ' are read; the grid needs a cell at (0, 0) for this line.

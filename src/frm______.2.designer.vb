@@ -86,17 +86,17 @@ Partial Class frm結果表示杭式
     Friend WithEvents Label61 As System.Windows.Forms.Label
     Friend WithEvents Panel66 As System.Windows.Forms.Panel
     Friend WithEvents Label62 As System.Windows.Forms.Label
-    Friend WithEvents GardeNia_GRID結果一覧杭基礎 As GardeNia_GRID
+    Friend WithEvents GardeNia_GRID結果一覧杭基礎 As AEC_GRID
     Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents GardeNia_GRID応力度結果 As GardeNia_GRID
-    Friend WithEvents GardeNia_GRID根入れ結果 As GardeNia_GRID
+    Friend WithEvents GardeNia_GRID応力度結果 As AEC_GRID
+    Friend WithEvents GardeNia_GRID根入れ結果 As AEC_GRID
     Friend WithEvents Panel21 As System.Windows.Forms.Panel
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Panel22 As System.Windows.Forms.Panel
     Friend WithEvents Label23 As System.Windows.Forms.Label
     Friend WithEvents Panel23 As System.Windows.Forms.Panel
     Friend WithEvents Label26 As System.Windows.Forms.Label
-    Friend WithEvents GardeNia_GRID杭基礎支持力結果 As GardeNia_GRID
+    Friend WithEvents GardeNia_GRID杭基礎支持力結果 As AEC_GRID
     Friend WithEvents Panel支持力 As System.Windows.Forms.Panel
     Friend WithEvents Panel26 As System.Windows.Forms.Panel
     Friend WithEvents Label30 As System.Windows.Forms.Label
