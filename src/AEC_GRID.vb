@@ -42,6 +42,8 @@ Public Class AEC_GRID
     Private m_ImgF(), m_ImgT(), m_ImgE() As Image           'per column: unchecked, checked, disabled
     Private m_Keta() As String                              'per column: number format
     Private m_Busy As Boolean
+    Private m_EditCell As DataGridViewCell                  'the cell being edited
+    Private m_Old As Object                                 'its value before the edit
     Private m_MenuRow As Integer
     Private WithEvents m_Menu As New ContextMenuStrip
     Private WithEvents m_MenuIns As New ToolStripMenuItem("行挿入")
@@ -239,6 +241,7 @@ Public Class AEC_GRID
                 cell.Style.ForeColor = Color.Empty
             End If
         Next
+        InvalidateRow(r)
     End Sub
 
     ' A click on an enabled image cell toggles it, before CellClick is raised.
@@ -250,14 +253,6 @@ Public Class AEC_GRID
             End If
         End If
         MyBase.OnCellClick(e)
-    End Sub
-
-    ' A combo choice is committed at once, so its rules apply at once.
-    Protected Overrides Sub OnCurrentCellDirtyStateChanged(ByVal e As EventArgs)
-        MyBase.OnCurrentCellDirtyStateChanged(e)
-        If IsCurrentCellDirty AndAlso TypeOf CurrentCell Is DataGridViewComboBoxCell Then
-            CommitEdit(DataGridViewDataErrorContexts.Commit)
-        End If
     End Sub
 
     Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
@@ -275,36 +270,51 @@ Public Class AEC_GRID
         MyBase.OnDataError(False, e)
     End Sub
 
+    Protected Overrides Sub OnCellBeginEdit(ByVal e As DataGridViewCellCancelEventArgs)
+        ' Mono makes the binding context on first use; made inside a combo edit, it ends that edit empty.
+        Dim bc As BindingContext = BindingContext
+        m_EditCell = Rows(e.RowIndex).Cells(e.ColumnIndex)
+        m_Old = m_EditCell.Value
+        MyBase.OnCellBeginEdit(e)
+    End Sub
+
     ' Number columns: the typed text becomes fmt text; text that is no number, or a number out of
-    ' AEC_Cell_MIN_Value .. AEC_Cell_MAX_Value (0/0: no range), is refused and the old value stays.
-    Protected Overrides Sub OnCellParsing(ByVal e As DataGridViewCellParsingEventArgs)
-        MyBase.OnCellParsing(e)
-        If e.ColumnIndex < 0 Or e.RowIndex < 0 Then Exit Sub
+    ' AEC_Cell_MIN_Value .. AEC_Cell_MAX_Value (0/0: no range), is refused and the old value comes back.
+    Protected Overrides Sub OnCellEndEdit(ByVal e As DataGridViewCellEventArgs)
         Dim fmt As String = m_Keta(e.ColumnIndex)
-        If fmt Is Nothing Then Exit Sub
-        Dim s As String = Trim(CStr(e.Value))
-        If s = "" Then
-            e.Value = ""
-        ElseIf Not IsNumeric(s) OrElse ((AEC_Cell_MAX_Value <> 0 Or AEC_Cell_MIN_Value <> 0) And _
-                (CDbl(s) > AEC_Cell_MAX_Value Or CDbl(s) < AEC_Cell_MIN_Value)) Then
-            Beep()
-            e.Value = Rows(e.RowIndex).Cells(e.ColumnIndex).Value
-        Else
-            e.Value = Format(CDbl(s), fmt)
+        If fmt IsNot Nothing And e.RowIndex >= 0 Then
+            Dim cell As DataGridViewCell = Rows(e.RowIndex).Cells(e.ColumnIndex)
+            Dim s As String = Trim(CStr(cell.Value))
+            If s = "" Then
+            ElseIf Not IsNumeric(s) OrElse ((AEC_Cell_MAX_Value <> 0 Or AEC_Cell_MIN_Value <> 0) And _
+                    (CDbl(s) > AEC_Cell_MAX_Value Or CDbl(s) < AEC_Cell_MIN_Value)) Then
+                Beep()
+                cell.Value = m_Old
+            ElseIf CStr(cell.Value) <> Format(CDbl(s), fmt) Then
+                cell.Value = Format(CDbl(s), fmt)
+            End If
         End If
-        e.ParsingApplied = True
+        MyBase.OnCellEndEdit(e)
     End Sub
 
     Protected Overrides Sub OnEditingControlShowing(ByVal e As DataGridViewEditingControlShowingEventArgs)
         MyBase.OnEditingControlShowing(e)
         RemoveHandler e.Control.KeyPress, AddressOf Keta_KeyPress
         AddHandler e.Control.KeyPress, AddressOf Keta_KeyPress
+        If TypeOf e.Control Is ComboBox Then
+            RemoveHandler CType(e.Control, ComboBox).SelectionChangeCommitted, AddressOf Combo_Commit
+            AddHandler CType(e.Control, ComboBox).SelectionChangeCommitted, AddressOf Combo_Commit
+        End If
+    End Sub
+
+    ' A combo choice goes into the cell at once, so its rules apply at once (Mono would lose it).
+    Private Sub Combo_Commit(ByVal sender As Object, ByVal e As EventArgs)
+        m_EditCell.Value = CType(sender, ComboBox).SelectedItem
     End Sub
 
     ' Number columns take digits, sign and point only.
     Private Sub Keta_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
-        If CurrentCell Is Nothing Then Exit Sub
-        If m_Keta(CurrentCell.ColumnIndex) Is Nothing Then Exit Sub
+        If m_Keta(m_EditCell.ColumnIndex) Is Nothing Then Exit Sub
         If Not (Char.IsDigit(e.KeyChar) Or Char.IsControl(e.KeyChar) Or "-+.".IndexOf(e.KeyChar) >= 0) Then
             e.Handled = True
         End If
