@@ -95,7 +95,7 @@ Partial Public Class frmMain
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
 
-        frm支持力用水位.ShowDialog()
+        frm支持力計算用水位.ShowDialog()
 
     End Sub
 
