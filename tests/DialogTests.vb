@@ -57,7 +57,8 @@ Public Class DialogTests
         Assert.Equal(10.3, Hensu.TJ.W)
         Assert.Equal(17.5, Hensu.TJ.DosouS2(1))
         Assert.Equal(9.123, Hensu.TJ.SijiW(4), 6)
-        Assert.Equal(18.0, Hensu.TJ.DosouS(1))
+        ' A box left alone keeps its value.
+        Assert.Equal(0.0, Hensu.TJ.DosouS(1))
         Assert.Equal(1, Hensu.DataFlg)
     End Sub
 
