@@ -13,6 +13,15 @@ Module HensuC
     Public Const KOZAI単重 As Double = 77.0     '鋼材単重
     Public Const N15ヤング係数比 As Double = 15.0      'H鋼のヤング係数比
 
+    ''' <summary>
+    ''' 状態 of a check case, the value of KentoPara.Jou (0 常時, 1 地震時, 2 異常時 in the reports).
+    ''' </summary>
+    Public Enum Joutai
+        Eichi = 0       '永続状態
+        Hendou = 1      '変動状態
+        Ijou = 2        '異常状態
+    End Enum
+
     Public Structure KentoPara
         Public Sw As Integer
         Public Name As String

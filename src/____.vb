@@ -304,6 +304,85 @@ NEXT_FF3:
         ' Refresh forces PicKekka to redraw at once, so the diagram follows the check boxes.
         PicKekka.Refresh()
     End Sub
+    ''' <summary>
+    ''' Takes the case data from the input, reads the results of A_KEKKA.CAL and shows the first
+    ''' case in use.
+    ''' </summary>
+    Private Sub frm結果表示重力式_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Dim I, J As Integer
+        LoadSw = 1
+
+        '検討条件
+        Kyo_PATH = Hensu.Kyo_PATH
+        CFileVer = Hensu.CFileVer
+        Kento方法 = Jo.Kento方法
+        TenHensinSw = Hensu.TenHensinSw
+        Anzen = Hensu.Anzen
+        For I = 0 To 9
+            Kento(I) = Hensu.Kento(I)
+        Next I
+        For I = 0 To 10
+            Blk(I) = Hensu.Blk(I)
+        Next I
+
+        '計算結果 (the reader writes into PZY and PP without allocating them)
+        For I = 0 To 9
+            For J = 0 To 20
+                PZY(I, J).ini()
+                PP(I, J).ini()
+            Next J
+        Next I
+        If Read_CFile_重力式(Kyo_PATH & "\A_KEKKA.CAL") = -1 Then Exit Sub
+
+        '最初の選択表示
+        For I = 0 To 9
+            If Kento(I).Sw <> 0 Then
+                NowCs = I
+                Exit For
+            End If
+        Next I
+
+        'グリッドの表示
+        Make_Grid_全体1(AeC_GRID10)
+        Set_Grid_全体1(AeC_GRID10)
+        Make_Grid_全体2(AeC_GRID8)
+        Set_Grid_全体2(AeC_GRID8)
+        Make_Grid_Bishop(AecGRID_Bishop)
+        Set_Grid_Bishop(AecGRID_Bishop)
+        Make_Grid_個別ケースVH(AeC_GRID各CaseKM)
+        Make_Grid_個別ケースKT(AeC_GRID1)
+        Make_Grid_個別ケースTH(AeC_GRID3)
+        Make_Grid_個別ケースSJ(AeC_GRID4)
+        Disp_Case(NowCs)
+    End Sub
+
+    ''' <summary>
+    ''' Shows case CNo in the per-case grids of 詳細.
+    ''' </summary>
+    Private Sub Disp_Case(ByVal CNo As Integer)
+        SetCaseLabel(CNo)
+        Set_Grid_個別ケースVH(AeC_GRID各CaseKM, CNo)
+        Set_Grid_個別ケースKT(AeC_GRID1, CNo)
+        Set_Grid_個別ケースTH(AeC_GRID3, CNo)
+        Set_Grid_個別ケースSJ(AeC_GRID4, CNo)
+    End Sub
+
+    ' ">" shows the next case in use, "<" the one before; at either end the case stays.
+    Private Sub Button送り_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click, Button5.Click
+        Dim I As Integer
+        Dim St As Integer = 1
+        If sender Is Button5 Then St = -1
+        I = NowCs + St
+        Do While I >= 0 And I <= 9
+            If Kento(I).Sw <> 0 Then
+                NowCs = I
+                Disp_Case(NowCs)
+                Exit Do
+            End If
+            I = I + St
+        Loop
+    End Sub
+
     Private Sub SetCaseLabel(ByVal CNo As Integer)
         Dim Name(9) As String
         Name(0) = "No-1"

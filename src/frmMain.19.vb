@@ -189,6 +189,68 @@ Partial Public Class frmMain
 #End Region
 
 #Region "土層"
+    ''' <summary>
+    ''' 8 columns, as Set_Grid_土質 and Get_Grid_土質 use them: 0 上端標高, 1 C0, 2 強度補正係数 (勾配),
+    ''' 3 地盤を考慮する ○/×, 4 Khの計算方法 1-7, 5 N値, 6 Kh, 7 E0. One row per layer, up to
+    ''' KYO_SOUMAX; the grid keeps its designer size and scrolls.
+    ''' </summary>
+    Private Sub Make_Grid_土質(ByVal Grid As AEC_GRID)
+        mb_GridSetSw = True                     'イベントを飛ばす
+
+        Grid.Set_GridofRowCount_TxtAll(8)
+        Grid.Set_GridofCol_ComboBox(3, "○|×")
+        Grid.Set_GridofCol_ComboBox(4, "1|2|3|4|5|6|7")
+        Grid.RowCount = KYO_SOUMAX              '行数を設定
+        Grid.ColumnHeadersVisible = True        '列見出し表示
+        Grid.RowHeadersWidth = 41               '行見出し行の幅を設定
+
+        Grid.Columns.Item(0).HeaderText = "上端標高(m)"
+        Grid.Columns.Item(1).HeaderText = "粘着力C0"
+        Grid.Columns.Item(2).HeaderText = "C0勾配"
+        Grid.Columns.Item(3).HeaderText = "地盤考慮"
+        Grid.Columns.Item(4).HeaderText = "Kh計算"
+        Grid.Columns.Item(5).HeaderText = "N値"
+        Grid.Columns.Item(6).HeaderText = "Kh"
+        Grid.Columns.Item(7).HeaderText = "E0"
+
+        ' 41 + 408 + scroll bar fits the designer width of 468.
+        Grid.Columns.Item(0).Width = 60
+        Grid.Columns.Item(1).Width = 56
+        Grid.Columns.Item(2).Width = 56
+        Grid.Columns.Item(3).Width = 44
+        Grid.Columns.Item(4).Width = 44
+        Grid.Columns.Item(5).Width = 48
+        Grid.Columns.Item(6).Width = 50
+        Grid.Columns.Item(7).Width = 50
+        For II = 0 To Grid.RowCount - 1
+            Grid.Rows.Item(II).Height = 18      '高さ
+        Next
+        Grid.Columns.Item(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        Grid.Columns.Item(4).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+
+        Grid.TopLeftHeaderCell.Value = "No" ' 行タイトルセル(０，０)の値の設定
+        Grid.AEC_LineNoFlag = True
+        Grid.AEC_LineMenuFlag = True                    '行追加メニュー
+        Grid.AlternatingRowsDefaultCellStyle.BackColor = Color.FromArgb(CType(255, Byte), CType(208, Byte), CType(255, Byte), CType(255, Byte))
+
+        ' The formats Set_Grid_土質 writes.
+        Grid.Set_KetaMoji(0, "##0.000", True)
+        Grid.Set_KetaMoji(1, "##0.000", True)
+        Grid.Set_KetaMoji(2, "##0.000", True)
+        Grid.Set_KetaMoji(5, "##0.0", True)
+        Grid.Set_KetaMoji(6, "##0.0", True)
+        Grid.Set_KetaMoji(7, "##0.0", True)
+
+        Grid.AEC_EnterFlg = True           'ｴﾝﾀｰキー移動フラグ
+        Grid.StandardTab = True            'Tabキー左から右へ
+        Grid.CurrentCell = Grid(0, 0) 'これが無いとカレントが無い（これでも選択）
+        Grid.CurrentCell.Selected = False 'これでキャンセル
+        Grid.CurrentRow.Selected = False
+
+        mb_GridSetSw = False
+
+    End Sub
+
     '土質条件設定
     Private Sub Set_Grid_土質(ByVal Grid As AEC_GRID, ByVal Index1 As Integer, ByVal index2 As Integer)
 
@@ -342,6 +404,51 @@ Partial Public Class frmMain
 #End Region
 
 #Region "腐食"
+    ''' <summary>
+    ''' 3 columns, as Set_Grid_腐食 and Get_Grid_腐食 use them: 0 区間上端高, 1 腐食代, 2 電気防食
+    ''' する/しない. One row per range, up to KYO_SOUMAX; the grid keeps its designer size and scrolls.
+    ''' </summary>
+    Private Sub Make_Grid_腐食(ByVal Grid As AEC_GRID)
+        mb_GridSetSw = True                     'イベントを飛ばす
+
+        Grid.Set_GridofRowCount_TxtAll(3)
+        Grid.Set_GridofCol_ComboBox(2, "する|しない")
+        Grid.RowCount = KYO_SOUMAX              '行数を設定
+        Grid.ColumnHeadersVisible = True        '列見出し表示
+        Grid.RowHeadersWidth = 41               '行見出し行の幅を設定
+
+        Grid.Columns.Item(0).HeaderText = "上端標高(m)"
+        Grid.Columns.Item(1).HeaderText = "腐食代"
+        Grid.Columns.Item(2).HeaderText = "電気防食"
+
+        ' 41 + 177 + scroll bar fits the designer width of 237.
+        Grid.Columns.Item(0).Width = 62
+        Grid.Columns.Item(1).Width = 58
+        Grid.Columns.Item(2).Width = 57
+        For II = 0 To Grid.RowCount - 1
+            Grid.Rows.Item(II).Height = 18      '高さ
+        Next
+        Grid.Columns.Item(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+
+        Grid.TopLeftHeaderCell.Value = "No" ' 行タイトルセル(０，０)の値の設定
+        Grid.AEC_LineNoFlag = True
+        Grid.AEC_LineMenuFlag = True                    '行追加メニュー
+        Grid.AlternatingRowsDefaultCellStyle.BackColor = Color.FromArgb(CType(255, Byte), CType(208, Byte), CType(255, Byte), CType(255, Byte))
+
+        ' The formats Set_Grid_腐食 writes.
+        Grid.Set_KetaMoji(0, "#0.000", True)
+        Grid.Set_KetaMoji(1, "#0.000", True)
+
+        Grid.AEC_EnterFlg = True           'ｴﾝﾀｰキー移動フラグ
+        Grid.StandardTab = True            'Tabキー左から右へ
+        Grid.CurrentCell = Grid(0, 0) 'これが無いとカレントが無い（これでも選択）
+        Grid.CurrentCell.Selected = False 'これでキャンセル
+        Grid.CurrentRow.Selected = False
+
+        mb_GridSetSw = False
+
+    End Sub
+
     '腐食条件設定
     Private Sub Set_Grid_腐食(ByVal Grid As AEC_GRID, ByVal Index As Integer)
 

@@ -8,6 +8,45 @@ Partial Public Class frmMain
 
 #Region "杭の計算"
     ''' <summary>
+    ''' 13 rows by 3 columns: column c is pile row c+1, row r one quantity (see Set_Grid_杭頭部).
+    ''' The captions are the panels beside the grid, so no headers; each row is formatted by Set_.
+    ''' </summary>
+    Private Sub Make_Grid_杭頭部(ByVal Grid As AEC_GRID)
+        Dim ii As Integer
+        Dim GWid, GHei As Integer
+
+        mb_GridSetSw = True                     'イベントを飛ばす
+
+        Grid.Set_GridofRowCount_TxtAll(3)
+        Grid.RowCount = 13
+        Grid.RowHeadersVisible = False
+        Grid.ColumnHeadersHeight = 12
+        Grid.ColumnHeadersVisible = False
+
+        GWid = 0
+        GHei = 0
+        For ii = 0 To Grid.Columns.Count - 1
+            Grid.Columns(ii).Width = 69         '1列目/2列目/3列目の見出し幅
+            GWid = GWid + Grid.Columns(ii).Width
+        Next
+        For ii = 0 To Grid.Rows.Count - 1
+            Grid.Rows(ii).Height = 19           '行見出しラベルの間隔
+            GHei = GHei + Grid.Rows(ii).Height
+        Next
+        ' 3 × 69 + 3 = 210 and 13 × 19 + 4 = 251, the designer size.
+        Grid.Width = GWid + 3
+        Grid.Height = GHei + 4
+
+        Grid.AEC_EnterFlg = True           'ｴﾝﾀｰキー移動フラグ
+        Grid.StandardTab = True            'Tabキー左から右へ
+        Grid.CurrentCell = Grid(0, 0)
+        Grid.CurrentCell.Selected = False
+        Grid.CurrentRow.Selected = False
+
+        mb_GridSetSw = False
+    End Sub
+
+    ''' <summary>
     ''' Writes 13 rows for columns 0 to 2. Each row's format sets the precision that Get_Grid_杭頭部
     ''' compares against, so a format here and its tolerance there must change together.
     ''' </summary>

@@ -250,6 +250,30 @@ Partial Public Class frmMain
 
         End If
     End Sub
+    Private Sub Radio検討方法_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioAnzen.CheckedChanged, RadioBubun.CheckedChanged
+        検討方法RadioButtonChangedAction(sender)
+    End Sub
+    ''' <summary>
+    ''' 安全率法 (RadioAnzen, Jo.Kento方法 0) offers the safety-factor inputs, 部分係数法 (RadioBubun,
+    ''' 1) the partial-factor ones. The two pile-head groups share one place (frmMain_Load), so
+    ''' only one of them is shown.
+    ''' </summary>
+    Private Sub 検討方法RadioButtonChangedAction(ByVal WRadio As RadioButton)
+
+        ' As for the foundation buttons, only the newly checked button drives the UI.
+        If WRadio.Checked = False Then
+            Exit Sub
+        End If
+
+        Dim AnzenSw As Boolean = (WRadio.Name = RadioAnzen.Name)
+
+        Group安全率.Enabled = AnzenSw
+        Group部分係数.Enabled = Not AnzenSw
+        GroupBox杭式安全率.Enabled = AnzenSw
+        GroupBox杭式部分係数.Enabled = Not AnzenSw
+        GroupBox杭頭部検討内容安全.Visible = AnzenSw
+        GroupBox杭頭部検討内容部分.Visible = Not AnzenSw
+    End Sub
     Private Sub 波圧式RadioButton_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio合田式.CheckedChanged, Radio砕波.CheckedChanged, Radio重複波.CheckedChanged, Radio津波式B.CheckedChanged, Radio津波式A.CheckedChanged, Radio津波式C.CheckedChanged, Radio津波式D.CheckedChanged
         波圧式RadioButtonChangedAction(sender)
     End Sub

@@ -577,4 +577,235 @@ Partial Public Class frm結果表示杭式
         Grid.CurrentCell.Selected = False          'グリッドの色設定無   AECグリッド
         Grid.CurrentRow.Selected = False           'グリッドの色設定無   AECグリッド
     End Sub
+    Sub Set_Grid_支持力(ByVal Grid As AEC_GRID, ByVal CNo As Integer)
+        '変数定義
+        Dim I As Integer
+        Dim Hikaku() As String    '表示切り替え 0:＜ 1:≧
+        Dim Hyouji() As String    '表示切り替え 0:OUT 1:OK
+
+        ReDim Hyouji(2 - 1)
+        Hyouji(0) = "OUT"
+        Hyouji(1) = "OK"
+
+        ReDim Hikaku(2 - 1)
+        Hikaku(0) = "＜"
+        Hikaku(1) = "≧"
+
+        ' One row per pile row, as PrnKui結果一覧 prints Si1: only Hnt 0 is OUT.
+        For I = 0 To Kui.RetuN - 1
+            '列番号
+            Grid.Rows(I).Cells(0).Value = I + 1 & "列目"
+            '押込・引抜
+            If Kui結果一覧(CNo).Si1(I).ZNo = 0 Then
+                Grid.Rows(I).Cells(1).Value = "押込"
+            Else
+                Grid.Rows(I).Cells(1).Value = "引抜"
+            End If
+            'Ra
+            Grid.Rows(I).Cells(2).Value = Format(Kui結果一覧(CNo).Si1(I).VCal, "0.000")
+            '許容値と比較
+            '判定
+            If Kui結果一覧(CNo).Si1(I).Hnt = 0 Then
+                Grid.Rows(I).Cells(3).Value = Hikaku(0)
+                Grid.Rows(I).Cells(5).Value = Hyouji(0)
+                Grid.Rows(I).Cells(5).Style.ForeColor = System.Drawing.Color.Red
+            Else
+                Grid.Rows(I).Cells(3).Value = Hikaku(1)
+                Grid.Rows(I).Cells(5).Value = Hyouji(1)
+                Grid.Rows(I).Cells(5).Style.ForeColor = System.Drawing.Color.Blue
+            End If
+            'R
+            Grid.Rows(I).Cells(4).Value = Format(Math.Abs(Kui結果一覧(CNo).Si1(I).VKyo), "0.000")
+        Next I
+    End Sub
+
+    '杭頭部の結合計算
+    Sub Make_Grid_杭頭部(ByVal Grid As AEC_GRID)
+
+        Dim I As Integer 'rowの位置
+        Dim RowTateHead As Single '高さ設定
+        Dim RowTate As Single '幅設定
+        Dim RowYoko As Integer
+
+        'AECグリッド設定
+        Grid.Set_GridofRowCount_TxtAll(5) 'グリッドの元設定 AECグリッド
+        Grid.RowHeadersWidth = 45 '行ヘッダー幅 AECグリッド
+        Grid.RowHeadersVisible = False '行ヘッダー表示 AECグリッド
+        Grid.ColumnHeadersHeight = 12 '列ヘッダー高さ AECグリッド
+        Grid.ColumnHeadersVisible = False '列ヘッダー表示 AECグリッド
+        ' One row per pile row; width 1 + 49 + 4 × 69 = 326.
+        Grid.RowCount = Kui.RetuN '列数設定
+
+        For I = 1 To 4
+            Grid.Columns(I).DefaultCellStyle.Alignment = (DataGridViewContentAlignment.MiddleCenter)
+        Next I
+
+        '高さ設定
+        RowTateHead = 1 '横幅設定
+        RowTate = 1 '横幅設定
+        Grid.Columns(0).Width = 49
+        Grid.Columns(1).Width = 69
+        Grid.Columns(2).Width = 69
+        Grid.Columns(3).Width = 69
+        Grid.Columns(4).Width = 69
+
+        'グリッドの高さ・幅設定 (行計算について"グリッド.行.count"以外で設定)
+        For RowYoko = 0 To Grid.ColumnCount - 1
+            RowTate = RowTate + Grid.Columns(RowYoko).Width
+        Next
+        For I = 0 To Grid.Rows.Count - 1
+            If I = Grid.Rows.Count - 1 Then
+                Grid.Rows(I).Height = 20 '列高さ AECグリッド
+            Else
+                Grid.Rows(I).Height = 19 '列高さ AECグリッド
+            End If
+            RowTateHead = RowTateHead + Grid.Rows(I).Height '列高さ AECグリッド
+        Next
+        Grid.Width = RowTate 'グリッドの幅設定 AECグリッド
+        Grid.Height = RowTateHead 'グリッドの高さ設定 AECグリッド
+
+        'マウス操作による書き込み時関連設定
+        Grid.StandardTab = True 'マウスの不要移動防止
+        Grid.CurrentCell = Grid.Item(0, 0) 'グリッドのカーソル設定 AECグリッド
+        Grid.CurrentCell.Selected = False 'グリッドの色設定無 AECグリッド
+        Grid.CurrentRow.Selected = False 'グリッドの色設定無 AECグリッド
+    End Sub
+    ''' <summary>
+    ''' One verdict per check and pile row, from the flags PrnKui結果一覧 prints: a check that is
+    ''' switched off, or not made for the pile pattern, shows "--".
+    ''' </summary>
+    Sub Set_Grid_杭頭部(ByVal Grid As AEC_GRID, ByVal CNo As Integer)
+        Dim R As Integer
+        Dim M As Integer
+        Dim H(4) As Integer       '列ごとの判定 0:OUT 1:OK 2:--
+        Dim Hyouji() As String    '表示切り替え(応力度・根入れ・杭頭部) 0:OUT 1:OK 2以上--
+
+        ReDim Hyouji(3 - 1)
+        Hyouji(0) = "OUT"
+        Hyouji(1) = "OK"
+        Hyouji(2) = "--"
+
+        For R = 0 To Kui.RetuN - 1
+            For M = 1 To 4
+                H(M) = 2
+            Next M
+            If Jo.Kento方法 = 0 Then
+                '押抜／引抜
+                If Kui.KT_KentoSw安全(0) = 1 Then
+                    If Kui.KouzaiPtn = 0 Or Kui.KT_TeiDanSw = 1 Then H(1) = KT_Hnt(H(1), KT_Cal.HntA1a(CNo, R))
+                    H(1) = KT_Hnt(H(1), KT_Cal.HntA1b(CNo, R))
+                End If
+                '軸方向力
+                If Kui.KT_KentoSw安全(1) = 1 Then H(2) = KT_Cal.HntA2f(CNo, R)
+                '杭頭モーメント
+                If Kui.KT_KentoSw安全(2) = 1 And (Kui.KentoPtn = 0 Or Kui.KentoPtn = 1) Then H(3) = KT_Cal.HntA3(CNo, R)
+                '水平押抜
+                If Kui.KT_KentoSw安全(3) = 1 And (Kui.KentoPtn = 0 Or Kui.KentoPtn = 1) Then
+                    H(4) = KT_Hnt(H(4), KT_Cal.HntA4a(CNo, R))
+                    H(4) = KT_Hnt(H(4), KT_Cal.HntA4b(CNo, R))
+                    If Kui.KT_AB = 1 Then
+                        H(4) = KT_Hnt(H(4), KT_Cal.HntA4c1(CNo, R))
+                        H(4) = KT_Hnt(H(4), KT_Cal.HntA4c2(CNo, R))
+                    End If
+                End If
+            Else
+                If Kui.KT_KentoSw部分(0) = 1 Then H(1) = KT_Cal.HntK1(CNo, R)
+                If Kui.KT_KentoSw部分(1) = 1 Then H(2) = KT_Cal.HntK2(CNo, R)
+                If Kui.KT_KentoSw部分(2) = 1 And (Kui.KentoPtn = 0 Or Kui.KentoPtn = 1) Then H(3) = KT_Cal.HntK3(CNo, R)
+                If Kui.KT_KentoSw部分(3) = 1 And (Kui.KentoPtn = 0 Or Kui.KentoPtn = 1) Then H(4) = KT_Cal.HntK4(CNo, R)
+            End If
+
+            '列番号
+            Grid.Rows(R).Cells(0).Value = R + 1 & "列目"
+            For M = 1 To 4
+                Grid.Rows(R).Cells(M).Value = Hyouji(H(M))
+                If H(M) = 0 Then
+                    Grid.Rows(R).Cells(M).Style.ForeColor = System.Drawing.Color.Red
+                ElseIf H(M) = 1 Then
+                    Grid.Rows(R).Cells(M).Style.ForeColor = System.Drawing.Color.Blue
+                Else
+                    Grid.Rows(R).Cells(M).Style.ForeColor = System.Drawing.Color.Black
+                End If
+            Next M
+        Next R
+    End Sub
+
+    ' The worse of two verdicts (0:OUT 1:OK 2:--), "--" counting as no check.
+    Private Function KT_Hnt(ByVal H1 As Integer, ByVal H2 As Integer) As Integer
+        If H1 = 0 Or H2 = 0 Then Return 0
+        If H1 = 1 Or H2 = 1 Then Return 1
+        Return 2
+    End Function
+
+    Private Sub SetCaseLabel(ByVal CNo As Integer)
+        Dim Name(9) As String
+        Name(0) = "No-1"
+        Name(1) = "No-2"
+        Name(2) = "No-3"
+        Name(3) = "No-4"
+        Name(4) = "No-5"
+        Name(5) = "No-6"
+        Name(6) = "No-7"
+        Name(7) = "No-8"
+        Name(8) = "No-9"
+        Name(9) = "No10"
+        If CNo < 0 Then CNo = 0
+        If CNo > 9 Then CNo = 9
+        Me.Label149.Text = Name(CNo)
+        Me.Label14.Text = Kento(NowCs).Name
+        If Kento(NowCs).Hou = 0 Then
+            Me.Label15.Text = "海→"
+            Me.Label15.ForeColor = Color.Blue
+        Else
+            Me.Label15.Text = "←陸"
+            Me.Label15.ForeColor = Color.Chocolate
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows case CNo in the per-case grids of 詳細, as the Load does for the first case.
+    ''' </summary>
+    Private Sub Disp_Case(ByVal CNo As Integer)
+        SetCaseLabel(CNo)
+        Make_Grid_応力度(AeC_GRID応力度結果, CNo)
+        Set_Grid_応力度(AeC_GRID応力度結果, CNo)
+        Make_Grid_根入れ(AeC_GRID根入れ結果, CNo)
+        Set_Grid_根入れ(AeC_GRID根入れ結果, CNo)
+        If Jo.SijiSw(Jo.KisoPtn) <> 0 Then
+            Make_Grid_支持力(AeC_GRID杭基礎支持力結果)
+            Set_Grid_支持力(AeC_GRID杭基礎支持力結果, CNo)
+        End If
+        If Kui.KT_RootSw <> 0 Then
+            Make_Grid_杭頭部(AeC_GRID杭頭部結果)
+            Set_Grid_杭頭部(AeC_GRID杭頭部結果, CNo)
+        End If
+    End Sub
+
+    ' ">" shows the next case in use, "<" the one before; at either end the case stays.
+    Private Sub Button送り_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click, Button5.Click
+        Dim I As Integer
+        Dim St As Integer = 1
+        If sender Is Button5 Then St = -1
+        I = NowCs + St
+        Do While I >= 0 And I <= 9
+            If Kento(I).Sw <> 0 Then
+                NowCs = I
+                Disp_Case(NowCs)
+                Exit Do
+            End If
+            I = I + St
+        Loop
+    End Sub
+
+    Private Sub Button閉じる_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button3.Click
+        Me.Close()
+    End Sub
+
+    Private Sub TabPage1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage1.Click
+        Set_Grid_一覧(AeC_GRID結果一覧杭基礎)
+    End Sub
+
+    Private Sub TabPage2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage2.Click
+        Disp_Case(NowCs)
+    End Sub
 End Class

@@ -1,6 +1,77 @@
 Partial Public Class frm結果表示重力式
     Inherits System.Windows.Forms.Form
 
+#Region "PEtc_H"
+    ''' <summary>
+    ''' The horizontal part of an other concentrated load: the line P(0)-P(1) of Plk with the arrow
+    ''' head at the point of action P(0), the twin of Draw_PEtc_V_Zu.
+    ''' </summary>
+    Public Sub Draw_PEtc_H_Zu(ByVal Cs_ As Integer, ByVal J_ As Integer, ByVal k_ As Integer, ByRef graph As System.Drawing.Graphics, _
+                              ByVal Xmin As Double, ByVal Xmax As Double, ByVal Ymin As Double, ByVal Ymax As Double, ByVal Zscl As Double, Optional ByVal PntDisp As Boolean = False)
+        Dim EX As Integer
+        Dim ey As Integer
+
+        If Math.Abs(PZY(Cs_, J_).PU(0)) < 0.0001 Then Exit Sub
+
+        Dim X1 As Integer
+        Dim Y1 As Integer
+
+        Dim color_ As Color
+        Dim Pen_ As Pen = New Pen(System.Drawing.Color.White)
+        Pen_.Color = PZuColor(J_)
+
+        X1 = Fix((Plk(Cs_, J_, k_).P(0).X - Xmin) * Zscl)
+        Y1 = Fix((Ymax - Plk(Cs_, J_, k_).P(0).Y) * Zscl)
+
+        EX = Fix((Plk(Cs_, J_, k_).P(1).X - Xmin) * Zscl)
+        ey = Fix((Ymax - Plk(Cs_, J_, k_).P(1).Y) * Zscl)
+
+        graph.DrawLine(Pen_, X1, Y1, EX, ey)
+
+        '力の矢印表示-----------------------------
+        ' P(1) lies on the Fu side of P(0), so the wings open toward it.
+        Dim L As Integer = 5
+        Dim Fu As Integer = 1
+        If PZY(Cs_, J_).Fu < 0 Then Fu = -1
+        graph.DrawLine(Pen_, X1, Y1, X1 + Fu * L, Y1 - CInt(L / 2))
+        graph.DrawLine(Pen_, X1, Y1, X1 + Fu * L, Y1 + CInt(L / 2))
+
+        '文字表示---------------------------------
+        Dim GFont As System.Drawing.Font
+        Dim Under As System.Drawing.SolidBrush
+        Dim Mji As String
+        Dim sf As System.Drawing.StringFormat
+
+        color_ = PZuColor(J_)
+        GFont = New System.Drawing.Font("ＭＳ ゴシック", 8, FontStyle.Regular)
+        Under = New SolidBrush(color_)
+        sf = New System.Drawing.StringFormat
+
+        ' The text stands above the line on the side away from the arrow.
+        sf.LineAlignment = System.Drawing.StringAlignment.Far  '下
+        If Fu > 0 Then
+            sf.Alignment = System.Drawing.StringAlignment.Far      '右づめ
+        Else
+            sf.Alignment = System.Drawing.StringAlignment.Near      '左づめ
+        End If
+
+        Mji = ""
+        If (CheckBox1.Checked = True) And (CheckBox2.Checked = True) Then
+            Mji = Format(PZY(Cs_, J_).PU(0), "0.000") & "(" & Format(PZY(Cs_, J_).EtcPH.X, "0.000") & _
+                  "," & Format(PZY(Cs_, J_).EtcPH.Y, "0.000") & ")"
+        ElseIf CheckBox1.Checked = True Then
+            Mji = Format(PZY(Cs_, J_).PU(0), "0.000")
+        ElseIf CheckBox2.Checked = True Then
+            Mji = "(" & Format(PZY(Cs_, J_).EtcPH.X, "0.000") & _
+                  "," & Format(PZY(Cs_, J_).EtcPH.Y, "0.000") & ")"
+        End If
+        graph.DrawString(Mji, GFont, Under, X1, Y1, sf)
+        '**
+        GFont.Dispose()
+        Under.Dispose()
+    End Sub
+#End Region
+
 #Region "PEtc_V"
     Public Sub Draw_PEtc_V_Zu(ByVal Cs_ As Integer, ByVal J_ As Integer, ByVal k_ As Integer, ByRef graph As System.Drawing.Graphics, _
                               ByVal Xmin As Double, ByVal Xmax As Double, ByVal Ymin As Double, ByVal Ymax As Double, ByVal Zscl As Double, Optional ByVal PntDisp As Boolean = False)
