@@ -76,7 +76,7 @@ Partial Public Class frmMain
         If RadioButton27.Checked = True Then
             Dim gh As Image
 
-            gh = Image.FromFile(Kyo_PATH & "\Material\mngφグラフ漁港.png")
+            gh = Image.FromFile(Kyo_PATH & "/Material/mngφグラフ漁港.png")
 
             Pic重力式支持力.BackgroundImage = gh
             Pic重力式支持力.BackgroundImageLayout = ImageLayout.Stretch
@@ -84,7 +84,7 @@ Partial Public Class frmMain
         Else
             Dim gh As Image
 
-            gh = Image.FromFile(Kyo_PATH & "\Material\mngφグラフ港湾.png")
+            gh = Image.FromFile(Kyo_PATH & "/Material/mngφグラフ港湾.png")
 
             Pic重力式支持力.BackgroundImage = gh
             Pic重力式支持力.BackgroundImageLayout = ImageLayout.Stretch

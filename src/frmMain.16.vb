@@ -527,11 +527,11 @@ Partial Public Class frmMain
         Dim img As Image
         ' RadioButton27 chooses which of the two φ graphs is stretched into the picture box.
         If RadioButton27.Checked = True Then
-            img = Image.FromFile(Kyo_PATH & "\Material\mngφグラフ漁港.png")
+            img = Image.FromFile(Kyo_PATH & "/Material/mngφグラフ漁港.png")
             Pic重力式支持力.BackgroundImage = img
             Pic重力式支持力.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Else
-            img = Image.FromFile(Kyo_PATH & "\Material\mngφグラフ港湾.png")
+            img = Image.FromFile(Kyo_PATH & "/Material/mngφグラフ港湾.png")
             Pic重力式支持力.BackgroundImage = img
             Pic重力式支持力.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         End If
@@ -544,9 +544,9 @@ Partial Public Class frmMain
     Private Sub TabPage支持層_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton支持.MouseDown, 支持層ToolStripMenuItem.MouseDown, TabControl支持.GotFocus, TabPage支持力重力式.MouseEnter, GroupSasituDo.MouseEnter, TextBox10.LostFocus, TextBox7.LostFocus, RadioSijiSiki1.Click, RadioSijiSiki0.Click, RadioSijiSiki2.Click
         Dim img As Image
         If RadioSasituDo.Checked = True Then
-            img = Image.FromFile(Kyo_PATH & "\Material\mng支持力砂質土.png")
+            img = Image.FromFile(Kyo_PATH & "/Material/mng支持力砂質土.png")
         Else
-            img = Image.FromFile(Kyo_PATH & "\Material\mng支持力粘土層.png")
+            img = Image.FromFile(Kyo_PATH & "/Material/mng支持力粘土層.png")
         End If
 
         Pic重力式支持力.BackgroundImage = img

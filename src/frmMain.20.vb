@@ -140,15 +140,15 @@ Partial Public Class frmMain
 
         If rdo.Name = Radio1列.Name Then
             ' Image.FromFile raises an error if the picture is missing under Kyo_PATH\Material.
-            img = Image.FromFile(Kyo_PATH & "\Material\mng寸法列1.png")
+            img = Image.FromFile(Kyo_PATH & "/Material/mng寸法列1.png")
             Pic杭寸法.BackgroundImage = img
             Pic杭寸法.BackgroundImageLayout = ImageLayout.Center
         ElseIf rdo.Name = Radio2列.Name Then
-            img = Image.FromFile(Kyo_PATH & "\Material\mng寸法列2.png")
+            img = Image.FromFile(Kyo_PATH & "/Material/mng寸法列2.png")
             Pic杭寸法.BackgroundImage = img
             Pic杭寸法.BackgroundImageLayout = ImageLayout.Center
         Else
-            img = Image.FromFile(Kyo_PATH & "\Material\mng寸法列3.png")
+            img = Image.FromFile(Kyo_PATH & "/Material/mng寸法列3.png")
             Pic杭寸法.BackgroundImage = img
             Pic杭寸法.BackgroundImageLayout = ImageLayout.Center
         End If

@@ -468,7 +468,7 @@ Partial Public Class frmMain
         Disp_杭寸法Message(19)
         Dim imgSrc As Image
         ' Image.FromFile throws if the file under Kyo_PATH\Material is missing.
-        imgSrc = Image.FromFile(Kyo_PATH & "\Material\mng杭縦断方向間隔.png")
+        imgSrc = Image.FromFile(Kyo_PATH & "/Material/mng杭縦断方向間隔.png")
         Pic杭寸法.BackgroundImage = imgSrc
         Pic杭寸法.BackgroundImageLayout = ImageLayout.Center
     End Sub
@@ -478,17 +478,17 @@ Partial Public Class frmMain
         ' Anything other than 1列 or 2列 shows the 3-column image.
         If Radio1列.Checked = True Then
             Dim imgSrc As Image
-            imgSrc = Image.FromFile(Kyo_PATH & "\Material\mng寸法列1.png")
+            imgSrc = Image.FromFile(Kyo_PATH & "/Material/mng寸法列1.png")
             Pic杭寸法.BackgroundImage = imgSrc
             Pic杭寸法.BackgroundImageLayout = ImageLayout.Center
         ElseIf Radio2列.Checked = True Then
             Dim imgSrc As Image
-            imgSrc = Image.FromFile(Kyo_PATH & "\Material\mng寸法列2.png")
+            imgSrc = Image.FromFile(Kyo_PATH & "/Material/mng寸法列2.png")
             Pic杭寸法.BackgroundImage = imgSrc
             Pic杭寸法.BackgroundImageLayout = ImageLayout.Center
         Else
             Dim imgSrc As Image
-            imgSrc = Image.FromFile(Kyo_PATH & "\Material\mng寸法列3.png")
+            imgSrc = Image.FromFile(Kyo_PATH & "/Material/mng寸法列3.png")
             Pic杭寸法.BackgroundImage = imgSrc
             Pic杭寸法.BackgroundImageLayout = ImageLayout.Center
         End If
@@ -519,17 +519,17 @@ Partial Public Class frmMain
         ' one.
         If 10 <= e.RowIndex And e.RowIndex <= 12 Then
             Dim imgSrc As Image
-            imgSrc = Image.FromFile(Kyo_PATH & "\Material\mng杭頭部部分.png")
+            imgSrc = Image.FromFile(Kyo_PATH & "/Material/mng杭頭部部分.png")
             Pic杭頭部.BackgroundImage = imgSrc
             Pic杭頭部.BackgroundImageLayout = ImageLayout.Center
         ElseIf 3 <= e.RowIndex And e.RowIndex <= 4 Then
             Dim imgSrc As Image
-            imgSrc = Image.FromFile(Kyo_PATH & "\Material\mng杭頭部安全.png")
+            imgSrc = Image.FromFile(Kyo_PATH & "/Material/mng杭頭部安全.png")
             Pic杭頭部.BackgroundImage = imgSrc
             Pic杭頭部.BackgroundImageLayout = ImageLayout.Center
         Else
             Dim imgSrc As Image
-            imgSrc = Image.FromFile(Kyo_PATH & "\Material\mng杭頭部共通.png")
+            imgSrc = Image.FromFile(Kyo_PATH & "/Material/mng杭頭部共通.png")
             Pic杭頭部.BackgroundImage = imgSrc
             Pic杭頭部.BackgroundImageLayout = ImageLayout.Center
         End If

@@ -104,17 +104,17 @@ Partial Public Class frmMain
         ' This makes a 3x3 table with indices 0 to 2. A missing GIF makes the Bitmap constructor
         ' throw and stops Load.
         ReDim GcImg(2, 2)
-        GcImg(0, 0) = New Bitmap(Kyo_PATH & "\Material\G_BAR.GIF")
-        GcImg(0, 1) = New Bitmap(Kyo_PATH & "\Material\G_ON.GIF")
-        GcImg(0, 2) = New Bitmap(Kyo_PATH & "\Material\G_OFF.GIF")
+        GcImg(0, 0) = New Bitmap(Kyo_PATH & "/Material/G_BAR.GIF")
+        GcImg(0, 1) = New Bitmap(Kyo_PATH & "/Material/G_ON.GIF")
+        GcImg(0, 2) = New Bitmap(Kyo_PATH & "/Material/G_OFF.GIF")
 
-        GcImg(1, 0) = New Bitmap(Kyo_PATH & "\Material\G_UMI.GIF")
-        GcImg(1, 1) = New Bitmap(Kyo_PATH & "\Material\G_RIKU.GIF")
-        GcImg(1, 2) = New Bitmap(Kyo_PATH & "\Material\G_BAR.GIF")
+        GcImg(1, 0) = New Bitmap(Kyo_PATH & "/Material/G_UMI.GIF")
+        GcImg(1, 1) = New Bitmap(Kyo_PATH & "/Material/G_RIKU.GIF")
+        GcImg(1, 2) = New Bitmap(Kyo_PATH & "/Material/G_BAR.GIF")
 
-        GcImg(2, 0) = New Bitmap(Kyo_PATH & "\Material\G_常時.GIF")
-        GcImg(2, 1) = New Bitmap(Kyo_PATH & "\Material\G_地震時.GIF")
-        GcImg(2, 2) = New Bitmap(Kyo_PATH & "\Material\G_BAR.GIF")
+        GcImg(2, 0) = New Bitmap(Kyo_PATH & "/Material/G_常時.GIF")
+        GcImg(2, 1) = New Bitmap(Kyo_PATH & "/Material/G_地震時.GIF")
+        GcImg(2, 2) = New Bitmap(Kyo_PATH & "/Material/G_BAR.GIF")
 
         Make_Grid_検討ケース(AeC_GRD検討ケース組合せ)
         ' The left edge moves 44 px left and the width grows by 44 px, so the right edge stays
@@ -256,14 +256,14 @@ Partial Public Class frmMain
         Dim ImgTmp As System.Drawing.Image
         ' Image.FromFile keeps the file open while the image lives. ImgTmp is reused, and each
         ' image stays referenced by its PictureBox.
-        ImgTmp = System.Drawing.Image.FromFile(Kyo_PATH & "\Material\mng支持力砂質土.png")
+        ImgTmp = System.Drawing.Image.FromFile(Kyo_PATH & "/Material/mng支持力砂質土.png")
         Pic重力式支持力.BackgroundImage = ImgTmp
         Pic重力式支持力.BackgroundImageLayout = ImageLayout.Center
-        ImgTmp = System.Drawing.Image.FromFile(Kyo_PATH & "\Material\mng静水圧通常.png")
+        ImgTmp = System.Drawing.Image.FromFile(Kyo_PATH & "/Material/mng静水圧通常.png")
         Pic静水圧形状1.BackgroundImage = ImgTmp
         Pic静水圧形状1.BackgroundImageLayout = ImageLayout.Center
 
-        ImgTmp = System.Drawing.Image.FromFile(Kyo_PATH & "\Material\mng杭頭部共通.png")
+        ImgTmp = System.Drawing.Image.FromFile(Kyo_PATH & "/Material/mng杭頭部共通.png")
         Pic杭頭部.BackgroundImage = ImgTmp
         Pic杭頭部.BackgroundImageLayout = ImageLayout.Center
 

@@ -218,7 +218,7 @@ Partial Public Class frmMain
         If WRadio.Name = Radio重力式.Name Then
             ' The diagram is loaded from the Material folder under Hensu.Kyo_PATH. Image.FromFile
             ' throws if the file is missing.
-            Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "\Material\mng基礎重力式.png")
+            Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng基礎重力式.png")
             Pic基礎形状.BackgroundImage = a
             Pic基礎形状.BackgroundImageLayout = ImageLayout.Center
 
@@ -236,7 +236,7 @@ Partial Public Class frmMain
         Else
             ' Only 重力式 and 杭式 reach this method, so this branch is the pile case. Every setting of
             ' the gravity branch is reversed here.
-            Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "\Material\mng基礎杭式.png")
+            Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng基礎杭式.png")
             Pic基礎形状.BackgroundImage = a
             Pic基礎形状.BackgroundImageLayout = ImageLayout.Center
 
@@ -263,7 +263,7 @@ Partial Public Class frmMain
         End If
 
         If WRadio.Name = Radio重複波.Name Then
-            Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "\Material\mng波圧砕波.png")
+            Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng波圧砕波.png")
             Pic波圧形状.BackgroundImage = a
             Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
             Group波高.Visible = True
@@ -286,7 +286,7 @@ Partial Public Class frmMain
             Panel波長.Visible = True
 
         ElseIf WRadio.Name = Radio砕波.Name Then
-            Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "\Material\mng波圧砕波.png")
+            Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng波圧砕波.png")
             Pic波圧形状.BackgroundImage = a
             Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
 
@@ -305,7 +305,7 @@ Partial Public Class frmMain
             Panel入射角.Visible = True
             Panel波長.Visible = False
         ElseIf WRadio.Name = Radio合田式.Name Then
-            Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "\Material\mng波圧合田式.png")
+            Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng波圧合田式.png")
             Pic波圧形状.BackgroundImage = a
             Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
             Group波高.Visible = True
@@ -323,7 +323,7 @@ Partial Public Class frmMain
             Panel波長.Visible = True
 
         ElseIf WRadio.Name = Radio津波式A.Name Then
-            Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "\Material\mng津波式AB.png")
+            Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng津波式AB.png")
             Pic波圧形状.BackgroundImage = a
             Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
             ' All four tsunami formulas hide the wave-height and wave-formula groups and show only
@@ -339,7 +339,7 @@ Partial Public Class frmMain
             LblP1.Text = "P1=2.2ρ0gai"
 
         ElseIf WRadio.Name = Radio津波式B.Name Then
-            Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "\Material\mng津波式AB.png")
+            Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng津波式AB.png")
             Pic波圧形状.BackgroundImage = a
             Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
             Group波高.Visible = False
@@ -354,7 +354,7 @@ Partial Public Class frmMain
         ElseIf WRadio.Name = Radio津波式C.Name Then
             If WRadio.Checked = True Then
                 ' C and D share one diagram. Each shows only its own group.
-                Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "\Material\mng津波式CD.png")
+                Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng津波式CD.png")
                 Pic波圧形状.BackgroundImage = a
                 Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
                 Group波高.Visible = False
@@ -365,7 +365,7 @@ Partial Public Class frmMain
             End If
         ElseIf WRadio.Name = Radio津波式D.Name Then
             If WRadio.Checked = True Then
-                Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "\Material\mng津波式CD.png")
+                Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng津波式CD.png")
                 Pic波圧形状.BackgroundImage = a
                 Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
                 Group波高.Visible = False
