@@ -76,7 +76,7 @@ Partial Public Class frmMain
         If RadioButton27.Checked = True Then
             Dim gh As Image
 
-            gh = Image.FromFile(Kyo_PATH & "\Material\mngφグラフ漁港.png")
+            gh = Image.FromFile(Kyo_PATH & "/Material/mngφグラフ漁港.png")
 
             Pic重力式支持力.BackgroundImage = gh
             Pic重力式支持力.BackgroundImageLayout = ImageLayout.Stretch
@@ -84,7 +84,7 @@ Partial Public Class frmMain
         Else
             Dim gh As Image
 
-            gh = Image.FromFile(Kyo_PATH & "\Material\mngφグラフ港湾.png")
+            gh = Image.FromFile(Kyo_PATH & "/Material/mngφグラフ港湾.png")
 
             Pic重力式支持力.BackgroundImage = gh
             Pic重力式支持力.BackgroundImageLayout = ImageLayout.Stretch
@@ -95,7 +95,7 @@ Partial Public Class frmMain
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
 
-        frm支持力用水位.ShowDialog()
+        frm支持力計算用水位.ShowDialog()
 
     End Sub
 
