@@ -204,16 +204,17 @@ Partial Public Class frmMain
         Grid.ColumnHeadersVisible = True        '列見出し表示
         Grid.RowHeadersWidth = 41               '行見出し行の幅を設定
 
-        Grid.Columns.Item(0).HeaderText = "上端標高(m)"
+        Grid.Columns.Item(0).HeaderText = "標高(m)"
         Grid.Columns.Item(1).HeaderText = "粘着力C0"
         Grid.Columns.Item(2).HeaderText = "C0勾配"
-        Grid.Columns.Item(3).HeaderText = "地盤考慮"
-        Grid.Columns.Item(4).HeaderText = "Kh計算"
+        Grid.Columns.Item(3).HeaderText = "考慮"
+        Grid.Columns.Item(4).HeaderText = "Kh式"
         Grid.Columns.Item(5).HeaderText = "N値"
         Grid.Columns.Item(6).HeaderText = "Kh"
         Grid.Columns.Item(7).HeaderText = "E0"
 
-        ' 41 + 408 + scroll bar fits the designer width of 468.
+        Dim Wwidth As Single                    '幅
+        Wwidth = Grid.RowHeadersWidth
         Grid.Columns.Item(0).Width = 60
         Grid.Columns.Item(1).Width = 56
         Grid.Columns.Item(2).Width = 56
@@ -222,9 +223,14 @@ Partial Public Class frmMain
         Grid.Columns.Item(5).Width = 48
         Grid.Columns.Item(6).Width = 50
         Grid.Columns.Item(7).Width = 50
+        For KK = 0 To Grid.ColumnCount - 1
+            Wwidth = Wwidth + Grid.Columns.Item(KK).Width
+        Next
         For II = 0 To Grid.RowCount - 1
             Grid.Rows.Item(II).Height = 18      '高さ
         Next
+        ' The rows scroll: 41 + 408 + 17 + 2 = 468, the designer width.
+        Grid.Width = Wwidth + SystemInformation.VerticalScrollBarWidth + 2
         Grid.Columns.Item(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         Grid.Columns.Item(4).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 
@@ -417,17 +423,23 @@ Partial Public Class frmMain
         Grid.ColumnHeadersVisible = True        '列見出し表示
         Grid.RowHeadersWidth = 41               '行見出し行の幅を設定
 
-        Grid.Columns.Item(0).HeaderText = "上端標高(m)"
+        Grid.Columns.Item(0).HeaderText = "標高(m)"
         Grid.Columns.Item(1).HeaderText = "腐食代"
         Grid.Columns.Item(2).HeaderText = "電気防食"
 
-        ' 41 + 177 + scroll bar fits the designer width of 237.
+        Dim Wwidth As Single                    '幅
+        Wwidth = Grid.RowHeadersWidth
         Grid.Columns.Item(0).Width = 62
         Grid.Columns.Item(1).Width = 58
         Grid.Columns.Item(2).Width = 57
+        For KK = 0 To Grid.ColumnCount - 1
+            Wwidth = Wwidth + Grid.Columns.Item(KK).Width
+        Next
         For II = 0 To Grid.RowCount - 1
             Grid.Rows.Item(II).Height = 18      '高さ
         Next
+        ' The rows scroll: 41 + 177 + 17 + 2 = 237, the designer width.
+        Grid.Width = Wwidth + SystemInformation.VerticalScrollBarWidth + 2
         Grid.Columns.Item(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 
         Grid.TopLeftHeaderCell.Value = "No" ' 行タイトルセル(０，０)の値の設定
