@@ -179,7 +179,7 @@ Public Class frm土圧詳細
         Dim ColName() As String = {"", "名称", "方向", "ω 海側", "ω 陸側"}
         Dim COLmax, LINE4 As Integer
 
-        ' Widths total 40 + 44 + 132 + 44 + 2 × 80 = 420, which fits the grid of 423.
+        ' Widths total 40 + 44 + 132 + 44 + 2 × 80 = 420 with the row headers.
         For COLmax = 0 To Grid.Columns.Count - 1
             Grid.Columns(COLmax).HeaderText = ColName(COLmax)
             If COLmax = 1 Then
@@ -195,6 +195,7 @@ Public Class frm土圧詳細
             Grid.Rows(LINE4).HeaderCell.Value = CStr(LINE4 + 1)
             Grid.Rows(LINE4).Height = 19
         Next
+        Fit_Grid(Grid)
 
         Grid.Set_CellColorSelected(Color.White, Color.Navy)
         For COLmax = 0 To Grid.ColumnCount - 1 Step 1
@@ -252,6 +253,7 @@ Public Class frm土圧詳細
             Grid.Columns(i).Width = 90
             Grid.Set_KetaMoji(i, "#0.000", True)
         Next
+        Fit_Grid(Grid)
         Grid.TopLeftHeaderCell.Value = "No"
         Grid.AEC_LineNoFlag = True
         Grid.AEC_LineMenuFlag = True
@@ -394,5 +396,21 @@ Public Class frm土圧詳細
     Private Sub Txt_Leave3(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtDKyoukai0.Leave, TxtDKyoukai1.Leave, _
                 TxtJogenHM.Leave, TxtKagenHM.Leave
         sender.Text = Format(Val(sender.Text), "0.000")
+    End Sub
+
+    ''' <summary>
+    ''' Sizes the grid to its headers and cells.
+    ''' </summary>
+    Private Sub Fit_Grid(ByVal Grid As AEC_GRID)
+        Dim Grid_WSum As Integer = Grid.RowHeadersWidth
+        Dim Grid_HSum As Integer = Grid.ColumnHeadersHeight
+        For j As Integer = 0 To Grid.Columns.Count - 1
+            Grid_WSum = Grid_WSum + Grid.Columns(j).Width
+        Next j
+        For k As Integer = 0 To Grid.Rows.Count - 1
+            Grid_HSum = Grid_HSum + Grid.Rows(k).Height
+        Next k
+        Grid.Width = Grid_WSum + 3
+        Grid.Height = Grid_HSum + 3
     End Sub
 End Class

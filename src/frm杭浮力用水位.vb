@@ -80,8 +80,7 @@ Public Class frm杭浮力用水位
                                    "1列目", "水位", "2列目", "水位", "3列目", "水位"}
         Dim COLmax, LINE4 As Integer
 
-        ' Widths total 40 + 44 + 110 + 44 + 2 × 80 + 3 × (100 + 64) = 890, which fits the grid of
-        ' 893.
+        ' Widths total 40 + 44 + 110 + 44 + 2 × 80 + 3 × (100 + 64) = 890 with the row headers.
         For COLmax = 0 To Grid.Columns.Count - 1
             Grid.Columns(COLmax).HeaderText = ColName(COLmax)
             If COLmax = 1 Then
@@ -102,6 +101,7 @@ Public Class frm杭浮力用水位
             Grid.Rows(LINE4).HeaderCell.Value = CStr(LINE4 + 1)
             Grid.Rows(LINE4).Height = 19
         Next
+        Fit_Grid(Grid)
 
         Grid.Set_CellColorSelected(Color.White, Color.Navy)
 
@@ -218,4 +218,20 @@ Public Class frm杭浮力用水位
         Get_Grid_水位_杭浮力 = ErrCH
 
     End Function
+
+    ''' <summary>
+    ''' Sizes the grid to its headers and cells.
+    ''' </summary>
+    Private Sub Fit_Grid(ByVal Grid As AEC_GRID)
+        Dim Grid_WSum As Integer = Grid.RowHeadersWidth
+        Dim Grid_HSum As Integer = Grid.ColumnHeadersHeight
+        For j As Integer = 0 To Grid.Columns.Count - 1
+            Grid_WSum = Grid_WSum + Grid.Columns(j).Width
+        Next j
+        For k As Integer = 0 To Grid.Rows.Count - 1
+            Grid_HSum = Grid_HSum + Grid.Rows(k).Height
+        Next k
+        Grid.Width = Grid_WSum + 3
+        Grid.Height = Grid_HSum + 3
+    End Sub
 End Class
