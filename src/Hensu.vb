@@ -216,14 +216,14 @@ Module Hensu
 
 
         ' The current drive and folder must be Kyo_PATH before the wildcard below, because Dir and
-        ' Kill resolve "*.PDT" against the current folder.
+        ' Kill resolve "*.pdt" against the current folder.
         ChDrive(Kyo_PATH)
         ChDir(Kyo_PATH)
 
         ' Kill raises an error when nothing matches the pattern, so it runs only when Dir finds at
         ' least one file.
-        If Dir("*.PDT") <> "" Then
-            Kill("*.PDT")
+        If Dir("*.pdt") <> "" Then
+            Kill("*.pdt")
         End If
 
         '２．５次元用　追加　2014.9/29

@@ -554,7 +554,7 @@ Module Kyo構造体
     Public Structure KuiMoSnPara
         Public N As Integer                 'データ数
         Public TugiFNo As Integer           '継手位置の区間番号
-        Public TNo As Integer
+        Public TNo As Integer               '継手位置の点番号 (-1: 継手なし)
         Public InputN As Integer
         Public GNo As Integer
         Public PNo As Integer
@@ -583,7 +583,7 @@ Module Kyo構造体
         Public MmaxSw() As Integer
         Public MmaxNo() As Integer
         Public Sub ini()
-            N = 0 : TugiFNo = 0 : TNo = 0 : InputN = 0 : GNo = 0 : PNo = 0 : SNo = 0 : FCnt = 0
+            N = 0 : TugiFNo = 0 : TNo = -1 : InputN = 0 : GNo = 0 : PNo = 0 : SNo = 0 : FCnt = 0
             Mmax1_2Mo = 0.0# : Mmax1_2KL = 0.0# : KHeadKeisya = 0.0# : KHeadHenni = 0.0#
             ReDim KL(KYO_MOSNMAX - 1)
             ReDim XX(KYO_MOSNMAX - 1)
