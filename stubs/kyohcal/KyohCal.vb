@@ -93,16 +93,19 @@ Module KyohCal
 
     Function Main() As Integer
         Dim Ret As Integer = 0
+        Dim o As New StringBuilder
+        W(o, "##バージョン##") : W(o, "-3")
         Try
             ReadData("A_DATA.CAL")
         Catch ex As Exception
             Console.Error.WriteLine("kyohcal: A_DATA.CAL: " & ex.Message)
-            Return 1
+            Ret = 1
         End Try
-        If Cases.Count = 0 OrElse (KisoPtn = 0 And Blocks.Count = 0) Then Return 1
-
-        Dim o As New StringBuilder
-        W(o, "##バージョン##") : W(o, "-3")
+        ' No results (only the version) when the data cannot be used, so no older ones are shown.
+        If Ret = 1 OrElse Cases.Count = 0 OrElse (KisoPtn = 0 And Blocks.Count = 0) Then
+            File.WriteAllText("A_KEKKA.CAL", o.ToString(), New UTF8Encoding(False))
+            Return 1
+        End If
         For Each c In Cases
             Dim L() As LoadR = CalcCase(c)
             W(o, "##Case番号##") : W(o, CStr(c.No + 1))
