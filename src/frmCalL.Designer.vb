@@ -47,7 +47,7 @@ Partial Class frmCalL
         Me.Panel1.BackColor = System.Drawing.SystemColors.ButtonHighlight
         Me.Panel1.Location = New System.Drawing.Point(-1, 0)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(274, 116)
+        Me.Panel1.Size = New System.Drawing.Size(294, 116)
         Me.Panel1.TabIndex = 0
         '
         'LabelT
@@ -106,16 +106,16 @@ Partial Class frmCalL
         'ButtonCal
         '
         Me.ButtonCal.UseVisualStyleBackColor = True
-        Me.ButtonCal.Location = New System.Drawing.Point(236, 73)
+        Me.ButtonCal.Location = New System.Drawing.Point(238, 73)
         Me.ButtonCal.Name = "ButtonCal"
-        Me.ButtonCal.Size = New System.Drawing.Size(34, 21)
+        Me.ButtonCal.Size = New System.Drawing.Size(44, 21)
         Me.ButtonCal.TabIndex = 7
         Me.ButtonCal.Text = "計算"
         '
         'ButtonOK
         '
         Me.ButtonOK.UseVisualStyleBackColor = True
-        Me.ButtonOK.Location = New System.Drawing.Point(98, 128)
+        Me.ButtonOK.Location = New System.Drawing.Point(118, 128)
         Me.ButtonOK.Name = "ButtonOK"
         Me.ButtonOK.Size = New System.Drawing.Size(77, 30)
         Me.ButtonOK.TabIndex = 8
@@ -125,7 +125,7 @@ Partial Class frmCalL
         '
         Me.ButtonCancel.UseVisualStyleBackColor = True
         Me.ButtonCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.ButtonCancel.Location = New System.Drawing.Point(183, 128)
+        Me.ButtonCancel.Location = New System.Drawing.Point(203, 128)
         Me.ButtonCancel.Name = "ButtonCancel"
         Me.ButtonCancel.Size = New System.Drawing.Size(77, 30)
         Me.ButtonCancel.TabIndex = 9
@@ -137,7 +137,7 @@ Partial Class frmCalL
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.ButtonCancel
-        Me.ClientSize = New System.Drawing.Size(272, 166)
+        Me.ClientSize = New System.Drawing.Size(292, 166)
         Me.Controls.Add(Me.ButtonCancel)
         Me.Controls.Add(Me.ButtonOK)
         Me.Controls.Add(Me.Panel1)
