@@ -265,6 +265,24 @@ Public Class AEC_GRID
         MyBase.OnCellValueChanged(e)
     End Sub
 
+    ' Text cells draw their own text: Mono lays cell text out in whole lines only and drops a line
+    ' taller than the cell, which the stand-in for the designer's font is in these rows.
+    Protected Overrides Sub OnCellPainting(ByVal e As DataGridViewCellPaintingEventArgs)
+        MyBase.OnCellPainting(e)
+        If e.Handled Or e.RowIndex < 0 Or e.ColumnIndex < 0 Then Exit Sub
+        If Not TypeOf Columns(e.ColumnIndex) Is DataGridViewTextBoxColumn OrElse Rows(e.RowIndex).Cells(e.ColumnIndex).IsInEditMode Then Exit Sub
+        e.Paint(e.ClipBounds, e.PaintParts And Not DataGridViewPaintParts.ContentForeground)
+        Dim a As Integer = e.CellStyle.Alignment
+        Dim flags As TextFormatFlags = TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis Or TextFormatFlags.NoPrefix
+        If (a And (2 Or 32 Or 512)) <> 0 Then flags = flags Or TextFormatFlags.HorizontalCenter
+        If (a And (4 Or 64 Or 1024)) <> 0 Then flags = flags Or TextFormatFlags.Right
+        Dim fore As Color = e.CellStyle.ForeColor
+        If (e.State And DataGridViewElementStates.Selected) <> 0 Then fore = e.CellStyle.SelectionForeColor
+        Dim rc As New Rectangle(e.CellBounds.X, e.CellBounds.Y, e.CellBounds.Width - 1, e.CellBounds.Height - 1)
+        TextRenderer.DrawText(e.Graphics, CStr(e.FormattedValue), e.CellStyle.Font, rc, fore, flags)
+        e.Handled = True
+    End Sub
+
     Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
         e.ThrowException = False
         MyBase.OnDataError(False, e)
