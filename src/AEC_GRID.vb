@@ -379,12 +379,13 @@ Public Class AEC_GRID
     End Function
 
     ' 行ヘッダーメニュー: right click on a row header inserts or deletes a row.
-    Protected Overrides Sub OnRowHeaderMouseClick(ByVal e As DataGridViewCellMouseEventArgs)
-        MyBase.OnRowHeaderMouseClick(e)
-        If AEC_LineMenuFlag And e.Button = MouseButtons.Right And e.RowIndex >= 0 Then
-            m_MenuRow = e.RowIndex
+    Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
+        MyBase.OnMouseUp(e)
+        Dim h As DataGridView.HitTestInfo = HitTest(e.X, e.Y)
+        If AEC_LineMenuFlag And e.Button = MouseButtons.Right And h.Type = DataGridViewHitTestType.RowHeader Then
+            m_MenuRow = h.RowIndex
             m_MenuIns.Enabled = m_RowCount < RowCount
-            m_Menu.Show(MousePosition)
+            m_Menu.Show(Me, e.Location)
         End If
     End Sub
 
