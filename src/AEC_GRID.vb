@@ -45,7 +45,7 @@ Public Class AEC_GRID
     Private m_EditCell As DataGridViewCell                  'the cell being edited
     Private m_Old As Object                                 'its value before the edit
     Private m_MenuRow As Integer
-    Private WithEvents m_Menu As New ContextMenuStrip
+    Private m_Menu As New ContextMenuStrip
     Private WithEvents m_MenuIns As New ToolStripMenuItem("行挿入")
     Private WithEvents m_MenuDel As New ToolStripMenuItem("行削除")
 
