@@ -45,7 +45,7 @@ Public Class AEC_GRID
     Private m_EditCell As DataGridViewCell                  'the cell being edited
     Private m_Old As Object                                 'its value before the edit
     Private m_MenuRow As Integer
-    Private WithEvents m_Menu As New ContextMenuStrip
+    Private m_Menu As New ContextMenuStrip
     Private WithEvents m_MenuIns As New ToolStripMenuItem("行挿入")
     Private WithEvents m_MenuDel As New ToolStripMenuItem("行削除")
 
@@ -265,6 +265,24 @@ Public Class AEC_GRID
         MyBase.OnCellValueChanged(e)
     End Sub
 
+    ' Text cells draw their own text: Mono lays cell text out in whole lines only and drops a line
+    ' taller than the cell, which the stand-in for the designer's font is in these rows.
+    Protected Overrides Sub OnCellPainting(ByVal e As DataGridViewCellPaintingEventArgs)
+        MyBase.OnCellPainting(e)
+        If e.Handled Or e.RowIndex < 0 Or e.ColumnIndex < 0 Then Exit Sub
+        If Not TypeOf Columns(e.ColumnIndex) Is DataGridViewTextBoxColumn OrElse Rows(e.RowIndex).Cells(e.ColumnIndex).IsInEditMode Then Exit Sub
+        e.Paint(e.ClipBounds, e.PaintParts And Not DataGridViewPaintParts.ContentForeground)
+        Dim a As Integer = e.CellStyle.Alignment
+        Dim flags As TextFormatFlags = TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis Or TextFormatFlags.NoPrefix
+        If (a And (2 Or 32 Or 512)) <> 0 Then flags = flags Or TextFormatFlags.HorizontalCenter
+        If (a And (4 Or 64 Or 1024)) <> 0 Then flags = flags Or TextFormatFlags.Right
+        Dim fore As Color = e.CellStyle.ForeColor
+        If (e.State And DataGridViewElementStates.Selected) <> 0 Then fore = e.CellStyle.SelectionForeColor
+        Dim rc As New Rectangle(e.CellBounds.X, e.CellBounds.Y, e.CellBounds.Width - 1, e.CellBounds.Height - 1)
+        TextRenderer.DrawText(e.Graphics, CStr(e.FormattedValue), e.CellStyle.Font, rc, fore, flags)
+        e.Handled = True
+    End Sub
+
     Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
         e.ThrowException = False
         MyBase.OnDataError(False, e)
@@ -361,12 +379,13 @@ Public Class AEC_GRID
     End Function
 
     ' 行ヘッダーメニュー: right click on a row header inserts or deletes a row.
-    Protected Overrides Sub OnRowHeaderMouseClick(ByVal e As DataGridViewCellMouseEventArgs)
-        MyBase.OnRowHeaderMouseClick(e)
-        If AEC_LineMenuFlag And e.Button = MouseButtons.Right And e.RowIndex >= 0 Then
-            m_MenuRow = e.RowIndex
+    Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
+        MyBase.OnMouseUp(e)
+        Dim h As DataGridView.HitTestInfo = HitTest(e.X, e.Y)
+        If AEC_LineMenuFlag And e.Button = MouseButtons.Right And h.Type = DataGridViewHitTestType.RowHeader Then
+            m_MenuRow = h.RowIndex
             m_MenuIns.Enabled = m_RowCount < RowCount
-            m_Menu.Show(MousePosition)
+            m_Menu.Show(Me, e.Location)
         End If
     End Sub
 
