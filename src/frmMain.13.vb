@@ -2,7 +2,7 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
     ''#################################################################################################                               
-    Private Sub AeC_GRID2_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+    Private Sub AeC_GRID2_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles AeC_GRD検討ケース組合せ.CellClick
         ''#################################################################################################                               
 
         Dim myGrid As AEC_GRID

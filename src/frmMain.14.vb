@@ -102,7 +102,7 @@ Partial Public Class frmMain
         Grid.Set_GridofCellEditData()
 
     End Sub
-    Private Sub GardeNia_GRID2_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub GardeNia_GRID2_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles AeC_GRD検討ケース組合せ.Validated
         Get_Grid_検討ケース(sender, 0)
     End Sub
 
