@@ -353,7 +353,50 @@ NEXT_FF3:
         Make_Grid_個別ケースKT(AeC_GRID1)
         Make_Grid_個別ケースTH(AeC_GRID3)
         Make_Grid_個別ケースSJ(AeC_GRID4)
+
+        '荷重図: CDataXYSet builds the shapes of each case in use from PZY, beside the blocks
+        For I = 0 To 9
+            For J = 0 To 20
+                For K As Integer = 0 To 20
+                    Plk(I, J, K).ini()
+                Next K
+            Next J
+        Next I
+        For J = 0 To 20
+            PZuColor(J) = Color.White
+        Next J
+        PZuColor(Kyo構造体.enm外力.Elt主働) = Color.Orange
+        PZuColor(Kyo構造体.enm外力.Elt受働) = Color.LimeGreen
+        PZuColor(Kyo構造体.enm外力.Elt波圧) = Color.DeepSkyBlue
+        PZuColor(8) = Color.Violet
+        PZuColor(9) = Color.Aqua
+        PZuColor(Kyo構造体.enm外力.Elt動水) = Color.CornflowerBlue
+        For J = Kyo構造体.enm外力.Elt他S1 To 15
+            PZuColor(J) = Color.Yellow
+        Next J
+        For J = 16 To 18
+            PZuColor(J) = Color.Pink
+        Next J
+        PZuColor(Kyo構造体.enm外力.Elt津波) = Color.Red
+        Mk_Dan_xyminmax()
+        For I = 0 To 9
+            If Kento(I).Sw <> 0 Then CDataXYSet(I)
+        Next I
+        ViewALL()
+
         Disp_Case(NowCs)
+    End Sub
+
+    ''' <summary>
+    ''' Draws the blocks and the loads of the case shown.
+    ''' </summary>
+    Private Sub PicKekka_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PicKekka.Paint
+        If z_scl = 0 Then Exit Sub
+        For I As Integer = 0 To 4
+            If Blk(I).UseFlg = 1 Then frmMain.Draw_Blk1(I, e.Graphics, x_min, x_max, y_min, y_max, z_scl)
+        Next I
+        Draw_PZuAll(NowCs, e.Graphics, x_min, x_max, y_min, y_max, z_scl)
+        Draw_BlkNoAll(e.Graphics, x_min, y_max, z_scl)
     End Sub
 
     ''' <summary>
@@ -365,6 +408,7 @@ NEXT_FF3:
         Set_Grid_個別ケースKT(AeC_GRID1, CNo)
         Set_Grid_個別ケースTH(AeC_GRID3, CNo)
         Set_Grid_個別ケースSJ(AeC_GRID4, CNo)
+        PicKekka.Refresh()
     End Sub
 
     ' ">" shows the next case in use, "<" the one before; at either end the case stays.
