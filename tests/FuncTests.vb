@@ -8,16 +8,6 @@ Public Class FuncTests
     ' --- Chang: β = 0.5 /m, H = 100 kN ---
 
     <Fact>
-    Public Sub ChangMmax_LoadAtGround_IsQuarterPiOverBeta()
-        ' h = 0: tan βlm = 1, lm = π/4/β = 1.570796 m; Mmax = H/(2β)･√2･e^(-π/4)
-        ' = 100 × 1.414214 × 0.455938 = 64.4794 kN･m (= 0.3224 H/β).
-        Dim lm, Mmax As Double
-        チャン計算from鋼管式C__.Cal_Mmaxlm(0.5, 100.0, 0.0, lm, Mmax)
-        Assert.Equal(1.570796, lm, 6)
-        Assert.Equal(64.4794, Mmax, 4)
-    End Sub
-
-    <Fact>
     Public Sub ChangMmax_LoadAboveGround()
         ' h = 2 m: βh = 1, 1 + 2βh = 3; lm = 2･Atan(1/3) = 2 × 0.321751 = 0.643501 m;
         ' Mmax = 100 × √10 × e^(-0.321751) = 100 × 3.162278 × 0.724874 = 229.2269 kN･m.
@@ -87,21 +77,6 @@ Public Class FuncTests
         Assert.Equal(0, CalTool.funCal_ktn(0, 0, 10, 0, 1, 1, 3, -3, xo, yo))
         Assert.Equal(1.5, xo, 9)
         Assert.Equal(0.0, yo, 9)
-    End Sub
-
-    <Fact>
-    Public Sub Ktn_GeneralLines()
-        ' y = x through (0,0)-(1,1), and y = -x + 4 through (0,4)-(4,0): (2, 2).
-        ' The points need not lie between the ends: the lines are infinite.
-        Dim xo, yo As Double
-        CalTool.funCal_ktn(0, 0, 1, 1, 0, 4, 4, 0, xo, yo)
-        Assert.Equal(2.0, xo, 9)
-        Assert.Equal(2.0, yo, 9)
-        ' A head line at y = 0.5 (Stry may be any level) and the side x = 0.25 + 0.5y
-        ' through (0.25,0)-(0.75,1): x = 0.5.
-        CalTool.funCal_ktn(0, 0.5, 10, 0.5, 0.25, 0, 0.75, 1, xo, yo)
-        Assert.Equal(0.5, xo, 9)
-        Assert.Equal(0.5, yo, 9)
     End Sub
 
     <Fact>

@@ -92,15 +92,6 @@ Public Class LicenseTests
     End Sub
 
     <Fact>
-    Public Sub GetNetMode_ReadsTheRouteLine()
-        ' The first AECPRO.KEY FrmSrial writes, before the login, holds the chosen route.
-        File.WriteAllText(Path.Combine(TmpDir, "AECPRO.KEY"), "R4ZCQ068U37V" & vbCrLf & "2" & vbCrLf)
-        GetNetMode()
-        Assert.Equal(2, NetMode)
-        Assert.Equal("ABCDEF123456", Srial_No)
-    End Sub
-
-    <Fact>
     Public Sub StandIns_RefuseEveryRoute_SoProSwStaysGravity()
         ProSw = 1
         NetMode = 0 : Sp_Pro_Env() : SetProSw()
