@@ -157,17 +157,9 @@ Public Class frm土圧詳細
         ' Column layout: 0 Sw image, 1 name, 2 direction image, 3 ω 海側, 4 ω 陸側.
         Grid.Set_GridofRowCount_TxtAll(5)
 
-        Grid.Set_GridofCol_Image(0, GcImg(0, 0))
-        Grid.Set_GridofCol_Image(2, GcImg(1, 0))
+        Make_検討ケース列(Grid)
 
         Grid.RowCount = 10
-
-        Grid.Img_Val_False(0) = GcImg(0, 0)
-        Grid.Img_Val_True(0) = GcImg(0, 1)
-        Grid.Img_Enb_False(0) = GcImg(0, 2)
-        Grid.Img_Val_False(2) = GcImg(1, 0)
-        Grid.Img_Val_True(2) = GcImg(1, 1)
-        Grid.Img_Enb_False(2) = GcImg(1, 2)
 
         Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         Grid.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
@@ -177,7 +169,7 @@ Public Class frm土圧詳細
         Grid.ColumnHeadersVisible = True
 
         Dim ColName() As String = {"", "名称", "方向", "ω 海側", "ω 陸側"}
-        Dim COLmax, LINE4 As Integer
+        Dim COLmax As Integer
 
         ' Widths total 40 + 44 + 132 + 44 + 2 × 80 = 420 with the row headers.
         For COLmax = 0 To Grid.Columns.Count - 1
@@ -191,30 +183,7 @@ Public Class frm土圧詳細
             End If
             Grid.Columns(COLmax).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         Next
-        For LINE4 = 0 To Grid.Rows.Count - 1
-            Grid.Rows(LINE4).HeaderCell.Value = CStr(LINE4 + 1)
-            Grid.Rows(LINE4).Height = 19
-        Next
-        Fit_Grid(Grid)
-
-        Grid.Set_CellColorSelected(Color.White, Color.Navy)
-        For COLmax = 0 To Grid.ColumnCount - 1 Step 1
-            For LINE4 = 0 To Grid.RowCount - 1
-                Grid.ImgValue(LINE4, COLmax) = False
-                Grid.AEC_Set_Image(LINE4, COLmax)
-            Next
-        Next
-        Grid.AEC_Img_Enb_Change = 1
-        Grid.AEC_CellColorCheckOn = Color.White
-
-        ' A case that is not used greys out its whole row.
-        For LINE4 = 1 To Grid.ColumnCount - 1
-            Grid.Set_CellTVal(LINE4, 0, "False")
-        Next
-        ' The case columns only show Kento and are not read back.
-        For COLmax = 0 To 2
-            Grid.Columns(COLmax).ReadOnly = True
-        Next
+        Set_検討ケース行(Grid)
 
         Grid.StandardTab = True
         Grid.Set_KetaMoji(3, "#0.000", True)
@@ -223,9 +192,7 @@ Public Class frm土圧詳細
 
     Private Sub Set_Grid_ω(ByVal Grid As AEC_GRID)
         For LINE4 As Integer = 0 To Grid.Rows.Count - 1
-            Grid.ImgValue(LINE4, 0) = (Kento(LINE4).Sw <> 0)
-            Grid.Rows(LINE4).Cells(1).Value = Kento(LINE4).Name
-            Grid.ImgValue(LINE4, 2) = (Kento(LINE4).Hou <> 0)
+            Set_検討ケース(Grid, LINE4)
             Grid.Rows(LINE4).Cells(3).Value = Format(Doa.ωKnt(LINE4, 0), "0.000")
             Grid.Rows(LINE4).Cells(4).Value = Format(Doa.ωKnt(LINE4, 1), "0.000")
         Next
@@ -396,21 +363,5 @@ Public Class frm土圧詳細
     Private Sub Txt_Leave3(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtDKyoukai0.Leave, TxtDKyoukai1.Leave, _
                 TxtJogenHM.Leave, TxtKagenHM.Leave
         sender.Text = Format(Val(sender.Text), "0.000")
-    End Sub
-
-    ''' <summary>
-    ''' Sizes the grid to its headers and cells.
-    ''' </summary>
-    Private Sub Fit_Grid(ByVal Grid As AEC_GRID)
-        Dim Grid_WSum As Integer = Grid.RowHeadersWidth
-        Dim Grid_HSum As Integer = Grid.ColumnHeadersHeight
-        For j As Integer = 0 To Grid.Columns.Count - 1
-            Grid_WSum = Grid_WSum + Grid.Columns(j).Width
-        Next j
-        For k As Integer = 0 To Grid.Rows.Count - 1
-            Grid_HSum = Grid_HSum + Grid.Rows(k).Height
-        Next k
-        Grid.Width = Grid_WSum + 3
-        Grid.Height = Grid_HSum + 3
     End Sub
 End Class

@@ -50,8 +50,7 @@ Public Class frm杭浮力用水位
         ' then for pile row R the pattern at 5 + 2R and the entered level DL(7 + R) at 6 + 2R.
         Grid.Set_GridofRowCount_TxtAll(11)
 
-        Grid.Set_GridofCol_Image(0, GcImg(0, 0))
-        Grid.Set_GridofCol_Image(2, GcImg(1, 0))
+        Make_検討ケース列(Grid)
         ' The item order matches the patterns 0, 1 and 3. Set and Get compare these exact strings.
         Dim R As Integer
         For R = 0 To 2
@@ -59,13 +58,6 @@ Public Class frm杭浮力用水位
         Next
 
         Grid.RowCount = 10
-
-        Grid.Img_Val_False(0) = GcImg(0, 0)
-        Grid.Img_Val_True(0) = GcImg(0, 1)
-        Grid.Img_Enb_False(0) = GcImg(0, 2)
-        Grid.Img_Val_False(2) = GcImg(1, 0)
-        Grid.Img_Val_True(2) = GcImg(1, 1)
-        Grid.Img_Enb_False(2) = GcImg(1, 2)
 
         Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
         Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
@@ -78,7 +70,7 @@ Public Class frm杭浮力用水位
 
         Dim ColName() As String = {"", "名称", "方向", "浮力水位*海側", "浮力水位*陸側", _
                                    "1列目", "水位", "2列目", "水位", "3列目", "水位"}
-        Dim COLmax, LINE4 As Integer
+        Dim COLmax As Integer
 
         ' Widths total 40 + 44 + 110 + 44 + 2 × 80 + 3 × (100 + 64) = 890 with the row headers.
         For COLmax = 0 To Grid.Columns.Count - 1
@@ -97,35 +89,15 @@ Public Class frm杭浮力用水位
             Grid.Columns(COLmax).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         Next
 
-        For LINE4 = 0 To Grid.Rows.Count - 1
-            Grid.Rows(LINE4).HeaderCell.Value = CStr(LINE4 + 1)
-            Grid.Rows(LINE4).Height = 19
-        Next
-        Fit_Grid(Grid)
-
-        Grid.Set_CellColorSelected(Color.White, Color.Navy)
-
-        For COLmax = 0 To Grid.ColumnCount - 1 Step 1
-            For LINE4 = 0 To Grid.RowCount - 1
-                Grid.ImgValue(LINE4, COLmax) = False
-                Grid.AEC_Set_Image(LINE4, COLmax)
-            Next
-        Next
-        Grid.AEC_Img_Enb_Change = 1
-        Grid.AEC_CellColorCheckOn = Color.White
-
-        ' A case that is not used greys out its whole row.
-        For LINE4 = 1 To Grid.ColumnCount - 1
-            Grid.Set_CellTVal(LINE4, 0, "False")
-        Next
+        Set_検討ケース行(Grid)
         ' The level is entered only with the pattern "入力値を使用→".
         For R = 0 To 2
             Grid.Set_CellTVal(6 + 2 * R, 5 + 2 * R, "海側を使用")
             Grid.Set_CellTVal(6 + 2 * R, 5 + 2 * R, "陸側を使用")
         Next
 
-        ' The case and reference columns only show data and are not read back.
-        For COLmax = 0 To 4
+        ' The reference columns only show data and are not read back.
+        For COLmax = 3 To 4
             Grid.Columns(COLmax).ReadOnly = True
         Next
         ' Pile rows beyond Kui.RetuN do not exist.
@@ -154,9 +126,7 @@ Public Class frm杭浮力用水位
         Dim R As Integer
 
         For LINE4 = 0 To Grid.Rows.Count - 1
-            Grid.ImgValue(LINE4, 0) = (Kento(LINE4).Sw <> 0)
-            Grid.Rows(LINE4).Cells(1).Value = Kento(LINE4).Name
-            Grid.ImgValue(LINE4, 2) = (Kento(LINE4).Hou <> 0)
+            Set_検討ケース(Grid, LINE4)
             Grid.Rows(LINE4).Cells(3).Value = Format(GetFDL(LINE4, 2), "0.000")
             Grid.Rows(LINE4).Cells(4).Value = Format(GetFDL(LINE4, 3), "0.000")
             For R = 0 To 2
@@ -218,20 +188,4 @@ Public Class frm杭浮力用水位
         Get_Grid_水位_杭浮力 = ErrCH
 
     End Function
-
-    ''' <summary>
-    ''' Sizes the grid to its headers and cells.
-    ''' </summary>
-    Private Sub Fit_Grid(ByVal Grid As AEC_GRID)
-        Dim Grid_WSum As Integer = Grid.RowHeadersWidth
-        Dim Grid_HSum As Integer = Grid.ColumnHeadersHeight
-        For j As Integer = 0 To Grid.Columns.Count - 1
-            Grid_WSum = Grid_WSum + Grid.Columns(j).Width
-        Next j
-        For k As Integer = 0 To Grid.Rows.Count - 1
-            Grid_HSum = Grid_HSum + Grid.Rows(k).Height
-        Next k
-        Grid.Width = Grid_WSum + 3
-        Grid.Height = Grid_HSum + 3
-    End Sub
 End Class

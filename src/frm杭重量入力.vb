@@ -28,17 +28,9 @@ Public Class frm杭重量入力
         ' to 2.
         Grid.Set_GridofRowCount_TxtAll(6)
 
-        Grid.Set_GridofCol_Image(0, GcImg(0, 0))
-        Grid.Set_GridofCol_Image(2, GcImg(1, 0))
+        Make_検討ケース列(Grid)
 
         Grid.RowCount = 10
-
-        Grid.Img_Val_False(0) = GcImg(0, 0)
-        Grid.Img_Val_True(0) = GcImg(0, 1)
-        Grid.Img_Enb_False(0) = GcImg(0, 2)
-        Grid.Img_Val_False(2) = GcImg(1, 0)
-        Grid.Img_Val_True(2) = GcImg(1, 1)
-        Grid.Img_Enb_False(2) = GcImg(1, 2)
 
         Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
         Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
@@ -50,7 +42,7 @@ Public Class frm杭重量入力
         Grid.ColumnHeadersVisible = True
 
         Dim ColName() As String = {"", "名称", "方向", "1列目", "2列目", "3列目"}
-        Dim COLmax, LINE4 As Integer
+        Dim COLmax As Integer
 
         ' Widths total 40 + 44 + 132 + 44 + 3 × 80 = 500 with the row headers.
         For COLmax = 0 To Grid.Columns.Count - 1
@@ -65,32 +57,7 @@ Public Class frm杭重量入力
             Grid.Columns(COLmax).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         Next
 
-        For LINE4 = 0 To Grid.Rows.Count - 1
-            Grid.Rows(LINE4).HeaderCell.Value = CStr(LINE4 + 1)
-            Grid.Rows(LINE4).Height = 19
-        Next
-        Fit_Grid(Grid)
-
-        Grid.Set_CellColorSelected(Color.White, Color.Navy)
-
-        For COLmax = 0 To Grid.ColumnCount - 1 Step 1
-            For LINE4 = 0 To Grid.RowCount - 1
-                Grid.ImgValue(LINE4, COLmax) = False
-                Grid.AEC_Set_Image(LINE4, COLmax)
-            Next
-        Next
-        Grid.AEC_Img_Enb_Change = 1
-        Grid.AEC_CellColorCheckOn = Color.White
-
-        ' A case that is not used greys out its whole row.
-        For LINE4 = 1 To Grid.ColumnCount - 1
-            Grid.Set_CellTVal(LINE4, 0, "False")
-        Next
-
-        ' The case columns only show Kento and are not read back.
-        For COLmax = 0 To 2
-            Grid.Columns(COLmax).ReadOnly = True
-        Next
+        Set_検討ケース行(Grid)
         ' Pile rows beyond Kui.RetuN do not exist.
         For COLmax = 3 To 5
             If COLmax - 3 >= Kui.RetuN Then Grid.Columns(COLmax).ReadOnly = True
@@ -112,9 +79,7 @@ Public Class frm杭重量入力
         Dim R As Integer
 
         For LINE4 = 0 To Grid.Rows.Count - 1
-            Grid.ImgValue(LINE4, 0) = (Kento(LINE4).Sw <> 0)
-            Grid.Rows(LINE4).Cells(1).Value = Kento(LINE4).Name
-            Grid.ImgValue(LINE4, 2) = (Kento(LINE4).Hou <> 0)
+            Set_検討ケース(Grid, LINE4)
             For R = 0 To 2
                 Grid.Rows(LINE4).Cells(3 + R).Value = Format(Kui.Siji_KuiWInputValue(LINE4, R), "0.000")
             Next
@@ -152,20 +117,4 @@ Public Class frm杭重量入力
         Get_Grid_杭重量 = ErrCH
 
     End Function
-
-    ''' <summary>
-    ''' Sizes the grid to its headers and cells.
-    ''' </summary>
-    Private Sub Fit_Grid(ByVal Grid As AEC_GRID)
-        Dim Grid_WSum As Integer = Grid.RowHeadersWidth
-        Dim Grid_HSum As Integer = Grid.ColumnHeadersHeight
-        For j As Integer = 0 To Grid.Columns.Count - 1
-            Grid_WSum = Grid_WSum + Grid.Columns(j).Width
-        Next j
-        For k As Integer = 0 To Grid.Rows.Count - 1
-            Grid_HSum = Grid_HSum + Grid.Rows(k).Height
-        Next k
-        Grid.Width = Grid_WSum + 3
-        Grid.Height = Grid_HSum + 3
-    End Sub
 End Class
