@@ -22,16 +22,6 @@ Module Hensu
         System.Threading.Thread.Sleep(dwMilliseconds)
     End Sub
 
-    ''' <summary>
-    ''' Changes the current drive when the path starts with a drive letter; a path without one
-    ''' (as under Mono) has no drive to change.
-    ''' </summary>
-    Public Sub ChDrive(ByVal Drive As String)
-        If Drive IsNot Nothing AndAlso Drive.Length >= 2 AndAlso Drive.Chars(1) = ":"c Then
-            Microsoft.VisualBasic.FileSystem.ChDrive(Drive)
-        End If
-    End Sub
-
 
     Public DGuideLineSw As Integer = 0
     ''' <summary>
@@ -216,14 +206,14 @@ Module Hensu
 
 
         ' The current drive and folder must be Kyo_PATH before the wildcard below, because Dir and
-        ' Kill resolve "*.pdt" against the current folder.
+        ' Kill resolve "*.PDT" against the current folder.
         ChDrive(Kyo_PATH)
         ChDir(Kyo_PATH)
 
         ' Kill raises an error when nothing matches the pattern, so it runs only when Dir finds at
         ' least one file.
-        If Dir("*.pdt") <> "" Then
-            Kill("*.pdt")
+        If Dir("*.PDT") <> "" Then
+            Kill("*.PDT")
         End If
 
         '２．５次元用　追加　2014.9/29

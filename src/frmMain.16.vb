@@ -42,9 +42,9 @@ Partial Public Class frmMain
         ' Kill raises an error when the wildcard matches no file, so Dir checks first. Old reports
         ' and result files are removed so nothing from an earlier run is shown or printed as this
         ' run's output.
-        If Dir("*.pdt") = "" Then
+        If Dir("*.PDT") = "" Then
         Else
-            Kill("*.pdt")               '帳票ファイル削除
+            Kill("*.PDT")               '帳票ファイル削除
         End If
 
         If Dir("A_MSVResult*.csv") = "" Then
@@ -393,7 +393,7 @@ Partial Public Class frmMain
 
         ' PDT files are created only by a calculation run and are deleted at the start of each
         ' run. If none exist, nothing has been calculated yet.
-        If Dir("*.pdt") = "" Then
+        If Dir("*.PDT") = "" Then
             MsgBox("表示する帳票がありません", MsgBoxStyle.Information, "確認")
             Exit Sub
         End If
