@@ -34,6 +34,8 @@ Public Class RuntimeTests
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         Dim dir As String = Path.Combine(Path.GetTempPath(), "rttest_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
+        ' the user's own list comes back afterwards
+        Dim Kept() As String = Enumerable.Range(1, 4).Select(Function(i) GetSetting(IO.ThisApp, IO.ThisKey, "RecentFile" & i, "")).ToArray()
         Try
             Dim f As New frmMain
             f.Show()
@@ -61,6 +63,10 @@ Public Class RuntimeTests
             End Try
         Finally
             Environment.CurrentDirectory = oldDir
+            For i As Integer = 1 To 4
+                DeleteSetting(IO.ThisApp, IO.ThisKey, "RecentFile" & i)
+                If Kept(i - 1) <> "" Then SaveSetting(IO.ThisApp, IO.ThisKey, "RecentFile" & i, Kept(i - 1))
+            Next
         End Try
     End Sub
 
