@@ -359,6 +359,9 @@ NEXT_FF3:
             For J = 0 To 20
                 For K As Integer = 0 To 20
                     Plk(I, J, K).ini()
+                    ' Draw_PZu1 and Draw_PZuMoji1 take PZuColor only for Type 2; with Type 0 the
+                    ' values and levels beside the shapes were drawn in Color.Empty, unseen.
+                    Plk(I, J, K).Type = 2
                 Next K
             Next J
         Next I
