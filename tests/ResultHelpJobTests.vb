@@ -35,6 +35,7 @@ Public Class ResultHelpJobTests
         Environment.CurrentDirectory = OldDir
         NetMode = -1 : SP_MODE = -1 : Srial_No = "" : g_UserName = "" : g_UserID = ""
         Hensu.Jo.KisoPtn = 0
+        Hensu.Blk(0).ini()
         Directory.Delete(Dir, True)
     End Sub
 
@@ -44,8 +45,8 @@ Public Class ResultHelpJobTests
 
     ' A shell script in Dir that writes its arguments and the reports of its working folder to
     ' Log, so a test sees what the program started, with what and where.
-    Private Sub Recorder(ByVal Name As String, ByVal Log As String, Optional ByVal Code As Integer = 0)
-        Write(Name, "#!/bin/sh|echo ""$*"" > """ & Path.Combine(Dir, Log) & """|ls *.pdt >> """ & Path.Combine(Dir, Log) & """ 2>/dev/null|exit " & Code & "|")
+    Private Sub Recorder(ByVal Name As String, ByVal Log As String)
+        Write(Name, "#!/bin/sh|echo ""$*"" > """ & Path.Combine(Dir, Log) & """|ls *.pdt >> """ & Path.Combine(Dir, Log) & """ 2>/dev/null|")
         Process.Start("chmod", "+x """ & Path.Combine(Dir, Name) & """").WaitForExit()
     End Sub
 
