@@ -186,6 +186,9 @@ Partial Public Class frmMain
             WRadio(8) = Radio他外力集中分布9
             WRadio(9) = Radio他外力集中分布10
 
+            ' Mono checks a radio button that gets the focus while none of its group is checked,
+            ' which would switch to that case here. Checking the remembered case first keeps it.
+            If Kento(OldRadio他外力集中分布No).Sw = 1 Then WRadio(OldRadio他外力集中分布No).Checked = True
             ' The loop walks from 9 down to 0, so the last Select() lands on the lowest enabled
             ' case. A case with Sw = 0 cannot be chosen.
             For i = 9 To 0 Step -1
@@ -221,6 +224,7 @@ Partial Public Class frmMain
             WRadio(8) = Radio他外力集中分布9
             WRadio(9) = Radio他外力集中分布10
 
+            If Kento(OldRadio他外力集中分布No).Sw = 1 Then WRadio(OldRadio他外力集中分布No).Checked = True
             For i = 9 To 0 Step -1
                 If Kento(i).Sw = 0 Then
                     WRadio(i).Enabled = False
