@@ -48,6 +48,9 @@ Public Class frm部分係数他外力
 
         '設計する検討ケースラジオボタンの選択（チェック）
         Radio他外力(OldRadio他外力No).Select()           '集中分布の設定（チェック）
+        ' Under Mono, Select checks the button only while no button of its group is checked, and
+        ' the designer checks the first one, so the case shown is checked here.
+        Radio他外力(OldRadio他外力No).Checked = True
 
         Label301.Text = "検討No" & (OldRadio他外力No + 1)
 

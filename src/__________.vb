@@ -56,6 +56,9 @@ Public Class frm荷重係数杭頭部他外力
         ' OldRadio他外力No must be 0 to 9 and already equals this button's Tag, so any CheckedChanged
         ' raised here is skipped. This matters because the grid is built only below.
         RadioButton(OldRadio他外力No).Select()
+        ' Under Mono, Select checks the button only while no button of its group is checked, and
+        ' the designer checks the first one, so the case shown is checked here.
+        RadioButton(OldRadio他外力No).Checked = True
 
         Label301.Text = "検討No" & CStr(OldRadio他外力No + 1)
         Call Make_Grid_荷重係数杭頭部他外力(AeC_GRID荷重係数杭頭部他外力)
