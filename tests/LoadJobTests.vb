@@ -446,11 +446,18 @@ Public Class LoadJobTests
             Assert.False(g.Rows(0).Cells(6).ReadOnly)
             g.Rows(0).Cells(6).Value = "4.2"
             Assert.Equal(1, f.GetValue(1))
+            ' What saving does: read the window, then write the data file.
+            Dim kyo As String = Path.Combine(WorkDir, "DATA", "w.kyo")
             f.GetValue(0)
+            IO.Write_DFile(kyo, 0)
             Assert.Equal(3.5, Hensu.Kento(0).DL(0))
             Assert.Equal(3, Hensu.Kento(0).DLPtn2)
             Assert.Equal(4.2, Hensu.Kento(0).DL(2))
             Assert.Equal(4.2, KyoComFunc.GetFDL(0, 2))
+            Dim lines() As String = File.ReadAllLines(kyo)
+            Dim w As Integer = Array.IndexOf(lines, """◆水位""")
+            Assert.Equal("3.5,0,4.2,0,0,0,0,0,0,0", lines(w + 1))
+            Assert.StartsWith("3,", lines(w + 11))
             Assert.Equal(0, f.GetValue(1))
         Finally
             StopMain()
