@@ -200,6 +200,16 @@ Public Class LoadJobTests
             Assert.Equal("波圧式－合田式詳細", f.Group波圧式.Text)
             Assert.True(f.Panel合田式.Visible)
             Assert.False(f.Group津波式AB.Visible)
+            ' The check before the calculation wants Goda's wave length for a seaward case with
+            ' wave pressure (case 1 of 組合せ.ini), and refuses wave pressure landward.
+            f.GetValue(0)
+            Hensu.Kento(1).P(7) = 1
+            Using m As New Modal
+                m.Close(DialogResult.OK)
+                Assert.Equal(-1, CInt(Run(f, "ChkErrorData")))
+                Assert.Contains("波長L>0としてください", m.Texts.Single())
+                Assert.Contains("【検討ケース2】", m.Texts.Single())
+            End Using
             f.Radio津波式B.PerformClick()
             Assert.Equal("津波式－修正谷本式詳細", f.Group津波式AB.Text)
             Assert.Equal("P1=3.0ρ0gai", f.LblP1.Text)
