@@ -43,11 +43,6 @@ Partial Module IO
         End If
         StrDummy = ""
         FileNo = FreeFile() 'ファイルオープン
-        If WFlg <> 1 Then
-            ' The reset gives fields missing from older files their initial values. WFlg = 1
-            ' skips it, so the case table is read over the current data.
-            Syokika()                                       '初期化
-        End If
 
         ' Reading past the end of the file, or a value of the wrong type, raises an exception
         ' that leaves this function.
@@ -82,6 +77,12 @@ Partial Module IO
                 FileClose(FileNo)
                 Return (-1)
             End If
+        End If
+        If WFlg <> 1 Then
+            ' The reset gives fields missing from older files their initial values. WFlg = 1
+            ' skips it, so the case table is read over the current data. It comes after the
+            ' version check, so a refused file leaves the open design as it was.
+            Syokika()                                       '初期化
         End If
 
         '************************************************************************************************************

@@ -33,10 +33,10 @@ Partial Module IO
             S = FileName
         End If
 
-        GetFilePath(S, Kyo_DATA_PATH, Kyo_FILE)
-
         '■読込
         If Read_DFile(S, 0) <> 0 Then Return 1
+        ' Only a file that was read becomes the current file, which 上書き保存 writes to.
+        GetFilePath(S, Kyo_DATA_PATH, Kyo_FILE)
         UpdateFileMenu(S)
 
         ' Shows the first case with Sw = 1; if none has it, CaseNoG keeps its previous value.
