@@ -501,8 +501,8 @@ Partial Module IO
     End Function
 
     ''' <summary>
-    ''' Splits at the last backslash, and FPath keeps that backslash. For example, "C:\data\a.kyo"
-    ''' gives "C:\data\" and "a.kyo".
+    ''' Splits at the last backslash, or slash as in the paths under Mono, and FPath keeps it. For
+    ''' example, "C:\data\a.kyo" gives "C:\data\" and "a.kyo".
     ''' </summary>
     Public Sub GetFilePath(ByVal FullPathStr As String, ByRef FPath As String, ByRef FName As String)
         Dim i As Integer
@@ -517,10 +517,10 @@ Partial Module IO
 
         For i = Len(FullPathStr) To 1 Step -1
             sChar = Mid(FullPathStr, i, 1)
-            If sChar = "\" Then Exit For
+            If sChar = "\" Or sChar = "/" Then Exit For
         Next
 
-        ' When no backslash is found the loop ends with i at 0, so FPath is empty and FName is the
+        ' When no separator is found the loop ends with i at 0, so FPath is empty and FName is the
         ' whole string.
         FPath = Mid(FullPathStr, 1, i)
         FName = Mid(FullPathStr, i + 1)

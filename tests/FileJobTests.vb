@@ -164,7 +164,8 @@ Public Class FileJobTests
     ' ---- 3. open ----
 
     ' 開く reads the chosen file into the window: title, inputs, cases, and the file goes to the
-    ' top of the recent-file list. Nothing counts as changed.
+    ' top of the recent-file list. Nothing counts as changed, and the file's folder becomes the
+    ' data folder.
     <Fact>
     Public Sub Open_ReadsTheFile_IntoTheWindowAndRecentList()
         Dim FileName As String = DesignFile("開く試験")
@@ -177,6 +178,13 @@ Public Class FileJobTests
         Assert.True(F.MenuItem_RecentFile02.Available)
         Assert.True(F.TabControl壁体.Visible)
         Assert.Equal(0, F.GetValue(1))
+        ' A new design is then saved in that folder to begin with.
+        Using m As New Modal
+            m.Close(DialogResult.Cancel)
+            F.新規作成NToolStripMenuItem.PerformClick()
+            F.名前を付けて保存AToolStripMenuItem.PerformClick()
+            Assert.Contains("|無題.kyo|" & Path.GetFileName(Dir) & "|Save in:", m.Texts.Single())
+        End Using
     End Sub
 
     ' A file of a newer version is refused with the program's message: the open design, its
