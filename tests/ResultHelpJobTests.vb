@@ -296,9 +296,12 @@ Public Class ResultHelpJobTests
             Main.商品概説GToolStripMenuItem.PerformClick()
             Main.更新履歴の確認ToolStripMenuItem.PerformClick()
             Main.最新バージョンの確認ToolStripMenuItem.PerformClick()
-            ' 操作説明: its PDF is not in this folder.
+            ' 操作説明: its PDF is not in this folder. Without a desktop opener (xdg-open) to take
+            ' it, the program's own message says so.
             Main.操作説明HToolStripMenuItem.PerformClick()
-            Assert.Single(m.Texts)
+            Dim Opener As Boolean = Environment.GetEnvironmentVariable("PATH").Split(":"c).Any( _
+                Function(d) {"xdg-open", "gnome-open", "kfmclient"}.Any(Function(x) File.Exists(Path.Combine(d, x))))
+            Assert.Equal(If(Opener, 0, 1), m.Texts.Count)
         End Using
         For i As Integer = 1 To 50
             If File.Exists(Path.Combine(Dir, "pdf.log")) And File.Exists(Path.Combine(Dir, "history.log")) Then Exit For
