@@ -288,9 +288,14 @@ Public Class AEC_GRID
         MyBase.OnDataError(False, e)
     End Sub
 
-    Protected Overrides Sub OnCellBeginEdit(ByVal e As DataGridViewCellCancelEventArgs)
-        ' Mono makes the binding context on first use; made inside a combo edit, it ends that edit empty.
+    ' Mono makes the binding context on first use and rebinds, which ends a combo edit empty and
+    ' moves the current cell to the first one; so it is made with the handle, before any edit.
+    Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
         Dim bc As BindingContext = BindingContext
+        MyBase.OnHandleCreated(e)
+    End Sub
+
+    Protected Overrides Sub OnCellBeginEdit(ByVal e As DataGridViewCellCancelEventArgs)
         m_EditCell = Rows(e.RowIndex).Cells(e.ColumnIndex)
         m_Old = m_EditCell.Value
         MyBase.OnCellBeginEdit(e)
