@@ -285,4 +285,54 @@ Public Class PileJobTests
         End Try
     End Sub
 
+    ' The calculation's error and cancel paths: a C-type run without Kc stops at the data check
+    ' with the program's message and shows no result; a run cancelled in the progress window
+    ' (frmCalNow, 中断) deletes the result file, so 結果表示 has nothing to show.
+    <Fact>
+    Public Sub Calculate_WithoutKc_Stops_AndCancelDeletesTheResult()
+        Dim oldDir As String = Environment.CurrentDirectory
+        Dim m As frmMain = Nothing
+        StartWithDesign(m)
+        Dim path0 As String = Hensu.Kyo_PATH
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "pilecalc_" & Guid.NewGuid().ToString("N"))
+        Try
+            m.Radio杭式.PerformClick()
+            m.RadioC型地盤.PerformClick()
+            m.txtKcInput0.Text = "0"
+            Dim win As String = ""
+            Dim texts As List(Of String) = Calculate(m, Sub(f) win = f.GetType().Name)
+            Assert.Contains("C型地盤(Kc)が0です", texts.Single())
+            Assert.NotEqual("frm結果表示杭式", win)
+
+            ' An engine that is still running when 中断 is pressed.
+            Directory.CreateDirectory(dir)
+            Dim engine As String = Path.Combine(dir, "kyohcal.exe")
+            File.WriteAllText(engine, "#!/bin/sh" & vbLf & "exec sleep 30" & vbLf)
+            Microsoft.VisualBasic.Shell("chmod +x " & engine, AppWinStyle.Hide, True)
+            File.WriteAllText(Path.Combine(dir, "A_KEKKA.CAL"), "")
+            Hensu.Kyo_PATH = dir
+            m.Radio変位法.PerformClick()
+            Using md As New Modal
+                md.Answer(Sub(f)
+                              ' the window shows itself after a while; the user presses 中断
+                              f.Opacity = 1
+                              f.Visible = True
+                              CType(f, frmCalNow).Button2.PerformClick()
+                          End Sub)
+                m.計算帳票作成ToolStripMenuItem.PerformClick()
+                ' only the progress window was answered: no result window followed
+                Assert.Contains("計算を中断しますか", md.Texts.Single())
+            End Using
+            Assert.False(File.Exists(Path.Combine(dir, "A_KEKKA.CAL")))
+            Using md As New Modal
+                md.Close(DialogResult.OK)
+                m.結果表示ToolStripMenuItem.PerformClick()
+                Assert.Contains("表示する計算結果がありません", md.Texts.Single())
+            End Using
+        Finally
+            Hensu.Kyo_PATH = path0
+            Finish(m, oldDir)
+        End Try
+    End Sub
+
 End Class
