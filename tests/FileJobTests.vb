@@ -19,6 +19,7 @@ Public Class FileJobTests
     Public Sub New()
         Directory.CreateDirectory(Dir)
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        WindowsApplication1.My.MyProject.Forms.frmMain = Nothing
         F = WindowsApplication1.My.MyProject.Forms.frmMain
         F.Show()
         Application.DoEvents()

@@ -23,6 +23,7 @@ Public Class LoadJobTests
             File.Copy(f, Path.Combine(WorkDir, "Material", Path.GetFileName(f)))
         Next
         Environment.CurrentDirectory = WorkDir
+        Global.WindowsApplication1.My.MyProject.Forms.frmMain = Nothing
         Dim m As frmMain = Global.WindowsApplication1.My.MyProject.Forms.frmMain
         m.Show()
         Application.DoEvents()

@@ -82,6 +82,7 @@ Public Class PileJobTests
     ' the texts of the windows answered.
     Private Shared Function StartWithDesign(ByRef m As frmMain) As List(Of String)
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        WindowsApplication1.My.MyProject.Forms.frmMain = Nothing
         m = WindowsApplication1.My.MyProject.Forms.frmMain
         m.Show()
         Application.DoEvents()

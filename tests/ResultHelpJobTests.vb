@@ -19,6 +19,7 @@ Public Class ResultHelpJobTests
         OldDir = Environment.CurrentDirectory
         ' The start reads the data files of its working folder, copied beside the test assembly.
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Global.WindowsApplication1.My.MyProject.Forms.frmMain = Nothing
         Main = Global.WindowsApplication1.My.MyProject.Forms.frmMain
         Main.Show()
         Application.DoEvents()

@@ -15,8 +15,10 @@ Public Class WallDesignJobTests
         Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
         Environment.CurrentDirectory = dir
         Hensu.Kyo_PATH = dir
+        ' A fresh main window, as at a start: its Load hands its items to the modules.
+        WindowsApplication1.My.MyProject.Forms.frmMain = Nothing
         Dim f As frmMain = WindowsApplication1.My.MyProject.Forms.frmMain
-        If Not f.Visible Then f.Show()
+        f.Show()
         Hensu.Syokika()
         Return f
     End Function
