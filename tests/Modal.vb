@@ -1,5 +1,5 @@
 ''' <summary>
-''' Answers the modal windows (message boxes, dialogs) that a job opens, so a test can run the
+''' Answers the modal windows (message boxes, dialogs) that a job shows, so a test can run the
 ''' job as a user does. Each answer is taken by the next modal window, in order.
 ''' </summary>
 Public Class Modal
@@ -24,7 +24,8 @@ Public Class Modal
 
     Private Sub Tick_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Tick.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.Modal AndAlso Not Seen.Contains(f) AndAlso Answers.Count > 0 Then
+            ' Only a window a user sees: the progress window waits hidden (Opacity 0) at first.
+            If f.Modal AndAlso f.Visible AndAlso f.Opacity > 0 AndAlso Not Seen.Contains(f) AndAlso Answers.Count > 0 Then
                 Seen.Add(f)
                 ' Mono's message box draws its text, which it keeps in a private field.
                 Dim Msg As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
