@@ -41,14 +41,6 @@ Public Class FileJobTests
         Directory.Delete(Dir, True)
     End Sub
 
-    ' Types a file name into the open / save dialog and presses its Open / Save button.
-    Private Shared Function Pick(ByVal FileName As String) As Action(Of Form)
-        Return Sub(d)
-                   d.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
-                   CType(d.AcceptButton, Button).PerformClick()
-               End Sub
-    End Function
-
     ' A design file written by the program: the window's design with the given project name and
     ' seismic coefficient 0.15. The window's own inputs are put back afterwards.
     Private Function DesignFile(ByVal Name As String) As String
@@ -65,7 +57,7 @@ Public Class FileJobTests
     ' Opens a file from the File menu.
     Private Sub OpenFile(ByVal FileName As String)
         Using m As New Modal
-            m.Answer(Pick(FileName))
+            m.PickFile(FileName)
             F.開くOToolStripMenuItem.PerformClick()
         End Using
     End Sub
@@ -200,7 +192,7 @@ Public Class FileJobTests
         File.WriteAllLines(Newer, Lines)
         OpenFile(First)
         Using m As New Modal
-            m.Answer(Pick(Newer))
+            m.PickFile(Newer)
             m.Close(DialogResult.OK)
             F.開くOToolStripMenuItem.PerformClick()
             Assert.Contains("新しいバージョン", m.Texts(1))
@@ -233,7 +225,7 @@ Public Class FileJobTests
         Dim FileName As String = Path.Combine(Dir, "保存試験.kyo")
         F.TxtGName.Text = "保存試験"
         Using m As New Modal
-            m.Answer(Pick(FileName))
+            m.PickFile(FileName)
             F.上書き保存SToolStripMenuItem.PerformClick()
             Assert.StartsWith("名前を付けて保存:", m.Texts.Single())
         End Using
@@ -258,7 +250,7 @@ Public Class FileJobTests
         Dim FileName As String = DesignFile("既存")
         F.TxtGName.Text = "別名"
         Using m As New Modal
-            m.Answer(Pick(FileName))
+            m.PickFile(FileName)
             m.Close(DialogResult.Cancel)
             F.名前を付けて保存AToolStripMenuItem.PerformClick()
             Assert.Contains("に上書きしますか", m.Texts(1))
@@ -266,7 +258,7 @@ Public Class FileJobTests
         Assert.True(HasLine(FileName, "既存"))
         Assert.Equal("胸壁設計 - 無題", F.Text)
         Using m As New Modal
-            m.Answer(Pick(FileName))
+            m.PickFile(FileName)
             m.Close(DialogResult.Yes)
             F.名前を付けて保存AToolStripMenuItem.PerformClick()
         End Using
@@ -308,7 +300,7 @@ Public Class FileJobTests
         F.Txt震度土圧.Text = "0.25"
         Using m As New Modal
             m.Close(DialogResult.No)
-            m.Answer(Pick(Second))
+            m.PickFile(Second)
             F.開くOToolStripMenuItem.PerformClick()
             Assert.Contains("保存しますか", m.Texts(0))
         End Using

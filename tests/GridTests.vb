@@ -8,12 +8,13 @@ Imports WindowsApplication1
 ''' </summary>
 Public Class GridTests
 
-    Private Shared Function Run(ByVal f As frmMain, ByVal name As String, ByVal args() As Object) As Object
-        Return GetType(frmMain).GetMethod(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(f, args)
+    ' Calls a method of the program's object that the test cannot reach by name.
+    Friend Shared Function Run(ByVal o As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
+        Return o.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(o, args)
     End Function
 
     ' A mouse click on a cell, as the grid gets it.
-    Private Shared Sub Click(ByVal g As AEC_GRID, ByVal r As Integer, ByVal c As Integer)
+    Friend Shared Sub Click(ByVal g As AEC_GRID, ByVal r As Integer, ByVal c As Integer)
         GetType(AEC_GRID).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(g, New Object() {New DataGridViewCellEventArgs(c, r)})
     End Sub
 

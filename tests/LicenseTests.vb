@@ -34,23 +34,11 @@ Public Class LicenseTests
 
     ' Closes every message box shown while Action runs; returns how many were closed.
     Private Shared Function CloseMessageBoxes(ByVal Action As Action) As Integer
-        Dim n As Integer = 0
-        Using t As New System.Windows.Forms.Timer()
-            t.Interval = 200
-            AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If f.GetType().Name.Contains("MessageBox") Then
-                                           n += 1
-                                           f.Close()
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-            t.Start()
+        Using m As New Modal
+            m.Close(DialogResult.OK) : m.Close(DialogResult.OK)
             Action()
-            t.Stop()
+            Return m.Texts.Count
         End Using
-        Return n
     End Function
 
     <Fact>

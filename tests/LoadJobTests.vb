@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports WindowsApplication1
 
 ''' <summary>
@@ -36,24 +35,6 @@ Public Class LoadJobTests
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
     End Sub
 
-    ' A mouse click on a grid cell, as the grid gets it.
-    Private Shared Sub Click(ByVal g As AEC_GRID, ByVal r As Integer, ByVal c As Integer)
-        GetType(AEC_GRID).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(g, New Object() {New DataGridViewCellEventArgs(c, r)})
-    End Sub
-
-    ' Answers a file dialog as a user does: types the path and presses Open/Save.
-    Private Shared Function Pick(ByVal d As FileDialog, ByVal fileName As String) As Action(Of Form)
-        Return Sub(f)
-                   Dim fl As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
-                   CType(GetType(FileDialog).GetField("fileNameComboBox", fl).GetValue(d), ComboBox).Text = fileName
-                   CType(GetType(FileDialog).GetField("openSaveButton", fl).GetValue(d), Button).PerformClick()
-               End Sub
-    End Function
-
-    Private Shared Function Run(ByVal o As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
-        Return o.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(o, args)
-    End Function
-
     '---------------------------------------------------------------------------------------
     ' 7. 検討ケース
     '---------------------------------------------------------------------------------------
@@ -68,18 +49,18 @@ Public Class LoadJobTests
             Dim knt As String = Path.Combine(WorkDir, "DATA", "cases.Knt")
             Dim ini As String = Path.Combine(WorkDir, "組合せ.ini")
             Assert.False(g.ImgValue(4, 0))
-            Click(g, 4, 0)                      'case 5 on
+            GridTests.Click(g, 4, 0)            'case 5 on
             Using m As New Modal
-                m.Answer(Pick(f.SaveFileDialog1, knt))
+                m.PickFile(knt)
                 f.Button23.PerformClick()       'export
             End Using
             Assert.True(File.Exists(knt))
 
-            Click(g, 4, 0)                      'case 5 off again
-            Run(f, "Get_Grid_検討ケース", g, 0)
+            GridTests.Click(g, 4, 0)            'case 5 off again
+            GridTests.Run(f, "Get_Grid_検討ケース", g, 0)
             Assert.Equal(0, Hensu.Kento(4).Sw)
             Using m As New Modal
-                m.Answer(Pick(f.OpenFileDialog1, knt))
+                m.PickFile(knt)
                 f.Button22.PerformClick()       'import
             End Using
             Assert.Equal(1, Hensu.Kento(4).Sw)
@@ -207,7 +188,7 @@ Public Class LoadJobTests
             Hensu.Kento(1).P(7) = 1
             Using m As New Modal
                 m.Close(DialogResult.OK)
-                Assert.Equal(-1, CInt(Run(f, "ChkErrorData")))
+                Assert.Equal(-1, CInt(GridTests.Run(f, "ChkErrorData")))
                 Assert.Contains("波長L>0としてください", m.Texts.Single())
                 Assert.Contains("【検討ケース2】", m.Texts.Single())
             End Using
@@ -257,7 +238,7 @@ Public Class LoadJobTests
                 Dim g As AEC_GRID = d.AeC_GRID部分係数Main重力式
                 g.Rows(1).Cells(0).Value = "0.9"
                 Using m As New Modal
-                    m.Answer(Pick(f.SaveFileDialog1, bbn))
+                    m.PickFile(bbn)
                     d.Button23.PerformClick()   'export
                 End Using
                 d.Button4.PerformClick()        'Cancel
@@ -270,7 +251,7 @@ Public Class LoadJobTests
                 d.Show()
                 d.Radio陸から.PerformClick()
                 Using m As New Modal
-                    m.Answer(Pick(f.OpenFileDialog1, bbn))
+                    m.PickFile(bbn)
                     d.Button22.PerformClick()   'import into the land side
                 End Using
                 Assert.Equal("0.90", CStr(d.AeC_GRID部分係数Main重力式.Rows(1).Cells(0).Value))
@@ -325,7 +306,7 @@ Public Class LoadJobTests
                 Assert.Equal("0.33", CStr(g.Rows(5).Cells(0).Value))
                 g.Rows(2).Cells(1).Value = "1.25"
                 Using m As New Modal
-                    m.Answer(Pick(f.SaveFileDialog1, bbk))
+                    m.PickFile(bbk)
                     d.Button23.PerformClick()   'export
                 End Using
                 d.ButtonOK.PerformClick()

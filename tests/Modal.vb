@@ -22,6 +22,14 @@ Public Class Modal
         Answer(Sub(f) f.DialogResult = r)
     End Sub
 
+    ''' <summary>Types a file name into the next open / save dialog and presses its Open / Save button.</summary>
+    Public Sub PickFile(ByVal FileName As String)
+        Answer(Sub(d)
+                   d.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
+                   CType(d.AcceptButton, Button).PerformClick()
+               End Sub)
+    End Sub
+
     Private Sub Tick_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Tick.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             ' Only a window a user sees: the progress window waits hidden (Opacity 0) at first.
