@@ -1239,7 +1239,7 @@ Module Kyo構造体
         ''' once at load and are kept.
         ''' </summary>
         Public Sub ini()
-            KentoPtn = 0 : 仮想固定点法Sw = 0 : KouzaiPtn = 0 : RetuN = 0 : BanatuForFrameSw = 0
+            KentoPtn = 0 : 仮想固定点法Sw = 0 : KouzaiPtn = 0 : RetuN = 1 : BanatuForFrameSw = 0
             KcPtn = 0 : KsPtn = 0 : SentanPtn_H = 0 : SentanPtn_F = 0 : ZakutuPtn = 0 : OuryokuPtn = 0 : NeirePtn = 0 : AType = 0
             Siji_DasetuPtn = 0 : Siji_KuiWAutoSW = 0 : Siji_N1N2Ptn = 0 : Siji_NakahoriPtn = 0 : Siji_SyumenPtn = 0 : Siji_KuiWInputSw = 0
             KT_RootSw = 0 : ZcaLimitSw = 0 : KT_AB = 0 : KT_TeiDanSw = 0 : TaiyoNen = 0 : DenboNen = 0

@@ -241,12 +241,12 @@ Partial Module PrnKui
                 Keta = Nothing
 
                 ' The embedment count is one heading row, then per pile row 1 plus 1 more when
-                ' KuiPtn2 is not 3, then 1 closing row. For example, RetuN 3 with every KuiPtn2 =
-                ' 3 gives 1 + 3 + 1 = 5.
+                ' KuiPtn2 is not 3 and the joint is checked (NeireX(1) > 0), then 1 closing row.
+                ' For example, RetuN 3 with every KuiPtn2 = 3 gives 1 + 3 + 1 = 5.
                 Keta = Keta + 1
                 For ri = 0 To Kui.RetuN - 1
                     Keta = Keta + 1
-                    If Kui.KuiPtn2(ri) <> 3 Then
+                    If Kui.KuiPtn2(ri) <> 3 And Kui.NeireX(1) > 0.0001 Then
                         Keta = Keta + 1
                     End If
                 Next ri
@@ -257,11 +257,12 @@ Partial Module PrnKui
                 For ri = 0 To Kui.RetuN - 1
 
                     ' h = 0 is printed as the "------" row and h = 1 as the "継手" row. The second
-                    ' exists only when KuiPtn2 is not 3 and KentoPtn is neither 3 nor 4.
+                    ' exists only when KuiPtn2 is not 3, the joint is checked (NeireX(1) > 0) and
+                    ' KentoPtn is neither 3 nor 4.
                     Henmax = 0
                     If Kui.KentoPtn = 3 Or Kui.KentoPtn = 4 Then
                         Henmax = 0
-                    ElseIf Kui.KuiPtn2(ri) <> 3 Then
+                    ElseIf Kui.KuiPtn2(ri) <> 3 And Kui.NeireX(1) > 0.0001 Then
                         Henmax = 1
                     End If
                     For h = 0 To Henmax

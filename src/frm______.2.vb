@@ -388,13 +388,14 @@ Partial Public Class frm結果表示杭式
         Grid.ColumnHeadersHeight = 12        '列ヘッダー高さ   AECグリッド
         Grid.ColumnHeadersVisible = False    '列ヘッダー表示   AECグリッド
 
-        ' Each pile row gets one row, plus a joint row unless KuiPtn2 is 3. For example, RetuN = 3
-        ' with KuiPtn2 {0, 3, 1} gives 2 + 1 + 2 = 5 rows.
+        ' Each pile row gets one row, plus a joint row unless KuiPtn2 is 3 or the joint is not
+        ' checked (NeireX(1) = 0). For example, RetuN = 3 with KuiPtn2 {0, 3, 1} and a joint
+        ' check gives 2 + 1 + 2 = 5 rows.
         RowMeisai = 0
         For K = 0 To Kui.RetuN - 1
             RowMeisai = RowMeisai + 1
 
-            If Kui.KuiPtn2(K) <> 3 Then '根入れ条件 3:(この場合杭頭部非表示)
+            If Kui.KuiPtn2(K) <> 3 And Kui.NeireX(1) > 0.0001 Then '根入れ条件 3:(この場合杭頭部非表示)
                 RowMeisai = RowMeisai + 1
             End If
 
@@ -466,11 +467,12 @@ Partial Public Class frm結果表示杭式
         For I = 0 To Kui.RetuN - 1
 
             ' Y is the last N index for this pile row. 0 writes a single row from Ne1(I, 0), and 1
-            ' adds the joint row from Ne1(I, 1). KentoPtn 3 or 4 always gives one row.
+            ' adds the joint row from Ne1(I, 1) when the joint is checked (NeireX(1) > 0). KentoPtn
+            ' 3 or 4 always gives one row.
             Y = 0 '根入れの計算
             If Kui.KentoPtn = 3 Or Kui.KentoPtn = 4 Then
                 Y = 0
-            ElseIf Kui.KuiPtn2(I) <> 3 Then
+            ElseIf Kui.KuiPtn2(I) <> 3 And Kui.NeireX(1) > 0.0001 Then
                 Y = 1 'XのA根入れ
             End If
 

@@ -154,6 +154,22 @@ Public Class FileJobTests
         Assert.All(Hensu.Kento, Sub(k) Assert.Equal(1, k.Sw))
     End Sub
 
+    ' After a design with two pile rows, 新規作成 shows and holds one row, so 開く right after
+    ' asks nothing about saving: the dialog is the first window.
+    <Fact>
+    Public Sub New_AfterTwoPileRows_HoldsOneRow_OpenAsksNothing()
+        F.Radio2列.Checked = True
+        OpenFile(DesignFile("二列"))
+        Assert.Equal(2, Hensu.Kui.RetuN)
+        F.新規作成NToolStripMenuItem.PerformClick()
+        Assert.True(F.Radio1列.Checked)
+        Using m As New Modal
+            m.Close(DialogResult.Cancel)
+            F.開くOToolStripMenuItem.PerformClick()
+            Assert.DoesNotContain("保存しますか", m.Texts.Single())
+        End Using
+    End Sub
+
     ' ---- 3. open ----
 
     ' 開く reads the chosen file into the window: title, inputs, cases, and the file goes to the

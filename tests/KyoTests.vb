@@ -123,7 +123,7 @@ Public Class KyoTests
 
             ' Clear everything so the values can only come back from the file.
             Hensu.Syokika()
-            Assert.Equal(0, Hensu.Kui.RetuN)
+            Assert.Equal(1, Hensu.Kui.RetuN)
             Assert.Equal(0, Hensu.Dositu_Input(1, 2).ns)
 
             Assert.Equal(0, CInt(WindowsApplication1.IO.Read_DFile(fileName)))

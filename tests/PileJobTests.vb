@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Text.RegularExpressions
 Imports WindowsApplication1
 
 ''' <summary>
@@ -80,13 +81,14 @@ Public Class PileJobTests
     ' Starts the main window in the folder of the data files and the stand-ins and opens the design
     ' by its recent-file item: the save question is answered No, the program's messages OK. Returns
     ' the texts of the windows answered.
-    Private Shared Function StartWithDesign(ByRef m As frmMain) As List(Of String)
+    Private Shared Function StartWithDesign(ByRef m As frmMain, Optional ByVal change As Action = Nothing) As List(Of String)
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         WindowsApplication1.My.MyProject.Forms.frmMain = Nothing
         m = WindowsApplication1.My.MyProject.Forms.frmMain
         m.Show()
         Application.DoEvents()
         EnterPileDesign()
+        If change IsNot Nothing Then change()
         Dim dir As String = Path.Combine(Path.GetTempPath(), "piletest_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         Dim file As String = Path.Combine(dir, "pile.kyo")
@@ -280,6 +282,35 @@ Public Class PileJobTests
                 Assert.True(File.Exists("ZKekka.pdt"))
                 Assert.True(File.Exists("CheckSheet.pdt"))
                 Assert.True(File.Exists("A_PilResult0.csv"))
+            Next
+        Finally
+            Finish(m, oldDir)
+        End Try
+    End Sub
+
+    ' A pile row with a joint (継手位置 5 m): with 継手位置計算 X = 0, which the tab labels "not
+    ' checked", the embedment has no joint row in ZKekka.pdt or the result window and no joint OUT
+    ' reaches the check sheet; with X > 0 the joint row is judged.
+    <Fact>
+    Public Sub Calculate_JointEmbedment_JudgedOnlyWhenItsXIsGiven()
+        Dim oldDir As String = Environment.CurrentDirectory
+        Dim m As frmMain = Nothing
+        StartWithDesign(m, Sub()
+                               Hensu.Kui.KuiPtn2(0) = Hensu.Kui.KuiPtn1(0)
+                               Hensu.Kui.Tugiteiti(0) = 5.0
+                               Hensu.Kui.TugiteTeigen(0) = 100.0
+                           End Sub)
+        Try
+            m.Radio杭式.PerformClick()
+            m.Radio変位法.PerformClick()
+            For Each x As String In {"0", "1"}
+                m.TxtNeireX_Tugite.Text = x
+                Dim rows As Integer = -1
+                Calculate(m, Sub(f) rows = CType(f, frm結果表示杭式).AeC_GRID根入れ結果.RowCount)
+                Dim joint As Boolean = Regex.IsMatch(File.ReadAllText("ZKekka.pdt"), "◇根入れ[^◇]*10  継手")
+                Assert.Equal(x <> "0", joint)
+                Assert.Equal(If(joint, 2, 1), rows)
+                If Not joint Then Assert.DoesNotContain("根入れ  OUT", File.ReadAllText("CheckSheet.pdt"))
             Next
         Finally
             Finish(m, oldDir)
