@@ -1326,6 +1326,14 @@ Module Kyo構造体
             Next
             Return 0
         End Function
+
+        ''' <summary>
+        ''' True when pile row r has a joint (KuiPtn2 other than 3) whose embedment is checked
+        ''' (継手位置計算 X, NeireX(1), above 0).
+        ''' </summary>
+        Public Function ChkTugiNeire(ByVal r As Integer) As Boolean
+            Return KuiPtn2(r) <> 3 And NeireX(1) > 0.0001
+        End Function
     End Structure
 
     '------------------------------------------------------------------------------

@@ -45,7 +45,7 @@ Partial Module PrnKui
 
             Kutugae(i) = 0
 
-            If Not (Kui.KuiPtn2(i) = 3) And Kui.NeireX(1) > 0.0001 Then
+            If Kui.ChkTugiNeire(i) Then
                 Kutugae(i) = 1
                 SwitchX = 1
             End If

@@ -246,7 +246,7 @@ Partial Module PrnKui
                 Keta = Keta + 1
                 For ri = 0 To Kui.RetuN - 1
                     Keta = Keta + 1
-                    If Kui.KuiPtn2(ri) <> 3 And Kui.NeireX(1) > 0.0001 Then
+                    If Kui.ChkTugiNeire(ri) Then
                         Keta = Keta + 1
                     End If
                 Next ri
@@ -262,7 +262,7 @@ Partial Module PrnKui
                     Henmax = 0
                     If Kui.KentoPtn = 3 Or Kui.KentoPtn = 4 Then
                         Henmax = 0
-                    ElseIf Kui.KuiPtn2(ri) <> 3 And Kui.NeireX(1) > 0.0001 Then
+                    ElseIf Kui.ChkTugiNeire(ri) Then
                         Henmax = 1
                     End If
                     For h = 0 To Henmax

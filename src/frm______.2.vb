@@ -395,7 +395,7 @@ Partial Public Class frm結果表示杭式
         For K = 0 To Kui.RetuN - 1
             RowMeisai = RowMeisai + 1
 
-            If Kui.KuiPtn2(K) <> 3 And Kui.NeireX(1) > 0.0001 Then '根入れ条件 3:(この場合杭頭部非表示)
+            If Kui.ChkTugiNeire(K) Then '根入れ条件 3:(この場合杭頭部非表示)
                 RowMeisai = RowMeisai + 1
             End If
 
@@ -472,7 +472,7 @@ Partial Public Class frm結果表示杭式
             Y = 0 '根入れの計算
             If Kui.KentoPtn = 3 Or Kui.KentoPtn = 4 Then
                 Y = 0
-            ElseIf Kui.KuiPtn2(I) <> 3 And Kui.NeireX(1) > 0.0001 Then
+            ElseIf Kui.ChkTugiNeire(I) Then
                 Y = 1 'XのA根入れ
             End If
 
