@@ -69,7 +69,7 @@ Module Blk操作
         ' With RLSw = 1, X is measured back from BBB. Y is flipped because screen Y grows
         ' downward. For example, Xmin 0, Ymax 10, Zscl 20 and a centre at (2,3) give (40,140).
         If RLSw = 1 Then
-            Sx = Fix((BBB - Blk(i_).BX + Blk(i_).GX - Xmin) * Zscl)
+            Sx = Fix((BBB - (Blk(i_).BX + Blk(i_).GX) - Xmin) * Zscl)
         Else
             Sx = Fix((Blk(i_).BX + Blk(i_).GX - Xmin) * Zscl)
         End If
