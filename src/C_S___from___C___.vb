@@ -535,6 +535,8 @@ Module C型S型計算from鋼管式C__
 					lTteisu = 1
 					SWL = 0
 					Do
+						AveLTSum = 0
+						LTSum = 0
 						Dim DKui As Kyo構造体.KuiDanmenPara
 						DKui.ini(Hensu.KuiDanmenCal(jj, RN, SWL).SouN)
 						DKui.Copy(Hensu.KuiDanmenCal(jj, RN, SWL))
@@ -827,9 +829,9 @@ Module C型S型計算from鋼管式C__
 			Wuckm.Nd2 = funMarume(Wuckm.Nd1 / Wuckm.gsec, 0.001, 0)
 		End If
 		If Wuckm.sw1 = 0 Then
-			' Under method 0 with pattern 3 the load excludes pile weight, because ru(11) already
+			' Under pattern 3 the load excludes pile weight, because ru(11) already
 			' had it subtracted above.
-			If Hensu.Jo.Kento方法 = 0 And Hensu.Kui.Siji_DasetuPtn = 3 Then
+			If Hensu.Kui.Siji_DasetuPtn = 3 Then
 				Wuckm.N_W = Wuckm.Nd2
 			Else
 				Wuckm.N_W = Wuckm.Nd2 + Wuckm.KuiWSumW
@@ -1104,8 +1106,8 @@ Module C型S型計算from鋼管式C__
 			Kij += 1
 		Next
 		Wuckm.n = Kij
-		jj_5 = Hensu.Dositu_Cal(R, Jyo).ns - 1
-		' Tip cohesion uses the deepest soil layer (ns - 1), evaluated at the pile length.
+		jj_5 = Kij - 1
+		' Tip cohesion uses the soil layer at the pile tip (the last layer used above), evaluated at the pile length.
 		c0 = Hensu.Dositu_Cal(R, Jyo).C0(jj_5)
 		calp = Hensu.Dositu_Cal(R, Jyo).Ckoubai(jj_5)
 		Wuckm.Cp = 0
