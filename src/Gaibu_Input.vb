@@ -19,8 +19,8 @@ Module Gaibu_Input
             Return
         End If
 
-        ' Any exception during reading ends the load with no message. Types read so far remain,
-        ' and Ko_Num keeps the header value without the final increment.
+        ' Any exception during reading ends the load with a message, and Ko_Num is set to 0
+        ' so that no partly read types are used.
         Try
             '読み込むファイルのエンコーディングを取得
             Dim Lang = System.Text.Encoding.GetEncoding("Shift-JIS")
@@ -78,7 +78,11 @@ Module Gaibu_Input
                 sr.Close()
             End Using
         Catch ex As Exception
-
+            Kui.Ko_Num = 0
+            msg = "鋼管杭のカタログ値ファイル" & vbCrLf & _
+                  "[" & FileName & "]" & vbCrLf & _
+                  "の読み込みに失敗しました" & vbCrLf & ex.Message
+            MsgBox(msg, MsgBoxStyle.Critical, "読み込みエラー")
         End Try
 
     End Sub
@@ -108,8 +112,8 @@ Module Gaibu_Input
             Return
         End If
 
-        ' As with pipe piles, errors end the load silently. Hk_Num then keeps its earlier value,
-        ' although Hk_Kui has already been redimensioned.
+        ' As with pipe piles, errors end the load with a message, and Hk_Num is set to 0
+        ' because Hk_Kui has already been redimensioned.
         Try
             '読み込むファイルのエンコーディングを取得
             Dim Lang = System.Text.Encoding.GetEncoding("Shift-JIS")
@@ -172,7 +176,11 @@ Module Gaibu_Input
             End Using
 
         Catch ex As Exception
-
+            Kui.Hk_Num = 0
+            msg = "H鋼のカタログ値ファイル" & vbCrLf & _
+                  "[" & FileName & "]" & vbCrLf & _
+                  "の読み込みに失敗しました" & vbCrLf & ex.Message
+            MsgBox(msg, MsgBoxStyle.Critical, "読み込みエラー")
         End Try
 
     End Sub
