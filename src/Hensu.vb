@@ -9,8 +9,8 @@ Module Hensu
 (ByVal hProcess As Long, lpExitCode As Long) As Long
 
     Public Declare Function OpenProcess Lib "kernel32" _
-        (ByVal dwDesiredAccess As Long, ByVal bInheritHandle As Long, _
-         ByVal dwProcessId As Long) As Long
+        (ByVal dwDesiredAccess As Integer, ByVal bInheritHandle As Integer, _
+         ByVal dwProcessId As Integer) As Long
 
 
     Public Declare Function GetDesktopWindow Lib "user32" () As Integer
@@ -397,8 +397,8 @@ Module Hensu
 
         BlkNum = 0
 
-        ' Only Blk(0) to Blk(9) are reset here.
-        For i = 0 To 9
+        ' Blk(0) to Blk(10) are reset here.
+        For i = 0 To Blk.GetLength(0) - 1
             Blk(i).ini()
         Next
 
