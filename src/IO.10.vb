@@ -65,6 +65,7 @@ Partial Module IO
         FNo = FreeFile()
         FileOpen(FNo, DataFileName, OpenMode.Input)
 
+        Try
         Do While (Not EOF(FNo))
             '１行読込み
             LineStr = LineInput(FNo)
@@ -121,6 +122,10 @@ Partial Module IO
             End Select
 
         Loop
+        Catch
+            FileClose(FNo)
+            Throw
+        End Try
 
         'クローズ
         FileClose(FNo)

@@ -37,6 +37,7 @@ Partial Module IO
 
         '計算時エラー
         '計算結果
+        Try
         Do Until EOF(File1)
             str = LineInput(File1)
             ' Any line that is not an exact section marker is skipped. Inside a section, each read
@@ -680,6 +681,10 @@ Partial Module IO
                     Next
             End Select
         Loop
+        Catch
+            FileClose(File1)
+            Throw
+        End Try
         FileClose(File1)
         ' Collected divergence errors are shown only after the file is closed. The function then
         ' returns -1 even though all values have already been stored.
