@@ -305,7 +305,7 @@ Partial Module IO
                     PrintLine(FN, PEtc集中(kk, jj).Name(ii))
                     Write(FN, PEtc集中(kk, jj).P(ii))
                     Write(FN, PEtc集中(kk, jj).X(ii))
-                    If kk = 9 And jj = 4 And ii = 2 Then
+                    If kk = 9 And jj = 4 And ii = 1 Then
                         WriteLine(FN, PEtc集中(kk, jj).Y(ii))
                     Else
                         Write(FN, PEtc集中(kk, jj).Y(ii))
