@@ -47,6 +47,7 @@ Partial Module IO
         ' Reading past the end of the file, or a value of the wrong type, raises an exception
         ' that leaves this function.
         FileOpen(FileNo, DataFileName, OpenMode.Input)
+        Try
 
         ' DataVer decides which fields follow. KFVer is checked only when WFlg is not 0.
         Input(FileNo, DataVer)
@@ -1240,6 +1241,10 @@ IOLOOPEnd_b:
         End If
         FileClose(FileNo)
         Return 0
+        Catch
+            FileClose(FileNo)
+            Throw
+        End Try
 
     End Function
 End Module
