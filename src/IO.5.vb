@@ -167,6 +167,7 @@ Partial Module IO
 
         nfile = FreeFile()
         FileOpen(nfile, DataFileName, OpenMode.Input)
+        Try
 
         Header = ""
 
@@ -199,6 +200,11 @@ Partial Module IO
             Next j
         Next i
 
+        Catch
+            FileClose(nfile)
+            Throw
+        End Try
+
         FileClose(nfile)
         Return 0
     End Function
@@ -225,6 +231,7 @@ Partial Module IO
 
         nfile = FreeFile()
         FileOpen(nfile, DataFileName, OpenMode.Input)
+        Try
 
         Header = ""
 
@@ -249,6 +256,11 @@ Partial Module IO
                 Input(nfile, WrkBbn(i, j))
             Next j
         Next i
+
+        Catch
+            FileClose(nfile)
+            Throw
+        End Try
 
         FileClose(nfile)
         Return 0
