@@ -125,7 +125,6 @@ Partial Module IO
             Print(iMyXX, Format(BubunKui(3, iMenCe), "0.00") & den)
             Print(iMyXX, Format(BubunKui(3, iMenCe), "0.00") & den)
             Print(iMyXX, Format(BubunKui(3, iMenCe), "0.00") & den)
-            Print(iMyXX, Format(BubunKui(3, iMenCe), "0.00") & den)
             PrintLine(iMyXX, "地盤反力係数の部分係数")
             Print(iMyXX, Format(BubunKui(7, iMenCe), "0.00") & den)
             Print(iMyXX, Format(BubunKui(8, iMenCe), "0.00") & den)
