@@ -554,6 +554,9 @@ Partial Module IO
 
             Catch ex As InvalidCastException
                 MS = MS & MLine & vbCrLf
+            Catch
+                FileClose(WFile)
+                Throw
             End Try
 
 
