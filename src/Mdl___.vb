@@ -741,8 +741,8 @@ Module Mdl解析図
             y1 = DlY - Int((q1 - y_min) * z_scl)
 
             If Math.Abs(Dmx) < 0.0001 Then
-                x1 = pt
-                y1 = kk
+                pt = x1
+                kk = y1
             Else
                 ' The diagram point is moved off the pile axis by d_min × value / Dmx along (COSz,
                 ' SINz), which is perpendicular to the pile on the page. Example: d_min 1300, Dmx
