@@ -268,7 +268,7 @@ MO_NEXT:
         Next
 
         '座標の再設定
-        If z_min < x_min Then x_min = z_min
+        If z_min < y_min Then y_min = z_min
         '背面荷重
         If z_max > y_max Then y_max = z_max
 
