@@ -556,7 +556,7 @@ Module 層分割from鋼管式C__
 
                 Call set_Z_i_c(KuiDanmenFBf(RNum, WJou).d(k_idx), KuiDanmenFBf(RNum, WJou).a(k_idx), KuiDanmenFBf(RNum, WJou).I_(k_idx), KuiDanmenFBf(RNum, WJou).Zz(k_idx), KuiDanmenFBf(RNum, WJou).ii(k_idx), KuiDanmenFBf(RNum, WJou).CC(k_idx))
             Else 'ICH　Ｈ鋼
-                If KuiPitch < 10 ^ -8 And Kui.H_CatalogIndex(RNum) > 0 Then
+                If Kui.H_CatalogIndex(RNum) > 0 Then
                     ap_min = htsk_rout(RNum, k_idx, KuiDanmenFBf(RNum, WJou), ap_min, ts, 0.0, sj_t, sj_b)
                     Dim hn_idx As Integer
                     Dim htn_idx As Integer
@@ -662,7 +662,6 @@ Module 層分割from鋼管式C__
 
 
         set_H_I(WKuiDanmen.h(k), WKuiDanmen.b(k), WKuiDanmen.t1(k), WKuiDanmen.t2(k), Kui.H_Houkou(i), WKuiDanmen.a(k), WKuiDanmen.I_(k))
-        ap = WKuiDanmen.a(k)
 
         If ap > WKuiDanmen.a(k) Then
             ap = WKuiDanmen.a(k)
