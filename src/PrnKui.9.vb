@@ -272,7 +272,7 @@ Partial Module PrnKui
 
                         SiWW = -9999999999.0#
                         For Nk = 0 To 1
-                            If SiWW > KuiDanmenCal(zz, ri, Nk).Xbetak(h) Then
+                            If SiWW < KuiDanmenCal(zz, ri, Nk).Xbetak(h) Then
                                 SiWW = KuiDanmenCal(zz, ri, Nk).Xbetak(h)
                                 Hmx2 = Nk
                             End If
@@ -334,8 +334,8 @@ Partial Module PrnKui
                         End If
                     Next r
                 Next ri
-                ' NeAll starts at 2 and stays 2 only when every entry checked is 2. Within a row,
-                ' an entry of 1 sets it to 1 and an entry of 0 then sets it to 0.
+                ' NeAll starts at 2 and stays 2 only when every entry checked is 2. An entry of 1
+                ' sets it to 1 while it is still 2, and an entry of 0 in any row sets it to 0.
                 mo = 2
                 For rx = 0 To Kui.RetuN - 1
 
@@ -343,7 +343,7 @@ Partial Module PrnKui
                     If Kui.KuiPtn2(rx) <> 3 Then Ibmax = 1
                     If Kui.KentoPtn = 3 Or Kui.KentoPtn = 4 Then Ibmax = 0
                     For h = 0 To Ibmax
-                        If Kui結果一覧(zz).Ne1(rx, h).Hnt = 1 Then
+                        If Kui結果一覧(zz).Ne1(rx, h).Hnt = 1 AndAlso mo = 2 Then
                             mo = 1 : Exit For
                         End If
                     Next h
