@@ -221,13 +221,16 @@ Continue_I4:
                                     Dim exitCode As Integer
                                     exitCode = .ExitCode
 
-                                    If exitCode = 1 Then
-                                        MsgBox("ExitCode = 1 [Pil_Create.exe異常終了]")
+                                    If exitCode <> 0 Then
+                                        MsgBox("ExitCode = " & exitCode & " [Pil_Create.exe異常終了]")
                                     End If
 
                                     'リソース開放
                                     .Close()
                                     .Dispose()
+                                    If exitCode <> 0 Then
+                                        Return -1
+                                    End If
                                     Exit Do
 
                                 End If
@@ -609,8 +612,8 @@ Continue_I4_2:
                             A = KT_cal.A(k1)
                             B = KT_cal.B(k1)
 
-                            ' Bearing stress is only computed for push. For pull, HntA1a and Zcv
-                            ' are left as they were.
+                            ' Bearing stress is only computed for push. For pull, HntA1a is set
+                            ' to 2 and Zcv is left as it was.
                             If CF1 = 0 Then        ' 押抜
                                 If Kui.KouzaiPtn = 0 Then           ' 部材毎の時
                                     S = pi * D ^ 2 / 4
@@ -626,6 +629,8 @@ Continue_I4_2:
                                 End If
 
                                 KT_cal.Zcv(I, k1) = Zcv
+                            Else
+                                KT_cal.HntA1a(I, k1) = 2
                             End If
 
                             If CF1 = 0 Then        ' 押抜
@@ -823,8 +828,8 @@ Continue_I4_2:
                         Else                    ' 1:押抜
                             Hmya = KT_cal.hdUm(k1)
                         End If
-                        ' When the chosen height is zero, this shear check is skipped and HntA4b
-                        ' and Th are not written.
+                        ' When the chosen height is zero, this shear check is skipped, HntA4b
+                        ' is set to 2 and Th is not written.
                         If Hmya > 0.0001 Then
                             ' For H = 100 kN, h = 300 mm, l = 1,000 mm and D = 800 mm, the
                             ' denominator is 300 × (2,000 + 800 + 600) = 1,020,000 mm², giving
@@ -838,6 +843,8 @@ Continue_I4_2:
                                 KT_cal.HntA4b(I, k1) = 0
                             End If
                             KT_cal.Th(I, k1) = Thp
+                        Else
+                            KT_cal.HntA4b(I, k1) = 2
                         End If
 
                         '----------------------
@@ -1188,7 +1195,7 @@ Continue_I9:
 
         End If
 
-        ' The only other exit is the -1 from a failed result read.
+        ' The other exits are the -1 from a failed tool run or result read.
         Return 0
 
     End Function

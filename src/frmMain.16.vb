@@ -178,8 +178,8 @@ Partial Public Class frmMain
                         For St = 0 To 9
                             If Kento(St).Sw <> 0 Then
                                 ' Pil_Create.exe runs once per enabled case, one at a time. Each
-                                ' result file must exist before the read loop below. An exit code
-                                ' of 1 only shows a message, and the run goes on.
+                                ' result file must exist before the read loop below. A nonzero exit
+                                ' code shows a message and ends the run.
                                 PilProc = System.Diagnostics.Process.Start(Kyo_PATH & "\Pil_Create.exe", MSVresult(St) & " " & PilResult(St))
 
                                 ' This polls HasExited with a short sleep instead of blocking
@@ -188,11 +188,14 @@ Partial Public Class frmMain
                                 Do While True
                                     If PilProc.HasExited = True Then
                                         PilExitCode = PilProc.ExitCode
-                                        If PilExitCode = 1 Then
-                                            MsgBox("ExitCode = 1 [Pil_Create.exe異常終了]")
+                                        If PilExitCode <> 0 Then
+                                            MsgBox("ExitCode = " & PilExitCode & " [Pil_Create.exe異常終了]")
                                         End If
                                         PilProc.Close()
                                         PilProc.Dispose()
+                                        If PilExitCode <> 0 Then
+                                            Exit Sub
+                                        End If
                                         Exit Do
                                     Else
                                         'SleepしないとCPUの100％使用が継続
@@ -251,7 +254,9 @@ Partial Public Class frmMain
 #End Region
 
 #Region "杭頭部結合計算　"
-                        Call Prn杭頭部の結合計算.Cal杭頭部()
+                        If Prn杭頭部の結合計算.Cal杭頭部() <> 0 Then
+                            Exit Sub
+                        End If
                         If Kui.KT_RootSw = 1 Then
                             Prn杭頭部の結合計算.Prn杭頭部()
                         End If
