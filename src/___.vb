@@ -94,6 +94,11 @@ Public Class frmBlock任意形状
         End If
 
 
+        Dim svName = Blk(WrkBno).Name, svType = Blk(WrkBno).Type, svBno = Blk(WrkBno).Bno, svNP = Blk(WrkBno).NP, svFlg = DataFlg
+        Dim svTJ0 = Blk(WrkBno).TJ(0), svTJ1 = Blk(WrkBno).TJ(1), svTJ2 = Blk(WrkBno).TJ(2), svGX = Blk(WrkBno).GX, svGY = Blk(WrkBno).GY
+        Dim svEJ = Blk(WrkBno).Encho重量, svEM = Blk(WrkBno).EnchoM換算
+        Dim svP As Array = CType(Blk(WrkBno).P.Clone(), Array)
+
         If TextBox1.Text <> Blk(WrkBno).Name Then
             Blk(WrkBno).Name = TextBox1.Text
             DataFlg = 1
@@ -163,11 +168,16 @@ Public Class frmBlock任意形状
             Array.Reverse(Blk(WrkBno).P, 1, Blk(WrkBno).NP - 1)
         End If
 
-        ' Duplicates are removed after the turn is fixed. Leaving here keeps the dialog open with
-        ' the values written above already in Blk and DataFlg possibly set.
+        ' Duplicates are removed after the turn is fixed. Leaving here keeps the dialog open and
+        ' puts back the values Blk and DataFlg held before OK was pressed.
         If SakujyoDaburiPF(Blk(WrkBno).P, Blk(WrkBno).NP, NewPnt2, NewSu) = 1 Then
             If NewSu < 3 Then
                 MsgBox("ブロックには重複していない構成点が３点以上必要です。", 48, "エラー")
+                Blk(WrkBno).Name = svName : Blk(WrkBno).Type = svType : Blk(WrkBno).Bno = svBno : Blk(WrkBno).NP = svNP
+                Blk(WrkBno).TJ(0) = svTJ0 : Blk(WrkBno).TJ(1) = svTJ1 : Blk(WrkBno).TJ(2) = svTJ2
+                Blk(WrkBno).GX = svGX : Blk(WrkBno).GY = svGY : Blk(WrkBno).Encho重量 = svEJ : Blk(WrkBno).EnchoM換算 = svEM
+                Array.Copy(svP, Blk(WrkBno).P, svP.Length)
+                DataFlg = svFlg
                 Exit Sub
             End If
             Blk(WrkBno).NP = NewSu
