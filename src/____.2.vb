@@ -8,6 +8,9 @@ Public Class frm部分係数他外力
     Dim BubunEtcBack(9, 14, 2, 3) As Double
     Dim DataFlgBack As Integer
     Dim OldRadio他外力No As Integer = frmMain.OldRadio他外力集中分布No
+    ' The two label fonts are made once in Load and shared by every case switch.
+    Dim NormalFont As Font
+    Dim BoldFont As Font
 
     Private Sub frm部分係数他外力_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -60,8 +63,6 @@ Public Class frm部分係数他外力
         Set_Grid_他外力部分係数1to5(AeC_部分係数他外力, OldRadio他外力No)
 
         '条件ラベルの選択（書体の変更）
-        Dim NormalFont As Font
-        Dim BoldFont As Font
         NormalFont = New Font(LblKntName.Font, LblKntName.Font.Style)
         BoldFont = New Font(LblKntName.Font, LblKntName.Font.Style Or FontStyle.Bold)
 
@@ -121,8 +122,8 @@ Public Class frm部分係数他外力
             If r <= 9 Then '集中 
                 For c As Integer = 0 To Grid.Columns.Count - 1
                     ' For c = 0, (c - 1) Mod 4 is -1 in VB, so the name column is skipped. Only
-                    ' StN 3 cells of even rows 0 to 8 become read-only.
-                    If (c - 1) Mod 4 = 3 Then '偏位の列は読み取り専用
+                    ' StN 2 cells of even rows 0 to 8 become read-only.
+                    If (c - 1) Mod 4 = 2 Then '偏位の列は読み取り専用
                         Grid.Rows(r).Cells(c).ReadOnly = True
                     End If
                 Next
@@ -250,11 +251,6 @@ Public Class frm部分係数他外力
             Label301.Text = "検討No" & (OldRadio他外力No + 1)
 
             '条件ラベルの選択（書体の変更）
-            Dim NormalFont As Font
-            Dim BoldFont As Font
-            NormalFont = New Font(LblKntName.Font, LblKntName.Font.Style)
-            BoldFont = New Font(LblKntName.Font, LblKntName.Font.Style Or FontStyle.Bold)
-
             If Kento(sender.tag).Jou = Joutai.Eichi Then
                 LblJyo0.Font = BoldFont
                 LblJyo1.Font = NormalFont
