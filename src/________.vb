@@ -507,6 +507,9 @@ Partial Public Class frm結果表示重力式
                 ' section names, not the bad values. Reading then goes on line by line. The
                 ' remaining values of that section match no marker and are skipped.
                 wMsg = wMsg & Buf & vbCrLf
+            Catch Ex As Exception
+                FileClose(fNo)
+                Throw
             End Try
         Loop
         ' Every section with a non-numeric value is collected and shown in one message after the
