@@ -485,7 +485,7 @@ Partial Public Class frmMain
                         If (Kento(i).Name = Grid.Rows(i).Cells(j).EditedFormattedValue) Or (CKSw = 0) Then
                             Kento(i).Name = Grid.Rows(i).Cells(j).EditedFormattedValue
                         Else
-                            DataFlg = 1
+                            Get_Grid_検討ケース = 1
                         End If
 
                     ElseIf j = 2 Then
