@@ -411,8 +411,8 @@ NextYmin:
         x_max = x_max_
         y_max = y_max_
 
-        ' KUP(0) and KUP(1) take X from block vertices within 0.0001 of the crest BlkYmax,
-        ' compared by absolute value, with Y set to BlkYmax.
+        ' KUP(0) and KUP(1) take the leftmost and rightmost X from block vertices within 0.0001
+        ' of the crest BlkYmax, with Y set to BlkYmax.
         For k = 0 To 1
             If k = 0 Then TmpX = 999.9 Else TmpX = -999.9
             For i = 0 To 4
@@ -420,11 +420,11 @@ NextYmin:
                     For j = 0 To Hensu.Blk(i).NP - 1
                         If Math.Abs(BlkYmax - (Hensu.Blk(i).P(j).Y + Hensu.Blk(i).GY)) <= 0.0001 Then
                             If k = 0 Then
-                                If Math.Abs(Hensu.Blk(i).P(j).X + Hensu.Blk(i).GX) < TmpX Then
+                                If Hensu.Blk(i).P(j).X + Hensu.Blk(i).GX < TmpX Then
                                     TmpX = Hensu.Blk(i).P(j).X + Hensu.Blk(i).GX
                                 End If
                             Else
-                                If Math.Abs(Hensu.Blk(i).P(j).X + Hensu.Blk(i).GX) > TmpX Then
+                                If Hensu.Blk(i).P(j).X + Hensu.Blk(i).GX > TmpX Then
                                     TmpX = Hensu.Blk(i).P(j).X + Hensu.Blk(i).GX
                                 End If
                             End If
@@ -512,12 +512,12 @@ NextYmin:
         ' edges overlap; the number labels follow the same order.
         For i = 0 To 4
             If Hensu.Blk(i).Selected = 0 And Hensu.Blk(i).UseFlg = 1 Then
-                Draw_Blk1(i, graph, Xmin, Xmax, Ymin, Ymax, Zscl, True)
+                Draw_Blk1(i, graph, Xmin, Xmax, Ymin, Ymax, Zscl, PntDisp)
             End If
         Next i
         For i = 0 To 4
             If Hensu.Blk(i).Selected = 1 And Hensu.Blk(i).UseFlg = 1 Then
-                Draw_Blk1(i, graph, Xmin, Xmax, Ymin, Ymax, Zscl, True)
+                Draw_Blk1(i, graph, Xmin, Xmax, Ymin, Ymax, Zscl, PntDisp)
             End If
         Next i
 
@@ -611,6 +611,7 @@ NextYmin:
             Else
                 graph.FillPath(Brushes.SteelBlue, gp)
             End If
+            gp.Dispose()
         Next
 
         For i = 0 To Hensu.KuiDisp(r).JE
@@ -691,6 +692,7 @@ NextYmin:
 
             f.Dispose()
             b.Dispose()
+            sf.Dispose()
         Next i
     End Sub
 
