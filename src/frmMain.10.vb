@@ -73,6 +73,7 @@ Partial Public Class frmMain
 
         ' The chart image follows RadioButton27's checked state, not which button raised the
         ' click. Image.FromFile throws if the file is missing.
+        Dim oldImg As Image = Pic重力式支持力.BackgroundImage
         If RadioButton27.Checked = True Then
             Dim gh As Image
 
@@ -90,6 +91,7 @@ Partial Public Class frmMain
             Pic重力式支持力.BackgroundImageLayout = ImageLayout.Stretch
 
         End If
+        If oldImg IsNot Nothing Then oldImg.Dispose()
 
     End Sub
 

@@ -176,6 +176,7 @@ Partial Public Class frmMain
         ' CheckedChanged also fires for the button being cleared. Only the newly checked one acts,
         ' so each switch loads one image.
         If rdo.Checked = False Then Exit Sub
+        Dim oldImg As Image = Pic杭寸法.BackgroundImage
 
         If rdo.Name = Radio1列.Name Then
             ' Image.FromFile raises an error if the picture is missing under Kyo_PATH\Material.
@@ -191,6 +192,7 @@ Partial Public Class frmMain
             Pic杭寸法.BackgroundImage = img
             Pic杭寸法.BackgroundImageLayout = ImageLayout.Center
         End If
+        If oldImg IsNot Nothing Then oldImg.Dispose()
 
     End Sub
 
