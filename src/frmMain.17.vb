@@ -445,11 +445,11 @@ Partial Public Class frmMain
             End If
         Next
 
-        ' With a computed uplift method, uplift needs wave pressure in the same seaward case. All
-        ' ten cases are scanned here, without testing Sw.
+        ' With a computed uplift method, uplift needs wave pressure in the same seaward case. Only
+        ' selected cases are checked.
         If Yo.Siki <> 1 Then
             For kk = 0 To 9
-                If Kento(kk).Hou = 0 And Kento(kk).P(7) = 0 And Kento(kk).P(8) = 1 Then
+                If Kento(kk).Sw <> 0 And Kento(kk).Hou = 0 And Kento(kk).P(7) = 0 And Kento(kk).P(8) = 1 Then
                     MSG += "【揚圧力】－【算定方式】が入力値以外で" & vbCrLf
                     MSG += "波圧[-]、揚圧力[○]にはできません：【検討ケース" & kk + 1 & "】" & vbCrLf
                 End If
@@ -773,9 +773,9 @@ Partial Public Class frmMain
                 For k = 0 To 2
                     Dim PVal As Integer
                     PVal = Get_Jou(k)
-                    ' Only a Get_Jou value of 0 is skipped here, while the Kh, E0 and C0 checks
-                    ' skip negative values. Layer tops must fall by more than 0.0001.
-                    If PVal = 0 Then Continue For
+                    ' Negative Get_Jou values are skipped here, as in the Kh, E0 and C0 checks.
+                    ' Layer tops must fall by more than 0.0001.
+                    If PVal < 0 Then Continue For
                     For m = 0 To Dositu_Input(j, k).ns - 2
                         If Not (Dositu_Input(j, k).hh(m) + 0.0001 > Dositu_Input(j, k).hh(m + 1)) Then
                             ErrI = 1
@@ -815,7 +815,7 @@ Partial Public Class frmMain
                 For k = 0 To 2
                     Dim PVal As Integer
                     PVal = Get_Jou(k)
-                    If PVal = 0 Then Continue For
+                    If PVal < 0 Then Continue For
                     For m = 0 To Dositu_Input(j, k).ns - 1
                         ' Ksw values 2, 3 and 4 all need an N value. Ksw 1 needs Kh, and Ksw 5
                         ' needs E0.
