@@ -215,6 +215,8 @@ Partial Public Class frmMain
             Exit Sub
         End If
 
+        If Pic基礎形状.BackgroundImage IsNot Nothing Then Pic基礎形状.BackgroundImage.Dispose()
+
         If WRadio.Name = Radio重力式.Name Then
             ' The diagram is loaded from the Material folder under Hensu.Kyo_PATH. Image.FromFile
             ' throws if the file is missing.
@@ -287,6 +289,7 @@ Partial Public Class frmMain
         End If
 
         If WRadio.Name = Radio重複波.Name Then
+            If Pic波圧形状.BackgroundImage IsNot Nothing Then Pic波圧形状.BackgroundImage.Dispose()
             Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng波圧砕波.png")
             Pic波圧形状.BackgroundImage = a
             Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
@@ -310,6 +313,7 @@ Partial Public Class frmMain
             Panel波長.Visible = True
 
         ElseIf WRadio.Name = Radio砕波.Name Then
+            If Pic波圧形状.BackgroundImage IsNot Nothing Then Pic波圧形状.BackgroundImage.Dispose()
             Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng波圧砕波.png")
             Pic波圧形状.BackgroundImage = a
             Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
@@ -329,6 +333,7 @@ Partial Public Class frmMain
             Panel入射角.Visible = True
             Panel波長.Visible = False
         ElseIf WRadio.Name = Radio合田式.Name Then
+            If Pic波圧形状.BackgroundImage IsNot Nothing Then Pic波圧形状.BackgroundImage.Dispose()
             Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng波圧合田式.png")
             Pic波圧形状.BackgroundImage = a
             Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
@@ -347,6 +352,7 @@ Partial Public Class frmMain
             Panel波長.Visible = True
 
         ElseIf WRadio.Name = Radio津波式A.Name Then
+            If Pic波圧形状.BackgroundImage IsNot Nothing Then Pic波圧形状.BackgroundImage.Dispose()
             Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng津波式AB.png")
             Pic波圧形状.BackgroundImage = a
             Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
@@ -363,6 +369,7 @@ Partial Public Class frmMain
             LblP1.Text = "P1=2.2ρ0gai"
 
         ElseIf WRadio.Name = Radio津波式B.Name Then
+            If Pic波圧形状.BackgroundImage IsNot Nothing Then Pic波圧形状.BackgroundImage.Dispose()
             Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng津波式AB.png")
             Pic波圧形状.BackgroundImage = a
             Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
@@ -378,6 +385,7 @@ Partial Public Class frmMain
         ElseIf WRadio.Name = Radio津波式C.Name Then
             If WRadio.Checked = True Then
                 ' C and D share one diagram. Each shows only its own group.
+                If Pic波圧形状.BackgroundImage IsNot Nothing Then Pic波圧形状.BackgroundImage.Dispose()
                 Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng津波式CD.png")
                 Pic波圧形状.BackgroundImage = a
                 Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
@@ -389,6 +397,7 @@ Partial Public Class frmMain
             End If
         ElseIf WRadio.Name = Radio津波式D.Name Then
             If WRadio.Checked = True Then
+                If Pic波圧形状.BackgroundImage IsNot Nothing Then Pic波圧形状.BackgroundImage.Dispose()
                 Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng津波式CD.png")
                 Pic波圧形状.BackgroundImage = a
                 Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
