@@ -361,35 +361,35 @@ Partial Public Class frmMain
             If Kui.KentoPtn = 0 Or CKSw = 0 Then
                 Kui.KentoPtn = 0
             Else
-                ChangeSw = 0
+                ChangeSw = 1
             End If
 
         ElseIf Radioフレーム計算.Checked Then
             If Kui.KentoPtn = 1 Or CKSw = 0 Then
                 Kui.KentoPtn = 1
             Else
-                ChangeSw = 0
+                ChangeSw = 1
             End If
 
         ElseIf Radioチャンの方法.Checked Then
             If Kui.KentoPtn = 2 Or CKSw = 0 Then
                 Kui.KentoPtn = 2
             Else
-                ChangeSw = 0
+                ChangeSw = 1
             End If
 
         ElseIf RadioC型地盤.Checked Then
             If Kui.KentoPtn = 3 Or CKSw = 0 Then
                 Kui.KentoPtn = 3
             Else
-                ChangeSw = 0
+                ChangeSw = 1
             End If
 
         ElseIf RadioS型地盤.Checked Then
             If Kui.KentoPtn = 4 Or CKSw = 0 Then
                 Kui.KentoPtn = 4
             Else
-                ChangeSw = 0
+                ChangeSw = 1
             End If
         End If
 
@@ -673,7 +673,7 @@ Partial Public Class frmMain
             ' The box holds millimetres and the stored value is metres, so the text is multiplied
             ' by 0.001 before both the comparison and the store; for example, 508 becomes 0.508.
             ' The funMarume step 0.0001 m is 0.1 mm.
-            If Abs(Val(DammyTxt5(i).Text) * 0.001 - Kui.K_GaikeiInput(i)) < 1.0 Or CKSw = 0 Then
+            If Abs(Val(DammyTxt5(i).Text) * 0.001 - Kui.K_GaikeiInput(i)) < 0.0001 Or CKSw = 0 Then
                 Kui.K_GaikeiInput(i) = funMarume(Val(DammyTxt5(i).Text) * 0.001, 0.0001, 0)
             Else
                 ChangeSw = 1
@@ -685,7 +685,7 @@ Partial Public Class frmMain
         DammyTxt5(2) = Txt杭厚直接本3
 
         For i = 0 To 2                                              '直接入力-杭厚さ1
-            If Abs(Val(DammyTxt5(i).Text) * 0.001 - Kui.K_Atusa1Input(i)) < 1.0 Or CKSw = 0 Then
+            If Abs(Val(DammyTxt5(i).Text) * 0.001 - Kui.K_Atusa1Input(i)) < 0.0001 Or CKSw = 0 Then
                 Kui.K_Atusa1Input(i) = funMarume(Val(DammyTxt5(i).Text) * 0.001, 0.0001, 0)
             Else
                 ChangeSw = 1
@@ -697,7 +697,7 @@ Partial Public Class frmMain
         DammyTxt5(2) = Txt杭厚直接継3
 
         For i = 0 To 2                                              '直接入力-杭厚さ2
-            If Abs(Val(DammyTxt5(i).Text) * 0.001 - Kui.K_Atusa2Input(i)) < 1.0 Or CKSw = 0 Then
+            If Abs(Val(DammyTxt5(i).Text) * 0.001 - Kui.K_Atusa2Input(i)) < 0.0001 Or CKSw = 0 Then
                 Kui.K_Atusa2Input(i) = funMarume(Val(DammyTxt5(i).Text) * 0.001, 0.0001, 0)
             Else
                 ChangeSw = 1
@@ -735,7 +735,7 @@ Partial Public Class frmMain
         DammyTxt5(2) = TxtH鋼高さ3
         For i = 0 To 2                                              'H鋼高さ
             ' Same millimetre-to-metre scaling as the direct-input boxes above.
-            If Abs(Val(DammyTxt5(i).Text) * 0.001 - Kui.H_Takasa(i)) < 1.0 Or CKSw = 0 Then
+            If Abs(Val(DammyTxt5(i).Text) * 0.001 - Kui.H_Takasa(i)) < 0.0001 Or CKSw = 0 Then
                 Kui.H_Takasa(i) = funMarume(Val(DammyTxt5(i).Text) * 0.001, 0.0001, 0)
             Else
                 ChangeSw = 1
@@ -747,7 +747,7 @@ Partial Public Class frmMain
         DammyTxt5(1) = TxtH鋼幅2
         DammyTxt5(2) = TxtH鋼幅3
         For i = 0 To 2
-            If Abs(Val(DammyTxt5(i).Text) * 0.001 - Kui.H_Haba(i)) < 1.0 Or CKSw = 0 Then
+            If Abs(Val(DammyTxt5(i).Text) * 0.001 - Kui.H_Haba(i)) < 0.0001 Or CKSw = 0 Then
                 Kui.H_Haba(i) = funMarume(Val(DammyTxt5(i).Text) * 0.001, 0.0001, 0)
             Else
                 ChangeSw = 1
@@ -758,7 +758,7 @@ Partial Public Class frmMain
         DammyTxt5(1) = TxtH鋼ウェブ2
         DammyTxt5(2) = TxtH鋼ウェブ3
         For i = 0 To 2
-            If Abs(Val(DammyTxt5(i).Text) * 0.001 - Kui.H_Web(i)) < 1.0 Or CKSw = 0 Then
+            If Abs(Val(DammyTxt5(i).Text) * 0.001 - Kui.H_Web(i)) < 0.0001 Or CKSw = 0 Then
                 Kui.H_Web(i) = funMarume(Val(DammyTxt5(i).Text) * 0.001, 0.0001, 0)
             Else
                 ChangeSw = 1
@@ -769,7 +769,7 @@ Partial Public Class frmMain
         DammyTxt5(1) = TxtH鋼フランジ2
         DammyTxt5(2) = TxtH鋼フランジ3
         For i = 0 To 2
-            If Abs(Val(DammyTxt5(i).Text) * 0.001 - Kui.H_Flange(i)) < 1.0 Or CKSw = 0 Then
+            If Abs(Val(DammyTxt5(i).Text) * 0.001 - Kui.H_Flange(i)) < 0.0001 Or CKSw = 0 Then
                 Kui.H_Flange(i) = funMarume(Val(DammyTxt5(i).Text) * 0.001, 0.0001, 0)
             Else
                 ChangeSw = 1
@@ -875,13 +875,13 @@ Partial Public Class frmMain
             If Kui.KsPtn = 0 Or CKSw = 0 Then
                 Kui.KsPtn = 0
             Else
-                ChangeSw = 0
+                ChangeSw = 1
             End If
 
         ElseIf Kui.KsPtn = 1 Or CKSw = 0 Then
             Kui.KsPtn = 1
         Else
-            ChangeSw = 0
+            ChangeSw = 1
         End If
 
         DammyTxt5(0) = txtKsInput0
@@ -1385,6 +1385,8 @@ Partial Public Class frmMain
 
         If Abs(Val(TxtYoTeigenN.Text) - Yo.TeigenN) < 0.001 Or CKSw = 0 Then       'N 低減係数           0.01　に設定
             Yo.TeigenN = funMarume(Val(TxtYoTeigenN.Text), 0.01, 0)
+        Else
+            ChangeSw = 1
         End If
 
         If Abs(Val(Txtλ3.Text) - Yo.λ3) < 0.001 Or CKSw = 0 Then                    '담체의 한길에 관한 정수
