@@ -140,6 +140,10 @@ Public Class frm方法B詳細
         txt(2) = Txt本数3
         Dim i As Integer
         For i = 0 To 2
+            If Cmb(i).SelectedIndex < 0 Then
+                Lbl(i).Text = ""
+                Continue For
+            End If
             Dim Kei As Double = Tek.Dan(Cmb(i).SelectedIndex)
             Dim Hon As Integer = Val(txt(i).Text)
             ' The area shown is Tek.Dan × count × 100, so Dan 5.067 with 10 bars shows "5067".
