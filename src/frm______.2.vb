@@ -400,9 +400,9 @@ Partial Public Class frm結果表示杭式
             End If
 
         Next K
-        ' KentoPtn 3 or 4 replaces the count above with a single row.
+        ' KentoPtn 3 or 4 replaces the count above with a single row per pile row.
         If Kui.KentoPtn = 3 Or Kui.KentoPtn = 4 Then
-            RowMeisai = 1
+            RowMeisai = Kui.RetuN
         End If
 
         Grid.RowCount = RowMeisai                     '列数設定
