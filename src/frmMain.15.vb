@@ -591,10 +591,8 @@ Partial Public Class frmMain
         ywa /= dbb
         x_max = kx + xwa
         y_max = ky + ywa
-        ' Here x_mid and y_mid receive half the new span, whereas Set_Dan_scl stores the zoom
-        ' centre in them, so their meaning depends on which routine ran last.
-        x_mid = (x_max - x_min) / 2
-        y_mid = (y_max - y_min) / 2
+        x_mid = (x_max + x_min) / 2
+        y_mid = (y_max + y_min) / 2
 
     End Sub
     ''' <summary>

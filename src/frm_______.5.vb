@@ -771,8 +771,8 @@ Partial Public Class frm結果表示重力式
         y_min = ky - (ky - y_min) / wscl
         x_max = kx + (x_max - kx) / wscl
         y_max = ky + (y_max - ky) / wscl
-        x_mid = (x_max - x_min) / 2.0
-        y_mid = (y_max - y_min) / 2.0
+        x_mid = (x_max + x_min) / 2.0
+        y_mid = (y_max + y_min) / 2.0
 
     End Sub
 
