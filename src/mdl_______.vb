@@ -30,6 +30,7 @@ Module Mdlモーメント変位図
 
         FNumPZK = FreeFile()
         FileOpen(FNumPZK, Kyo_PATH & "\" & fpath_zukei, OpenMode.Output)
+        Try
         PrintLine(FNumPZK, "モーメント図")
         PrintLine(FNumPZK, "46  64")
         HeFlg = 0
@@ -47,7 +48,9 @@ Module Mdlモーメント変位図
         mkp_zmn_momento_line(FNumPZK, KNo, r, HeFlg)
 
         ' The plot file is closed before its name is written to the report file FNo.
-        FileClose(FNumPZK)
+        Finally
+            FileClose(FNumPZK)
+        End Try
 
         '***** テキスト *****
         PrintLine(FNo, "$1                  " & fpath_zukei)
@@ -304,10 +307,10 @@ Module Mdlモーメント変位図
                 ' about 313.3 and the step about 0.032 m.
                 FuDa = 10# / y_scl
             End If
-            ' The step count uses the last depth of all points, not of the kept ones, and the loop
+            ' The step count uses the last depth of the kept points, and the loop
             ' stops at lines-1, so the curve ends one step short. Example: 10 m with step 0.05
             ' gives 200 steps and a last depth of 9.95 m when MoY(0) = 0.
-            Dim lines As Integer = Int(KuiDanmenCal(KNo, r, pn).MoSn_1m.KL(KuiDanmenCal(KNo, r, pn).MoSn_1m.N - 1) / FuDa)  '全長をFuDa(m)で割った数
+            Dim lines As Integer = Int(MoY(Math.Max(cntline - 1, 0)) / FuDa)  '全長をFuDa(m)で割った数
             Dim wx As Double
             If h = 0 Then
                 wx = MoMo(0)      ' モーメント
