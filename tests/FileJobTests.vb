@@ -325,6 +325,18 @@ Public Class FileJobTests
         Assert.Equal(0.15, Hensu.Jo.Sindo(0))
     End Sub
 
+    ' Edits on the pile tabs count as changes too: a direct outer diameter changed by 10 mm, and
+    ' another calculation method.
+    <Fact>
+    Public Sub SaveCheck_NoticesPileEdits()
+        OpenFile(DesignFile("杭変更"))
+        F.Txt外径直接1.Text = CStr(Val(F.Txt外径直接1.Text) + 10)
+        Assert.Equal(1, F.GetValue(1))
+        F.GetValue(0)
+        F.Radioフレーム計算.Checked = True
+        Assert.Equal(1, F.GetValue(1))
+    End Sub
+
     ' ---- 16. exit ----
 
     ' システムの終了 asks about changed data: Cancel keeps the window open and the licence held;

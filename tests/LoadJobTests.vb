@@ -184,13 +184,16 @@ Public Class LoadJobTests
             Assert.False(f.Group津波式AB.Visible)
             ' The check before the calculation wants Goda's wave length for a seaward case with
             ' wave pressure (case 1 of 組合せ.ini), and refuses wave pressure landward.
+            ' Uplift without wave pressure is refused only in a case that is examined.
             f.GetValue(0)
             Hensu.Kento(1).P(7) = 1
+            Hensu.Kento(9).Sw = 0 : Hensu.Kento(9).Hou = 0 : Hensu.Kento(9).P(7) = 0 : Hensu.Kento(9).P(8) = 1
             Using m As New Modal
                 m.Close(DialogResult.OK)
                 Assert.Equal(-1, CInt(GridTests.Run(f, "ChkErrorData")))
                 Assert.Contains("波長L>0としてください", m.Texts.Single())
                 Assert.Contains("【検討ケース2】", m.Texts.Single())
+                Assert.DoesNotContain("【検討ケース10】", m.Texts.Single())
             End Using
             f.Radio津波式B.PerformClick()
             Assert.Equal("津波式－修正谷本式詳細", f.Group津波式AB.Text)

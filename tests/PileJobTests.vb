@@ -317,6 +317,56 @@ Public Class PileJobTests
         End Try
     End Sub
 
+    ' Two pile rows judged by L ≧ X/β, the first one too short for its embedment: the case's
+    ' embedment verdict is OUT although the second row passes.
+    <Fact>
+    Public Sub Calculate_TwoRows_EmbedmentVerdictKeepsAFailedRow()
+        Dim oldDir As String = Environment.CurrentDirectory
+        Dim m As frmMain = Nothing
+        StartWithDesign(m, Sub()
+                               Hensu.Kui.RetuN = 2
+                               Hensu.Kui.KuiChou(0) = 8.0
+                               Hensu.Kui.KuiKankaku(1) = 1.5
+                               Hensu.Kui.KuiChou(1) = 15.0
+                               Hensu.Kui.JyudanKuiHon(1) = Hensu.Kui.JyudanKuiHon(0)
+                               Hensu.Kui.KuiPtn2(1) = 3
+                               Hensu.Kui.K_CatalogIndex(1) = 2
+                               Hensu.Fusyoku_Input(1) = Hensu.Fusyoku_Input(0)
+                               For j As Integer = 0 To 2
+                                   Hensu.Dositu_Input(1, j) = Hensu.Dositu_Input(0, j)
+                               Next
+                           End Sub)
+        Try
+            m.Radio杭式.PerformClick()
+            m.Radio2列.PerformClick()
+            m.Radio変位法.PerformClick()
+            m.RadioNeirePtn1.Checked = True
+            m.TxtNeireX_Neire.Text = "3"
+            Dim verdict As String = ""
+            Calculate(m, Sub(f) verdict = CStr(CType(f, frm結果表示杭式).AeC_GRID結果一覧杭基礎.Rows(0).Cells(3).Value))
+            Assert.Equal(0, Hensu.Kui結果一覧(0).Ne1(0, 0).Hnt)
+            Assert.Equal(1, Hensu.Kui結果一覧(0).Ne1(1, 0).Hnt)
+            Assert.Equal("OUT", verdict)
+        Finally
+            Finish(m, oldDir)
+        End Try
+    End Sub
+
+    ' The data check reads the soil layers of every state in use, also the state of the first
+    ' case: layer tops that do not fall stop the run with the program's message.
+    <Fact>
+    Public Sub Calculate_SoilLayersOfTheFirstCase_AreChecked()
+        Dim oldDir As String = Environment.CurrentDirectory
+        Dim m As frmMain = Nothing
+        StartWithDesign(m, Sub() Hensu.Dositu_Input(0, 0).hh(1) = 1.0)
+        Try
+            m.Radio杭式.PerformClick()
+            Assert.Contains("層上限の標高は降順で入力してください", Calculate(m).Single())
+        Finally
+            Finish(m, oldDir)
+        End Try
+    End Sub
+
     ' The calculation's error and cancel paths: a C-type run without Kc stops at the data check
     ' with the program's message and shows no result; a run cancelled in the progress window
     ' (frmCalNow, 中断) deletes the result file, so 結果表示 has nothing to show.
