@@ -66,7 +66,7 @@ Public Class FileJobTests
         Return File.ReadAllLines(FileName).Contains(Line)
     End Function
 
-    ' ---- 1. start ----
+    ' ---- start ----
 
     ' The window starts untitled and unlicensed (the stand-ins refuse: gravity only, the pile tab
     ' is off), on the design-conditions tab; the tool strip switches the tabs.
@@ -121,7 +121,7 @@ Public Class FileJobTests
         End Try
     End Sub
 
-    ' ---- 2. new ----
+    ' ---- new ----
 
     ' 新規作成 clears the open design and takes the check cases of 組合せ.ini.
     <Fact>
@@ -170,7 +170,7 @@ Public Class FileJobTests
         End Using
     End Sub
 
-    ' ---- 3. open ----
+    ' ---- open ----
 
     ' 開く reads the chosen file into the window: title, inputs, cases, and the file goes to the
     ' top of the recent-file list. Nothing counts as changed, and the file's folder becomes the
@@ -232,7 +232,7 @@ Public Class FileJobTests
         Assert.Equal("胸壁設計 - 元", F.Text)
     End Sub
 
-    ' ---- 4. save / save as ----
+    ' ---- save / save as ----
 
     ' 上書き保存 of an untitled design asks for a name (名前を付けて保存); once named, it writes the
     ' same file again without asking.
@@ -337,7 +337,7 @@ Public Class FileJobTests
         Assert.Equal(1, F.GetValue(1))
     End Sub
 
-    ' ---- 16. exit ----
+    ' ---- exit ----
 
     ' システムの終了 asks about changed data: Cancel keeps the window open and the licence held;
     ' No closes the window and gives the network licence back.

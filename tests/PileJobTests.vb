@@ -3,7 +3,7 @@ Imports System.Text.RegularExpressions
 Imports WindowsApplication1
 
 ''' <summary>
-''' Jobs 11 (pile conditions) and 12 (calculation and reports), run through the main window as the
+''' The pile conditions and the calculation with its reports, run through the main window as the
 ''' program's default instance, the one its modules address. The design is written with the
 ''' program's own Write_DFile and opened through the recent-file menu, unlicensed as the program
 ''' runs here; the calculations run the stand-ins kyohcal.exe and Pil_Create.exe beside the tests.
@@ -134,7 +134,7 @@ Public Class PileJobTests
         End Using
     End Function
 
-    ' Job 11: the pile conditions entered on the 杭条件 tabs, as a user does after choosing 杭式,
+    ' The pile conditions entered on the 杭条件 tabs, as a user does after choosing 杭式,
     ' are what the program takes into the design (GetValue, as at a save or a calculation).
     <Fact>
     Public Sub PileConditions_EnteredOnTheTabs_AreTakenIntoTheDesign()
@@ -246,7 +246,7 @@ Public Class PileJobTests
         End Try
     End Sub
 
-    ' Job 12: 計算・帳票作成 for the gravity design (the pile file opened unlicensed is read as
+    ' 計算・帳票作成 for the gravity design (the pile file opened unlicensed is read as
     ' gravity, with the program's message) and, with 杭式 chosen, for each method the program
     ' offers: the result window opens on the first case and the reports are written.
     <Fact>
