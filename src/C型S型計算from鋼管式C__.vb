@@ -530,8 +530,6 @@ Module C型S型計算from鋼管式C__
 		For jj = 0 To 9 Step 1
 			If Hensu.Kento(jj).Sw <> 0 Then
 				For RN = 0 To Hensu.Kui.RetuN - 1
-					AveLTSum = 0
-					LTSum = 0
 					lTteisu = 1
 					SWL = 0
 					Do

@@ -97,7 +97,7 @@ Public Class frmBlock任意形状
         Dim svName = Blk(WrkBno).Name, svType = Blk(WrkBno).Type, svBno = Blk(WrkBno).Bno, svNP = Blk(WrkBno).NP, svFlg = DataFlg
         Dim svTJ0 = Blk(WrkBno).TJ(0), svTJ1 = Blk(WrkBno).TJ(1), svTJ2 = Blk(WrkBno).TJ(2), svGX = Blk(WrkBno).GX, svGY = Blk(WrkBno).GY
         Dim svEJ = Blk(WrkBno).Encho重量, svEM = Blk(WrkBno).EnchoM換算
-        Dim svP As Array = CType(Blk(WrkBno).P.Clone(), Array)
+        Dim svP() As PointF = Blk(WrkBno).P.Clone()
 
         If TextBox1.Text <> Blk(WrkBno).Name Then
             Blk(WrkBno).Name = TextBox1.Text
