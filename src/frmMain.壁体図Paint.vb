@@ -73,13 +73,12 @@ Partial Public Class frmMain
 
         ' The chart image follows RadioButton27's checked state, not which button raised the
         ' click. Image.FromFile throws if the file is missing.
-        Dim oldImg As Image = Pic重力式支持力.BackgroundImage
         If RadioButton27.Checked = True Then
             Dim gh As Image
 
             gh = Image.FromFile(Kyo_PATH & "/Material/mngφグラフ漁港.png")
 
-            Pic重力式支持力.BackgroundImage = gh
+            SetBackgroundImage(Pic重力式支持力, gh)
             Pic重力式支持力.BackgroundImageLayout = ImageLayout.Stretch
 
         Else
@@ -87,11 +86,10 @@ Partial Public Class frmMain
 
             gh = Image.FromFile(Kyo_PATH & "/Material/mngφグラフ港湾.png")
 
-            Pic重力式支持力.BackgroundImage = gh
+            SetBackgroundImage(Pic重力式支持力, gh)
             Pic重力式支持力.BackgroundImageLayout = ImageLayout.Stretch
 
         End If
-        If oldImg IsNot Nothing Then oldImg.Dispose()
 
     End Sub
 

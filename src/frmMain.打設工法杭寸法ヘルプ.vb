@@ -467,35 +467,31 @@ Partial Public Class frmMain
     Private Sub TxtJyudanKankaku_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtJyudanKankaku.GotFocus
         Disp_杭寸法Message(19)
         Dim imgSrc As Image
-        Dim oldImg As Image = Pic杭寸法.BackgroundImage
         ' Image.FromFile throws if the file under Kyo_PATH\Material is missing.
         imgSrc = Image.FromFile(Kyo_PATH & "/Material/mng杭縦断方向間隔.png")
-        Pic杭寸法.BackgroundImage = imgSrc
+        SetBackgroundImage(Pic杭寸法, imgSrc)
         Pic杭寸法.BackgroundImageLayout = ImageLayout.Center
-        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
     Private Sub TxtJyudanKankaku_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtJyudanKankaku.LostFocus
         ' On leaving the field, the diagram returns to the one for the selected column count.
         ' Anything other than 1列 or 2列 shows the 3-column image.
-        Dim oldImg As Image = Pic杭寸法.BackgroundImage
         If Radio1列.Checked = True Then
             Dim imgSrc As Image
             imgSrc = Image.FromFile(Kyo_PATH & "/Material/mng寸法列1.png")
-            Pic杭寸法.BackgroundImage = imgSrc
+            SetBackgroundImage(Pic杭寸法, imgSrc)
             Pic杭寸法.BackgroundImageLayout = ImageLayout.Center
         ElseIf Radio2列.Checked = True Then
             Dim imgSrc As Image
             imgSrc = Image.FromFile(Kyo_PATH & "/Material/mng寸法列2.png")
-            Pic杭寸法.BackgroundImage = imgSrc
+            SetBackgroundImage(Pic杭寸法, imgSrc)
             Pic杭寸法.BackgroundImageLayout = ImageLayout.Center
         Else
             Dim imgSrc As Image
             imgSrc = Image.FromFile(Kyo_PATH & "/Material/mng寸法列3.png")
-            Pic杭寸法.BackgroundImage = imgSrc
+            SetBackgroundImage(Pic杭寸法, imgSrc)
             Pic杭寸法.BackgroundImageLayout = ImageLayout.Center
         End If
-        If oldImg IsNot Nothing Then oldImg.Dispose()
 
     End Sub
 
@@ -521,24 +517,22 @@ Partial Public Class frmMain
     Private Sub AeC_GRID杭頭部_CellEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles AeC_GRID杭頭部.CellEnter
         ' Rows 10–12 and rows 3–4 each have their own diagram. Every other row shows the common
         ' one.
-        Dim oldImg As Image = Pic杭頭部.BackgroundImage
         If 10 <= e.RowIndex And e.RowIndex <= 12 Then
             Dim imgSrc As Image
             imgSrc = Image.FromFile(Kyo_PATH & "/Material/mng杭頭部部分.png")
-            Pic杭頭部.BackgroundImage = imgSrc
+            SetBackgroundImage(Pic杭頭部, imgSrc)
             Pic杭頭部.BackgroundImageLayout = ImageLayout.Center
         ElseIf 3 <= e.RowIndex And e.RowIndex <= 4 Then
             Dim imgSrc As Image
             imgSrc = Image.FromFile(Kyo_PATH & "/Material/mng杭頭部安全.png")
-            Pic杭頭部.BackgroundImage = imgSrc
+            SetBackgroundImage(Pic杭頭部, imgSrc)
             Pic杭頭部.BackgroundImageLayout = ImageLayout.Center
         Else
             Dim imgSrc As Image
             imgSrc = Image.FromFile(Kyo_PATH & "/Material/mng杭頭部共通.png")
-            Pic杭頭部.BackgroundImage = imgSrc
+            SetBackgroundImage(Pic杭頭部, imgSrc)
             Pic杭頭部.BackgroundImageLayout = ImageLayout.Center
         End If
-        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
     Private Sub Chk杭頭部検討内容限界_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chk杭頭部検討内容安全1.CheckedChanged, Chk杭頭部検討内容安全2.CheckedChanged, Chk杭頭部検討内容安全3.CheckedChanged, Chk杭頭部検討内容安全0.CheckedChanged, Chk杭頭部検討内容部分1.CheckedChanged, Chk杭頭部検討内容部分2.CheckedChanged, Chk杭頭部検討内容部分3.CheckedChanged, Chk杭頭部検討内容部分0.CheckedChanged

@@ -176,23 +176,21 @@ Partial Public Class frmMain
         ' CheckedChanged also fires for the button being cleared. Only the newly checked one acts,
         ' so each switch loads one image.
         If rdo.Checked = False Then Exit Sub
-        Dim oldImg As Image = Pic杭寸法.BackgroundImage
 
         If rdo.Name = Radio1列.Name Then
             ' Image.FromFile raises an error if the picture is missing under Kyo_PATH\Material.
             img = Image.FromFile(Kyo_PATH & "/Material/mng寸法列1.png")
-            Pic杭寸法.BackgroundImage = img
+            SetBackgroundImage(Pic杭寸法, img)
             Pic杭寸法.BackgroundImageLayout = ImageLayout.Center
         ElseIf rdo.Name = Radio2列.Name Then
             img = Image.FromFile(Kyo_PATH & "/Material/mng寸法列2.png")
-            Pic杭寸法.BackgroundImage = img
+            SetBackgroundImage(Pic杭寸法, img)
             Pic杭寸法.BackgroundImageLayout = ImageLayout.Center
         Else
             img = Image.FromFile(Kyo_PATH & "/Material/mng寸法列3.png")
-            Pic杭寸法.BackgroundImage = img
+            SetBackgroundImage(Pic杭寸法, img)
             Pic杭寸法.BackgroundImageLayout = ImageLayout.Center
         End If
-        If oldImg IsNot Nothing Then oldImg.Dispose()
 
     End Sub
 

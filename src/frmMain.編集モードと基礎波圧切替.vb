@@ -207,6 +207,16 @@ Partial Public Class frmMain
     Private Sub Radio基礎形状_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio重力式.CheckedChanged, Radio杭式.CheckedChanged
         基礎RadioButtonChangedAction(sender)
     End Sub
+    ''' <summary>
+    ''' Shows Img in Pic and disposes the picture it replaces, so a diagram swapped on every click
+    ''' or focus change holds no image files or GDI handles.
+    ''' </summary>
+    Private Sub SetBackgroundImage(ByVal Pic As PictureBox, ByVal Img As Image)
+        Dim OldImg As Image = Pic.BackgroundImage
+        Pic.BackgroundImage = Img
+        If OldImg IsNot Nothing Then OldImg.Dispose()
+    End Sub
+
     Private Sub 基礎RadioButtonChangedAction(ByVal WRadio As RadioButton)
 
         ' CheckedChanged fires for the button being unchecked as well as the one being checked.
@@ -215,13 +225,11 @@ Partial Public Class frmMain
             Exit Sub
         End If
 
-        If Pic基礎形状.BackgroundImage IsNot Nothing Then Pic基礎形状.BackgroundImage.Dispose()
-
         If WRadio.Name = Radio重力式.Name Then
             ' The diagram is loaded from the Material folder under Hensu.Kyo_PATH. Image.FromFile
             ' throws if the file is missing.
             Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng基礎重力式.png")
-            Pic基礎形状.BackgroundImage = a
+            SetBackgroundImage(Pic基礎形状, a)
             Pic基礎形状.BackgroundImageLayout = ImageLayout.Center
 
             ' Under the gravity foundation, the gravity page is enabled and the pile page and
@@ -239,7 +247,7 @@ Partial Public Class frmMain
             ' Only 重力式 and 杭式 reach this method, so this branch is the pile case. Every setting of
             ' the gravity branch is reversed here.
             Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng基礎杭式.png")
-            Pic基礎形状.BackgroundImage = a
+            SetBackgroundImage(Pic基礎形状, a)
             Pic基礎形状.BackgroundImageLayout = ImageLayout.Center
 
             TabPage重力式.Enabled = False
@@ -289,9 +297,8 @@ Partial Public Class frmMain
         End If
 
         If WRadio.Name = Radio重複波.Name Then
-            If Pic波圧形状.BackgroundImage IsNot Nothing Then Pic波圧形状.BackgroundImage.Dispose()
             Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng波圧砕波.png")
-            Pic波圧形状.BackgroundImage = a
+            SetBackgroundImage(Pic波圧形状, a)
             Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
             Group波高.Visible = True
             Group波圧式.Visible = True
@@ -313,9 +320,8 @@ Partial Public Class frmMain
             Panel波長.Visible = True
 
         ElseIf WRadio.Name = Radio砕波.Name Then
-            If Pic波圧形状.BackgroundImage IsNot Nothing Then Pic波圧形状.BackgroundImage.Dispose()
             Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng波圧砕波.png")
-            Pic波圧形状.BackgroundImage = a
+            SetBackgroundImage(Pic波圧形状, a)
             Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
 
             Group波高.Visible = True
@@ -333,9 +339,8 @@ Partial Public Class frmMain
             Panel入射角.Visible = True
             Panel波長.Visible = False
         ElseIf WRadio.Name = Radio合田式.Name Then
-            If Pic波圧形状.BackgroundImage IsNot Nothing Then Pic波圧形状.BackgroundImage.Dispose()
             Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng波圧合田式.png")
-            Pic波圧形状.BackgroundImage = a
+            SetBackgroundImage(Pic波圧形状, a)
             Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
             Group波高.Visible = True
             Group波圧式.Visible = True
@@ -352,9 +357,8 @@ Partial Public Class frmMain
             Panel波長.Visible = True
 
         ElseIf WRadio.Name = Radio津波式A.Name Then
-            If Pic波圧形状.BackgroundImage IsNot Nothing Then Pic波圧形状.BackgroundImage.Dispose()
             Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng津波式AB.png")
-            Pic波圧形状.BackgroundImage = a
+            SetBackgroundImage(Pic波圧形状, a)
             Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
             ' All four tsunami formulas hide the wave-height and wave-formula groups and show only
             ' their own tsunami group.
@@ -369,9 +373,8 @@ Partial Public Class frmMain
             LblP1.Text = "P1=2.2ρ0gai"
 
         ElseIf WRadio.Name = Radio津波式B.Name Then
-            If Pic波圧形状.BackgroundImage IsNot Nothing Then Pic波圧形状.BackgroundImage.Dispose()
             Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng津波式AB.png")
-            Pic波圧形状.BackgroundImage = a
+            SetBackgroundImage(Pic波圧形状, a)
             Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
             Group波高.Visible = False
             Group波圧式.Visible = False
@@ -385,9 +388,8 @@ Partial Public Class frmMain
         ElseIf WRadio.Name = Radio津波式C.Name Then
             If WRadio.Checked = True Then
                 ' C and D share one diagram. Each shows only its own group.
-                If Pic波圧形状.BackgroundImage IsNot Nothing Then Pic波圧形状.BackgroundImage.Dispose()
                 Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng津波式CD.png")
-                Pic波圧形状.BackgroundImage = a
+                SetBackgroundImage(Pic波圧形状, a)
                 Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
                 Group波高.Visible = False
                 Group波圧式.Visible = False
@@ -397,9 +399,8 @@ Partial Public Class frmMain
             End If
         ElseIf WRadio.Name = Radio津波式D.Name Then
             If WRadio.Checked = True Then
-                If Pic波圧形状.BackgroundImage IsNot Nothing Then Pic波圧形状.BackgroundImage.Dispose()
                 Dim a As System.Drawing.Image = System.Drawing.Image.FromFile(Hensu.Kyo_PATH & "/Material/mng津波式CD.png")
-                Pic波圧形状.BackgroundImage = a
+                SetBackgroundImage(Pic波圧形状, a)
                 Pic波圧形状.BackgroundImageLayout = ImageLayout.Center
                 Group波高.Visible = False
                 Group波圧式.Visible = False

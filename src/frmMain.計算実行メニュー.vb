@@ -530,18 +530,16 @@ Partial Public Class frmMain
 
     Private Sub GroupBox27_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox2.MouseEnter, TextBox10.GotFocus, TextBox9.GotFocus, TextBox7.MouseEnter, TextBox7.GotFocus
         Dim img As Image
-        Dim oldImg As Image = Pic重力式支持力.BackgroundImage
         ' RadioButton27 chooses which of the two φ graphs is stretched into the picture box.
         If RadioButton27.Checked = True Then
             img = Image.FromFile(Kyo_PATH & "/Material/mngφグラフ漁港.png")
-            Pic重力式支持力.BackgroundImage = img
+            SetBackgroundImage(Pic重力式支持力, img)
             Pic重力式支持力.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Else
             img = Image.FromFile(Kyo_PATH & "/Material/mngφグラフ港湾.png")
-            Pic重力式支持力.BackgroundImage = img
+            SetBackgroundImage(Pic重力式支持力, img)
             Pic重力式支持力.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         End If
-        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
     ''' <summary>
@@ -550,16 +548,14 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub TabPage支持層_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton支持.MouseDown, 支持層ToolStripMenuItem.MouseDown, TabControl支持.GotFocus, TabPage支持力重力式.MouseEnter, GroupSasituDo.MouseEnter, TextBox10.LostFocus, TextBox7.LostFocus, RadioSijiSiki1.Click, RadioSijiSiki0.Click, RadioSijiSiki2.Click
         Dim img As Image
-        Dim oldImg As Image = Pic重力式支持力.BackgroundImage
         If RadioSasituDo.Checked = True Then
             img = Image.FromFile(Kyo_PATH & "/Material/mng支持力砂質土.png")
         Else
             img = Image.FromFile(Kyo_PATH & "/Material/mng支持力粘土層.png")
         End If
 
-        Pic重力式支持力.BackgroundImage = img
+        SetBackgroundImage(Pic重力式支持力, img)
         Pic重力式支持力.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        If oldImg IsNot Nothing Then oldImg.Dispose()
     End Sub
 
     Private Sub ﾊﾞｰｼﾞｮﾝ情報AToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ﾊﾞｰｼﾞｮﾝ情報AToolStripMenuItem.Click
