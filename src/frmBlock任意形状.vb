@@ -94,10 +94,9 @@ Public Class frmBlock任意形状
         End If
 
 
-        Dim svName = Blk(WrkBno).Name, svType = Blk(WrkBno).Type, svBno = Blk(WrkBno).Bno, svNP = Blk(WrkBno).NP, svFlg = DataFlg
-        Dim svTJ0 = Blk(WrkBno).TJ(0), svTJ1 = Blk(WrkBno).TJ(1), svTJ2 = Blk(WrkBno).TJ(2), svGX = Blk(WrkBno).GX, svGY = Blk(WrkBno).GY
-        Dim svEJ = Blk(WrkBno).Encho重量, svEM = Blk(WrkBno).EnchoM換算
-        Dim svP() As PointF = Blk(WrkBno).P.Clone()
+        ' The block as it stands, with its own copies of the arrays that the edits below change.
+        Dim svBlk As Block_Para = Blk(WrkBno), svFlg As Integer = DataFlg
+        svBlk.TJ = svBlk.TJ.Clone() : svBlk.P = svBlk.P.Clone()
 
         If TextBox1.Text <> Blk(WrkBno).Name Then
             Blk(WrkBno).Name = TextBox1.Text
@@ -173,10 +172,7 @@ Public Class frmBlock任意形状
         If SakujyoDaburiPF(Blk(WrkBno).P, Blk(WrkBno).NP, NewPnt2, NewSu) = 1 Then
             If NewSu < 3 Then
                 MsgBox("ブロックには重複していない構成点が３点以上必要です。", 48, "エラー")
-                Blk(WrkBno).Name = svName : Blk(WrkBno).Type = svType : Blk(WrkBno).Bno = svBno : Blk(WrkBno).NP = svNP
-                Blk(WrkBno).TJ(0) = svTJ0 : Blk(WrkBno).TJ(1) = svTJ1 : Blk(WrkBno).TJ(2) = svTJ2
-                Blk(WrkBno).GX = svGX : Blk(WrkBno).GY = svGY : Blk(WrkBno).Encho重量 = svEJ : Blk(WrkBno).EnchoM換算 = svEM
-                Array.Copy(svP, Blk(WrkBno).P, svP.Length)
+                Blk(WrkBno) = svBlk
                 DataFlg = svFlg
                 Exit Sub
             End If
