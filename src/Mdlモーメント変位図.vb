@@ -343,11 +343,11 @@ Module Mdlモーメント変位図
                 Dim startnum As Integer
                 ' Picks four consecutive kept points so the target interval is the middle one
                 ' where possible. The first and last intervals use the first or last four points.
-                ' This needs at least four kept points, and MoY holds at most 201.
+                ' With fewer than four kept points the window starts at 0, and MoY holds at most 201.
                 If areanum = 0 Then
                     startnum = areanum
                 ElseIf areanum = cntline - 2 Then
-                    startnum = areanum - 2
+                    startnum = Math.Max(areanum - 2, 0)
                 Else
                     startnum = areanum - 1
                 End If
@@ -361,7 +361,12 @@ Module Mdlモーメント変位図
                 Next kk
 
                 Dim valy As Double
-                Call cal_ragranjyu(wMoY, wMo, wy2, valy)    ' 深さとその点の数値を求める
+                ' Fewer than four kept points are interpolated through the points there are.
+                If cntline < 4 Then
+                    Call jcal_Ragranju(cntline, MoY, If(h = 0, MoMo, MoHeni), wy2, valy)
+                Else
+                    Call cal_ragranjyu(wMoY, wMo, wy2, valy)    ' 深さとその点の数値を求める
+                End If
                 ' The warning appears once per curve because wFlg is reset for each pass. The
                 ' failed point is drawn at zero.
                 If Double.IsInfinity(valy) Or Double.IsNaN(valy) Then

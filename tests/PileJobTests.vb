@@ -417,4 +417,36 @@ Public Class PileJobTests
         End Try
     End Sub
 
+    ' The moment and displacement diagram of the pile report, written again for a row whose result
+    ' keeps three points, as a short pile gives: the curve leaves the head moment and is drawn on
+    ' through the last interval.
+    <Fact>
+    Public Sub Report_MomentDiagramOfThreePoints_IsDrawnThroughTheLastInterval()
+        Dim oldDir As String = Environment.CurrentDirectory
+        Dim m As frmMain = Nothing
+        StartWithDesign(m)
+        Try
+            m.Radio杭式.PerformClick()
+            m.Radio変位法.PerformClick()
+            Calculate(m)
+            With Hensu.KuiDanmenCal(0, 0, 1).MoSn_1m
+                .N = 3
+                .KL(0) = 0.0 : .KL(1) = 1.0 : .KL(2) = 2.0
+                .Mo(0) = -20.0 : .Mo(1) = 5.0 : .Mo(2) = 1.0
+                .HenniH(0) = 1.0 : .HenniH(1) = 0.5 : .HenniH(2) = 0.1
+            End With
+            Prn変位フレーム.Prn検討ケース毎の算定変位フレーム()
+            ' Curve segments "L x1 y1 x2 y2 0 6", y = 1250 + depth * 470 (y_max 10 m): the first
+            ' ends left of the axis (x 2050) near the head moment -20, and some end below 1 m.
+            Dim segs = (From l In File.ReadAllLines(Path.Combine(Hensu.Kyo_PATH, "PM図00.pzk"))
+                        Where l.StartsWith("L") AndAlso l.EndsWith(" 0 6")
+                        Select f = l.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+                        Where CInt(f(2)) >= 1250).ToList()
+            Assert.True(CInt(segs(0)(3)) < 2050)
+            Assert.Contains(segs, Function(f) CInt(f(4)) > 1250 + 470)
+        Finally
+            Finish(m, oldDir)
+        End Try
+    End Sub
+
 End Class
